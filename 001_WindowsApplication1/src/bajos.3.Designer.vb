@@ -1,0 +1,53 @@
+Partial Class bajos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rotacion8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay3_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay4_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay5_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay6_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay7_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax9_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax10_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax3_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax4_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax5_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax6_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax7_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay9_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay10_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay3_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay4_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay5_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay6_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay7_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents gain_master_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents delay_master_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents mute_master_bajos As System.Windows.Forms.Button
+    Friend WithEvents subs_destruction As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class cajas_concert
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents subs_destruction As System.Windows.Forms.Button
+    Friend WithEvents master_bafles As System.Windows.Forms.Label
+    Friend WithEvents gain_master As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents delay_master As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents mute_master As System.Windows.Forms.Button
+    Friend WithEvents eligemodelo1 As System.Windows.Forms.ComboBox
+    Friend WithEvents bafles As System.Windows.Forms.Label
+    Friend WithEvents cajay9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mute10 As System.Windows.Forms.Button
+    Friend WithEvents mute9 As System.Windows.Forms.Button
+    Friend WithEvents mute8 As System.Windows.Forms.Button
+    Friend WithEvents mute7 As System.Windows.Forms.Button
+    Friend WithEvents mute6 As System.Windows.Forms.Button
+    Friend WithEvents mute5 As System.Windows.Forms.Button
+    Friend WithEvents mute4 As System.Windows.Forms.Button
+    Friend WithEvents mute3 As System.Windows.Forms.Button
+    Friend WithEvents mute2 As System.Windows.Forms.Button
+    Friend WithEvents mute1 As System.Windows.Forms.Button
+    Friend WithEvents gain10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,62 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents botongenerar As System.Windows.Forms.Button
+    Friend WithEvents barray As System.Windows.Forms.PictureBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents label_instantaneo As System.Windows.Forms.Label
+    Friend WithEvents label_memoria As System.Windows.Forms.Label
+    Friend WithEvents cajafrecuencia As System.Windows.Forms.NumericUpDown
+    Friend WithEvents respfrecuencia As System.Windows.Forms.PictureBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents anchobanda As System.Windows.Forms.ComboBox
+    Friend WithEvents elijesmoothing As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato As System.Windows.Forms.Label
+    Friend WithEvents frecinmediata As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato2 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato3 As System.Windows.Forms.Label
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog2 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents guardadatos As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato5 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato4 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato9 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato10 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato8 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato7 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents npsfinmediato6 As System.Windows.Forms.Label
+    Friend WithEvents setarray As System.Windows.Forms.Button
+    Friend WithEvents barrax As System.Windows.Forms.PictureBox
+    Friend WithEvents xinmediato As System.Windows.Forms.TextBox
+    Friend WithEvents yinmediato As System.Windows.Forms.TextBox
+    Friend WithEvents ymemoria As System.Windows.Forms.TextBox
+    Friend WithEvents xmemoria As System.Windows.Forms.TextBox
+    Friend WithEvents subs As System.Windows.Forms.Button
+    Friend WithEvents colores As System.Windows.Forms.PictureBox
+    Friend WithEvents boton_instalacion As System.Windows.Forms.Button
+    Friend WithEvents crosover As System.Windows.Forms.Button
+    Friend WithEvents botonopciones As System.Windows.Forms.Button
+    Friend WithEvents boton_microfonos As System.Windows.Forms.Button
+    Friend WithEvents lineas As System.Windows.Forms.Button
+    Friend WithEvents acercade As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+
+    Friend WithEvents panelmicrofonos As System.Windows.Forms.Panel
+    Friend WithEvents borramic10 As System.Windows.Forms.Button
+    Friend WithEvents borramic9 As System.Windows.Forms.Button
+End Class

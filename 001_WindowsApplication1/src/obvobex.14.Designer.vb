@@ -1,0 +1,53 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents borramic8 As System.Windows.Forms.Button
+    Friend WithEvents borramic5 As System.Windows.Forms.Button
+    Friend WithEvents borramic6 As System.Windows.Forms.Button
+    Friend WithEvents borramic7 As System.Windows.Forms.Button
+    Friend WithEvents borramic4 As System.Windows.Forms.Button
+    Friend WithEvents borramic1 As System.Windows.Forms.Button
+    Friend WithEvents borramic2 As System.Windows.Forms.Button
+    Friend WithEvents borramic3 As System.Windows.Forms.Button
+    Friend WithEvents check_mic10 As System.Windows.Forms.CheckBox
+    Friend WithEvents mico10 As System.Windows.Forms.Button
+    Friend WithEvents check_mic9 As System.Windows.Forms.CheckBox
+    Friend WithEvents mico9 As System.Windows.Forms.Button
+    Friend WithEvents check_mic8 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_mic7 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_mic6 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_mic5 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_mic4 As System.Windows.Forms.CheckBox
+    Friend WithEvents mico7 As System.Windows.Forms.Button
+    Friend WithEvents mico8 As System.Windows.Forms.Button
+    Friend WithEvents mico4 As System.Windows.Forms.Button
+    Friend WithEvents mico5 As System.Windows.Forms.Button
+    Friend WithEvents mico6 As System.Windows.Forms.Button
+    Friend WithEvents mico1 As System.Windows.Forms.Button
+    Friend WithEvents mico2 As System.Windows.Forms.Button
+    Friend WithEvents mico3 As System.Windows.Forms.Button
+    Friend WithEvents check_mic1 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_mic2 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_mic3 As System.Windows.Forms.CheckBox
+    Friend WithEvents my1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents my2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mx2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rejilla_frecuencias As System.Windows.Forms.PictureBox
+End Class

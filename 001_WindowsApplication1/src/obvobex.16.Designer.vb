@@ -1,0 +1,54 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cajax2 As System.Windows.Forms.TextBox
+    Friend WithEvents cajax5 As System.Windows.Forms.TextBox
+    Friend WithEvents cajay3 As System.Windows.Forms.TextBox
+    Friend WithEvents cajay4 As System.Windows.Forms.TextBox
+    Friend WithEvents cajax3 As System.Windows.Forms.TextBox
+    Friend WithEvents cajay2 As System.Windows.Forms.TextBox
+    Friend WithEvents rotacion1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents xsuperior As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ysuperior As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents numerodeclusters As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotaciontotal As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents gain_master As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents delay_master As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents mute_master As System.Windows.Forms.Button
+    Friend WithEvents autoangulamiento As System.Windows.Forms.Button
+    Friend WithEvents cajay9_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay10_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay3_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay4_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay5_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay6_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay7_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax9_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax10_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax3_bajos As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,50 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mute_bafle5 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle4 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle3 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle2 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle1 As System.Windows.Forms.Button
+    Friend WithEvents gain_bafle10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents gain_bafle1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents polaridad_bafle10 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle9 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle8 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle7 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle6 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle5 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle4 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle3 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle2 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle1 As System.Windows.Forms.Button
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents rotacion_bafle9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle3 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,56 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents delay_bafle4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents check_bafle_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bafle_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents elige_tipo_de_array As System.Windows.Forms.ComboBox
+    Friend WithEvents orientacion16 As System.Windows.Forms.ComboBox
+    Friend WithEvents orientacion15 As System.Windows.Forms.ComboBox
+    Friend WithEvents orientacion14 As System.Windows.Forms.ComboBox
+    Friend WithEvents orientacion13 As System.Windows.Forms.ComboBox
+    Friend WithEvents orientacion12 As System.Windows.Forms.ComboBox
+    Friend WithEvents orientacion11 As System.Windows.Forms.ComboBox
+    Friend WithEvents eligemodelo16 As System.Windows.Forms.ComboBox
+    Friend WithEvents eligemodelo15 As System.Windows.Forms.ComboBox
+    Friend WithEvents eligemodelo14 As System.Windows.Forms.ComboBox
+    Friend WithEvents eligemodelo13 As System.Windows.Forms.ComboBox
+    Friend WithEvents eligemodelo12 As System.Windows.Forms.ComboBox
+    Friend WithEvents eligemodelo11 As System.Windows.Forms.ComboBox
+    Friend WithEvents set_bafle1 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle10 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle9 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle8 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle7 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle6 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle5 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle4 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle3 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle2 As System.Windows.Forms.Button
+    Friend WithEvents set_bajos16 As System.Windows.Forms.Button
+    Friend WithEvents set_bajos15 As System.Windows.Forms.Button
+    Friend WithEvents set_bajos14 As System.Windows.Forms.Button
+    Friend WithEvents set_bajos13 As System.Windows.Forms.Button
+    Friend WithEvents set_bajos12 As System.Windows.Forms.Button
+    Friend WithEvents set_bajos11 As System.Windows.Forms.Button
+    Friend WithEvents check_bajos16 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bajos15 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents check_bajos20 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bajos19 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bajos18 As System.Windows.Forms.CheckBox
+    Friend WithEvents check_bajos17 As System.Windows.Forms.CheckBox
+    Friend WithEvents cajay19_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay20_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay18_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajay17_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax19_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax20_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax18_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cajax17_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion19_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion20_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion17_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion18_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents grupo1_20 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents grupo1_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox63 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox64 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox65 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox66 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox67 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox68 As System.Windows.Forms.CheckBox
+End Class

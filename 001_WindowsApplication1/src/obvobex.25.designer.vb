@@ -1,0 +1,54 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents borrar_todas_lineas_boton As System.Windows.Forms.Button
+    Friend WithEvents borra_todos_humanos_boton As System.Windows.Forms.Button
+    Friend WithEvents medirdistancia_boton As System.Windows.Forms.Button
+    Friend WithEvents dubujasuperficie_boton As System.Windows.Forms.Button
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents vertical_palabra4 As System.Windows.Forms.CheckBox
+    Friend WithEvents y_palabra4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents x_palabra4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frase4 As System.Windows.Forms.TextBox
+    Friend WithEvents check_palabra4 As System.Windows.Forms.CheckBox
+    Friend WithEvents vertical_palabra3 As System.Windows.Forms.CheckBox
+    Friend WithEvents y_palabra3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents x_palabra3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frase3 As System.Windows.Forms.TextBox
+    Friend WithEvents check_palabra3 As System.Windows.Forms.CheckBox
+    Friend WithEvents vertical_palabra2 As System.Windows.Forms.CheckBox
+    Friend WithEvents y_palabra2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents x_palabra2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frase2 As System.Windows.Forms.TextBox
+    Friend WithEvents check_palabra2 As System.Windows.Forms.CheckBox
+    Friend WithEvents vertical_palabra1 As System.Windows.Forms.CheckBox
+    Friend WithEvents y_palabra1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents x_palabra1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frase1 As System.Windows.Forms.TextBox
+    Friend WithEvents check_palabra1 As System.Windows.Forms.CheckBox
+    Friend WithEvents size_palabra4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents size_palabra3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents size_palabra2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents size_palabra1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents set_palabra1 As System.Windows.Forms.Button
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents set_palabra4 As System.Windows.Forms.Button
+    Friend WithEvents set_palabra3 As System.Windows.Forms.Button
+    Friend WithEvents set_palabra2 As System.Windows.Forms.Button
+    Friend WithEvents set_palabra5 As System.Windows.Forms.Button
+    Friend WithEvents size_palabra5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents vertical_palabra5 As System.Windows.Forms.CheckBox
+    Friend WithEvents y_palabra5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents x_palabra5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frase5 As System.Windows.Forms.TextBox
+    Friend WithEvents check_palabra5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents periodo_calculador As System.Windows.Forms.NumericUpDown
+    Friend WithEvents frecuencia_calculador As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lambda_calculador As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,53 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents mute20_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute19_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute18_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute17_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase20_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase19_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase18_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase17_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute16_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute15_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute14_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute13_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute12_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute11_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase16_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase15_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase14_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase13_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase12_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase11_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute10_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute9_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute8_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute7_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute6_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute5_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute4_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute3_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute2_bajos As System.Windows.Forms.Button
+    Friend WithEvents mute1_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase10_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase9_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase8_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase7_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase6_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase5_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase4_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase3_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase2_bajos As System.Windows.Forms.Button
+    Friend WithEvents fase1_bajos As System.Windows.Forms.Button
+    Friend WithEvents gain20_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain19_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain18_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain17_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay19_bajos As System.Windows.Forms.NumericUpDown
+End Class

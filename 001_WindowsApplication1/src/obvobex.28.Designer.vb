@@ -1,0 +1,49 @@
+Partial Class obvobex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents delay20_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay18_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay17_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain16_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain15_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain14_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain13_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain12_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain11_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay15_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay16_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay11_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay12_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay14_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay13_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain10_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain9_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain7_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain6_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain5_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain4_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain3_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents gain1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents delay9_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay10_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay1_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay2_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay3_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay4_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay5_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay6_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay8_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay7_bajos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox19 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox18 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox17 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox16 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox15 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox14 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox13 As System.Windows.Forms.ComboBox
+End Class

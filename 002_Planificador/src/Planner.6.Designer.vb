@@ -1,0 +1,54 @@
+Partial Class planner
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents delay_bafle12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bafley7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents baflex7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mute_bafle10 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle9 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle8 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle7 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle6 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle5 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle4 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle3 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle2 As System.Windows.Forms.Button
+    Friend WithEvents mute_bafle1 As System.Windows.Forms.Button
+    Friend WithEvents gain_bafle10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gain_bafle2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents gain_bafle1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents polaridad_bafle10 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle9 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle8 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle7 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle6 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle5 As System.Windows.Forms.Button
+End Class

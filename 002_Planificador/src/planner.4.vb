@@ -1,0 +1,4 @@
+Partial Public Class planner
+    Inherits System.Windows.Forms.Form
+
+End Class

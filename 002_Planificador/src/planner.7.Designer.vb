@@ -1,0 +1,57 @@
+Partial Class planner
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents polaridad_bafle4 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle3 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle2 As System.Windows.Forms.Button
+    Friend WithEvents polaridad_bafle1 As System.Windows.Forms.Button
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents rotacion_bafle9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents rotacion_bafle8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents delay_bafle7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents set_bafle16 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle15 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle14 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle13 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle12 As System.Windows.Forms.Button
+    Friend WithEvents set_bafle11 As System.Windows.Forms.Button
+    Friend WithEvents cobertura15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cobertura9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cobertura6 As System.Windows.Forms.NumericUpDown
+End Class
