@@ -106,7 +106,7 @@ Partial Public Class bajos
         coordenaday(10) = cajay10_bajos ' cuadro_numerico
         ' Only placed subs get their position loaded and their boxes enabled; the others keep the
         ' values set in the designer.
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             If obvobex.subbajo(i).estado = True Then
                 coordenadax(i).Value = obvobex.subbajo(i).x
                 coordenaday(i).Value = obvobex.subbajo(i).y
@@ -116,17 +116,17 @@ Partial Public Class bajos
         Next i
 
 
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             rotaciones(i).Value = obvobex.subbajo(i).rotacion
             gains(i).Value = obvobex.subbajo(i).gain
             delay(i).Value = obvobex.subbajo(i).delay
         Next i
         ' Mute 0 is the state shown with the muteon image and 1 with muteoff, matching the toggle
         ' in the mute click handler.
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             If obvobex.subbajo(i).mute = 0 Then mutes(i).Image = bodega.muteon.Image
         Next
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             ' Polarity only ever holds 0 or Math.PI, so the exact comparison works; the toggle
             ' treats anything but 0 as inverted.
             If obvobex.subbajo(i).polaridad = Math.PI Then fases(i).Image = bodega.faseinv.Image
@@ -142,11 +142,11 @@ Partial Public Class bajos
         If obvobex.esmiprimeravezsubbajo = True Then Exit Sub
         ' Every rotation is copied back, not just the sender's, so one change brings all ten subs
         ' in line with their boxes.
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             obvobex.subbajo(i).rotacion = Convert.ToDouble(rotaciones(i).Value)
         Next i
 
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             ' The corner points depend on rotation, so they must be rebuilt before the plan is
             ' cleared and redrawn.
             obvobex.subbajo(i).actualizarp()
@@ -162,7 +162,7 @@ Partial Public Class bajos
     ''' </summary>
     Public Sub actualizarcoordenadas()
         Dim j As Integer
-        For j = 1 To numeromaximodesubbajos
+        For j = 1 To obvobex.numeromaximodesubbajos
             If obvobex.subbajo(j).estado = True Then
                 coordenadax(j).Enabled = True
                 coordenaday(j).Enabled = True
@@ -286,7 +286,7 @@ Partial Public Class bajos
     End Sub
     Private Sub cajadelosx_valuechangued(ByVal sender As Object, ByVal e As System.EventArgs) Handles cajay1_bajos.ValueChanged, cajay2_bajos.ValueChanged, cajay3_bajos.ValueChanged, cajay4_bajos.ValueChanged, cajay5_bajos.ValueChanged, cajay6_bajos.ValueChanged, cajay7_bajos.ValueChanged, cajay8_bajos.ValueChanged, cajay9_bajos.ValueChanged, cajay10_bajos.ValueChanged
         If obvobex.esmiprimeravezsubbajo = True Then Exit Sub
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             ' This handler serves the Y boxes. All ten are synced and all ten subs get
             ' actualizarp, placed or not.
             If obvobex.subbajo(i).y <> coordenaday(i).Value Then obvobex.subbajo(i).y = coordenaday(i).Value
@@ -297,7 +297,7 @@ Partial Public Class bajos
     End Sub
     Private Sub cajadelosx_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cajax1_bajos.ValueChanged, cajax2_bajos.ValueChanged, cajax3_bajos.ValueChanged, cajax4_bajos.ValueChanged, cajax5_bajos.ValueChanged, cajax6_bajos.ValueChanged, cajax7_bajos.ValueChanged, cajax8_bajos.ValueChanged, cajax9_bajos.ValueChanged, cajax10_bajos.ValueChanged
         If obvobex.esmiprimeravezsubbajo = True Then Exit Sub
-        For i = 1 To numeromaximodesubbajos
+        For i = 1 To obvobex.numeromaximodesubbajos
             If obvobex.subbajo(i).x <> coordenadax(i).Value Then obvobex.subbajo(i).x = coordenadax(i).Value
             obvobex.subbajo(i).actualizarp()
         Next i

@@ -298,11 +298,11 @@ Partial Public Class obvobex
 
         ' Fresh copies of the blank backup images are drawn on each time. Without them, new labels
         ' would be drawn over the old ones.
-        Dim Barrax As System.Drawing.Image = instalacion.barraxrespaldo.Image
+        Dim Barrax As System.Drawing.Image = bodega.barraxrespaldo.Image
         Dim Barrax2 As New Bitmap(Barrax)
         barrax_instalacion.Image = Barrax2
 
-        Dim Barray As System.Drawing.Image = instalacion.barrayrespaldo.Image
+        Dim Barray As System.Drawing.Image = bodega.barrayrespaldo.Image
         Dim Barray2 As New Bitmap(Barray)
         barray_instalacion.Image = Barray2
 

@@ -279,7 +279,7 @@ Partial Public Class array
 
         obvobex.variacion_respuesta_frecuencia()
 
-        If instalacion.Visible Then
+        If obvobex.panelinstalacion.Visible Then
             ' Zoom grows with the array size and never drops below 1. Example: 10 speakers give
             ' 1.89, while 4 give 0.75, which is raised to 1.
             obvobex.zoom_actual_instalacion = (obvobex.arrayelipsis.numerodealtavoces / 5.3)
@@ -288,20 +288,20 @@ Partial Public Class array
                 obvobex.zoom_actual_instalacion = 1
             End If
 
-            instalacion.factorzoom = obvobex.zoom_actual_instalacion
+            obvobex.factorzoom_instalacion = obvobex.zoom_actual_instalacion
 
             ' The horizontal offset grows by 20 per speaker above 6, with a floor of 100. Example:
             ' 10 speakers give 180, and 4 give 60, which is raised to 100.
-            instalacion.superx = 100 + ((obvobex.arrayelipsis.numerodealtavoces - 6) * 20)
+            obvobex.superx_instalacion = 100 + ((obvobex.arrayelipsis.numerodealtavoces - 6) * 20)
 
 
-            If instalacion.superx < 100 Then
-                instalacion.superx = 100
+            If obvobex.superx_instalacion < 100 Then
+                obvobex.superx_instalacion = 100
             End If
 
-            instalacion.actualizaydibuja()
+            obvobex.actualizaydibuja_instalacion()
 
-            instalacion.actualizarejillas()
+            obvobex.actualizarejillas_instalacion()
 
         End If
 
@@ -339,8 +339,8 @@ Partial Public Class array
 
         obvobex.variacion_respuesta_frecuencia()
 
-        If instalacion.Visible Then
-            instalacion.actualizaydibuja()
+        If obvobex.panelinstalacion.Visible Then
+            obvobex.actualizaydibuja_instalacion()
         End If
     End Sub
 
@@ -371,8 +371,8 @@ Partial Public Class array
 
         obvobex.variacion_respuesta_frecuencia()
 
-        If instalacion.Visible Then
-            instalacion.actualizaydibuja()
+        If obvobex.panelinstalacion.Visible Then
+            obvobex.actualizaydibuja_instalacion()
         End If
     End Sub
 

@@ -10,7 +10,7 @@ Partial Public Class obvobex
     ''' command line. Most arrays here are used from index 1, so slot 0 stays unset except in
     ''' reductor, linea and humano.
     ''' </summary>
-    Private Sub obvobex_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub obvobex_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         'incializa los contadores
@@ -20,6 +20,46 @@ Partial Public Class obvobex
         Dim dsubbajo As Integer
         Dim dlinea As Integer
         Dim dlinea_grupo As Integer
+
+        version = "OBVOBEX 2.49"
+        numero_maximo_de_circulos = 3
+        numero_maximo_de_palabras = 5
+        numero_maximo_de_humanos = 50
+        numero_maximo_de_superficies = 5
+        numeromaximodesubbajos = 20
+        numeromaximodecajasconcert = 10
+        arrayelipsis = New arreglo
+        linea_utilitaria = New linea
+
+        ReDim circulo(numero_maximo_de_circulos), ubicacion_circulo_x(3), ubicacion_circulo_y(3), radio_circulo(3), estado_circulo(3), boton_set_circulo(3)
+        ReDim palabra(numero_maximo_de_palabras), check_palabra(5), x_palabra(5), y_palabra(5), set_palabra(5), size_palabra(5), vertical_palabra(5), frase(5)
+        ReDim grupo(4, 20), grupo_check(4, 20)
+        ReDim check_bafle(10), baflex(10), bafley(10), set_bafle(10), mute_bafle(10), polaridad_bafle(10), gain_bafle(10), delay_bafle(10), rotacion_bafle(10), modelo_cajas_concert(10)
+        ReDim check_bajos(20), set_bajos(20), modelo_bajos(20), coordenadax_bajos(20), coordenaday_bajos(20), rotaciones_bajos(20), mutes_bajos(20), fases_bajos(20), delay_bajos(20), gains_bajos(20)
+        ReDim coordenadax(16), coordenaday(16), rotaciones(16), ganancia(16), delay(16), mutes(16), fases(16), parlant(16)
+        ReDim mic(10), micro(10), mxx(10), myy(10), check_mic(10), borramic(10), nps_inmediato(10)
+        ReDim speaker(16), subbajo(20), concert(numeromaximodecajasconcert)
+        ReDim piso(numero_maximo_de_superficies), reductor(10), humano(numero_maximo_de_humanos), linea(1000)
+        ReDim Reduccion_polar(31, 72), reduccion_frecuencia_bajos(31), colornps(400), colorescambiados(9)
+
+        mic1 = New microfono : mic2 = New microfono : mic3 = New microfono : mic4 = New microfono : mic5 = New microfono
+        mic6 = New microfono : mic7 = New microfono : mic8 = New microfono : mic9 = New microfono : mic10 = New microfono
+        altavozarray1 = New altavozarray : altavozarray2 = New altavozarray : altavozarray3 = New altavozarray : altavozarray4 = New altavozarray
+        altavozarray5 = New altavozarray : altavozarray6 = New altavozarray : altavozarray7 = New altavozarray : altavozarray8 = New altavozarray
+        altavozarray9 = New altavozarray : altavozarray10 = New altavozarray : altavozarray11 = New altavozarray : altavozarray12 = New altavozarray
+        altavozarray13 = New altavozarray : altavozarray14 = New altavozarray : altavozarray15 = New altavozarray : altavozarray16 = New altavozarray
+        subbajo1 = New subbajo : subbajo2 = New subbajo : subbajo3 = New subbajo : subbajo4 = New subbajo : subbajo5 = New subbajo
+        subbajo6 = New subbajo : subbajo7 = New subbajo : subbajo8 = New subbajo : subbajo9 = New subbajo : subbajo10 = New subbajo
+        subbajo11 = New subbajo : subbajo12 = New subbajo : subbajo13 = New subbajo : subbajo14 = New subbajo : subbajo15 = New subbajo
+        subbajo16 = New subbajo : subbajo17 = New subbajo : subbajo18 = New subbajo : subbajo19 = New subbajo : subbajo20 = New subbajo
+        altavocete1 = New altavocete : altavocete2 = New altavocete : altavocete3 = New altavocete : altavocete4 = New altavocete
+        altavocete5 = New altavocete : altavocete6 = New altavocete : altavocete7 = New altavocete : altavocete8 = New altavocete
+        altavocete9 = New altavocete : altavocete10 = New altavocete : altavocete11 = New altavocete : altavocete12 = New altavocete
+        altavocete13 = New altavocete : altavocete14 = New altavocete : altavocete15 = New altavocete : altavocete16 = New altavocete
+
+        lapiz_array = New Pen(Color.White, 1) : lapiz_sub = New Pen(Color.White, 1) : lapiz_concert = New Pen(Color.White, 1)
+        lapiz_superficies = New Pen(Color.White, 1) : lapiz_humanos = New Pen(Color.White, 1) : lapiz_microfonos = New Pen(Color.White, 1)
+        lapiz_cuadradito_seleccion = New Pen(Color.White, 1) : lapiz_blanco = New Pen(Color.White, 1)
 
         ' Circles are filled from index 1 up to numero_maximo_de_circulos. Only circles 1 to 3 get
         ' controls below, so any circle above 3 has no editor on the form.

@@ -707,7 +707,7 @@ Partial Public Class obvobex
     gain8.ValueChanged, gain7.ValueChanged, gain6.ValueChanged, gain5.ValueChanged, _
     gain4.ValueChanged, gain3.ValueChanged, gain2.ValueChanged, gain1.ValueChanged
         Dim contadori As Integer
-        For contadori = 1 To numeromaximodealtavoces
+        For contadori = 1 To arrayelipsis.numeromaximodealtavoces
             If sender.Equals(ganancia(contadori)) Then
                 speaker(contadori).gain = ganancia(contadori).Value
             End If
@@ -720,7 +720,7 @@ Partial Public Class obvobex
     delay1.ValueChanged, delay2.ValueChanged, delay3.ValueChanged, delay4.ValueChanged, _
     delay5.ValueChanged, delay6.ValueChanged, delay8.ValueChanged, delay7.ValueChanged
         Dim contadori As Integer
-        For contadori = 1 To numeromaximodealtavoces
+        For contadori = 1 To arrayelipsis.numeromaximodealtavoces
             If sender.Equals(delay(contadori)) Then
                 speaker(contadori).delay = delay(contadori).Value
             End If
@@ -735,28 +735,28 @@ Partial Public Class obvobex
         ' Lets bulk updates of the rotation controls skip recomputing for every single change.
         If controles_deshabilitados = True Then Exit Sub
         Dim contador As Integer
-        For contador = 1 To numeromaximodealtavoces
+        For contador = 1 To arrayelipsis.numeromaximodealtavoces
             speaker(contador).rotacion = rotaciones(contador).Value
             speaker(contador).rotacionmostrable = rotaciones(contador).Value
         Next
         ' Absolute angle = rotaciontotal + the sum of the relative angles up to that cabinet. For
         ' example, a total of 5 with relatives 0, 2, 3 gives 5, 7, 10.
         speaker(1).rotacion = speaker(1).rotacion + rotaciontotal.Value
-        For contador = 2 To numeromaximodealtavoces
+        For contador = 2 To arrayelipsis.numeromaximodealtavoces
             speaker(contador).rotacion = speaker(contador).rotacion + speaker(contador - 1).rotacion
         Next
         ' Positions are chained from cabinet 1 onward, each taking the previous cabinet's p4 after
         ' actualizarp.
         speaker(1).actualizarp()
-        For contador = 2 To numeromaximodealtavoces
+        For contador = 2 To arrayelipsis.numeromaximodealtavoces
             speaker(contador).x = speaker(contador - 1).p4.x
             speaker(contador).y = speaker(contador - 1).p4.y
             speaker(contador).actualizarp()
         Next
         actualizarcoordenadas_array() 'Para que sean coincidentes los valores desplegados y los reales
         variacion_respuesta_frecuencia()
-        If instalacion.Visible Then
-            instalacion.actualizaydibuja()
+        If panelinstalacion.Visible Then
+            actualizaydibuja_instalacion()
         End If
     End Sub
     ''' <summary>
@@ -764,7 +764,7 @@ Partial Public Class obvobex
     ''' </summary>
     Sub actualizarcoordenadas_array()
         Dim contadori As Integer
-        For contadori = 1 To numeromaximodealtavoces
+        For contadori = 1 To arrayelipsis.numeromaximodealtavoces
             If speaker(contadori).estado Then
                 coordenadax(contadori).Text = speaker(contadori).x
                 coordenaday(contadori).Text = speaker(contadori).y
@@ -785,7 +785,7 @@ Partial Public Class obvobex
     mute4.Click, mute3.Click, mute2.Click, mute1.Click
 
         Dim contadori As Integer
-        For contadori = 1 To numeromaximodealtavoces
+        For contadori = 1 To arrayelipsis.numeromaximodealtavoces
             If sender.Equals(mutes(contadori)) Then
                 If speaker(contadori).mute = 1 Then
                     speaker(contadori).mute = 0

@@ -41,6 +41,7 @@ Partial Public Class obvobex
         ' The difference is halved into the number of steps the first curve segment spans:
         ' (48-24)/2 = 12. The other models use 13, 14 and 15, so their drop to -5 is slower.
         Dim numero_de_grados_visuales_por_banda As Integer = 48 - 24
+        Dim x, y As Integer
 
         ' The division yields a Double that is converted back to Integer. With an even difference
         ' the result is exact; an odd difference would be rounded.
@@ -100,6 +101,7 @@ Partial Public Class obvobex
 
         ' (50-24)/2 = 13 steps, so the curve reaches -5 at index 13.
         Dim numero_de_grados_visuales_por_banda As Integer = 50 - 24
+        Dim x, y As Integer
 
 
         numero_de_grados_visuales_por_banda = numero_de_grados_visuales_por_banda / 2
@@ -153,6 +155,7 @@ Partial Public Class obvobex
 
         ' (52-24)/2 = 14 steps, so the curve reaches -5 at index 14.
         Dim numero_de_grados_visuales_por_banda As Integer = 52 - 24
+        Dim x, y As Integer
 
 
         numero_de_grados_visuales_por_banda = numero_de_grados_visuales_por_banda / 2
@@ -206,6 +209,7 @@ Partial Public Class obvobex
 
         ' (54-24)/2 = 15 steps, so the curve reaches -5 at index 15.
         Dim numero_de_grados_visuales_por_banda As Integer = 54 - 24
+        Dim x, y As Integer
 
 
         numero_de_grados_visuales_por_banda = numero_de_grados_visuales_por_banda / 2

@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("WindowsApplication1"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+ef47d0c1fae7e2430cc9b7eaffc08be2770efd1d"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+4fc90e602f8a622346daceb0904e573a99a177d3"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("WindowsApplication1"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("WindowsApplication1"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
