@@ -8,7 +8,7 @@ Partial Public Class obvobex
     ''' active loudspeaker, concert cabinet and subwoofer as phasors and writes the level in dB to
     ''' nps_inmediato(k). The label index matches the point index 1 to 10.
     ''' </summary>
-    Private Sub generador_npsinmediato_respaldo(ByVal frecuencia, ByVal numero_de_microfono)
+    Private Sub generador_npsinmediato(ByVal frecuencia, ByVal numero_de_microfono)
 
         Dim indicefrecuencia, indicefrecuenciadeabajo, indicefrecuenciadearriba, k As Integer
         Dim indices() As Double

@@ -357,8 +357,8 @@ Partial Public Class obvobex
 
     Private Sub dibujaaltavocetes_instalacion()
         Dim point() As Point
-        Dim image1 As Bitmap = New Bitmap(instalacion.wea.Image)
-        Dim image2 As Bitmap = New Bitmap(instalacion.PictureBox2.Image)
+        Dim image1 As Bitmap = New Bitmap(wea_instalacion)
+        Dim image2 As Bitmap = New Bitmap(altavocete_instalacion)
         Dim x As Graphics = Graphics.FromImage(image1)
         ' DrawImage with three points maps the image's upper-left, upper-right and lower-left
         ' corners onto them. That lets each box picture be rotated and skewed to match its angle.
@@ -563,7 +563,7 @@ Partial Public Class obvobex
             dibujador()
         End If
     End Sub
-    Private Sub borrar_ultima_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub borrar_ultima_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles borrar_ultima.Click
         ' The line list works as a stack. Only the newest line is removed, and nothing happens
         ' when the list is empty.
         If (numerodelineas = 0) Then
@@ -604,7 +604,7 @@ Partial Public Class obvobex
         End If
 
     End Sub
-    Private Sub borrar_todo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub borrar_todo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles borrar_todas_lineas.Click, borrar_todas_lineas_boton.Click
         Dim b As Integer
         ' All 1000 slots are cleared, whatever the current count.
         For b = 1 To 1000
@@ -614,7 +614,7 @@ Partial Public Class obvobex
         borrar_campo()
         dibujador()
     End Sub
-    Private Sub borrartodosloshumanos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub borrartodosloshumanos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles borra_todos_humanos.Click, borra_todos_humanos_boton.Click
         Dim b As Integer
         ' All 50 listener slots are cleared.
         For b = 1 To 50
@@ -691,7 +691,7 @@ Partial Public Class obvobex
         borrar_campo()
         dibujador()
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles borra_todas_sup.Click
         Dim b As Integer
         ' All five surface slots are cleared.
         For b = 1 To 5

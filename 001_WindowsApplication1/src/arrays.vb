@@ -2,6 +2,8 @@ Partial Public Class array
     Inherits System.Windows.Forms.Form
 
     Public mutes() As Button
+    Public coordenadax(), coordenaday() As TextBox
+    Public rotaciones(), ganancia(), delay() As NumericUpDown, fases() As Button
     Friend WithEvents gain_master As System.Windows.Forms.NumericUpDown
     Friend WithEvents delay_master As System.Windows.Forms.NumericUpDown
     Friend WithEvents mute_master As System.Windows.Forms.Button

@@ -6,6 +6,8 @@ Partial Public Class bajos
     Public mutes() As Button
     Public delay() As NumericUpDown
     Public gains() As NumericUpDown
+    Public rotaciones(10) As NumericUpDown
+    Public fases(10), sets(10), borra(10) As Button
 
     ''' <summary>
     ''' One handler serves all ten delay controls; the sender is matched by reference to find which

@@ -447,4 +447,35 @@ Partial Public Class cajas_concert
 
 	End Sub
 
+
+	''' <summary>
+	''' Points the twins above at obvobex's Bafles tab: its rows take the place of this form's own
+	''' controls in the arrays, and these handlers answer their events and those of its masters.
+	''' </summary>
+	Sub apunta_a_obvobex()
+		Dim i As Integer
+		Dim ventana As Control = obvobex
+		For i = 1 To numeromaximodesubbajos
+			coordenadax(i) = ventana.Controls.Find("baflex" & i, True)(0)
+			coordenaday(i) = ventana.Controls.Find("bafley" & i, True)(0)
+			rotaciones(i) = ventana.Controls.Find("rotacion_bafle" & i, True)(0)
+			gains(i) = ventana.Controls.Find("gain_bafle" & i, True)(0)
+			delay(i) = ventana.Controls.Find("delay_bafle" & i, True)(0)
+			mutes(i) = ventana.Controls.Find("mute_bafle" & i, True)(0)
+			fases(i) = ventana.Controls.Find("polaridad_bafle" & i, True)(0)
+			sets(i) = ventana.Controls.Find("set_bafle" & i, True)(0)
+			AddHandler coordenadax(i).ValueChanged, AddressOf cajadelosx_ValueChanged
+			AddHandler coordenaday(i).ValueChanged, AddressOf cajadelosx_valuechangued
+			AddHandler rotaciones(i).ValueChanged, AddressOf cambioderotacion
+			AddHandler gains(i).ValueChanged, AddressOf gain1_ValueChanged
+			AddHandler delay(i).ValueChanged, AddressOf delay9_ValueChanged
+			AddHandler mutes(i).Click, AddressOf mute10_Click
+			AddHandler fases(i).Click, AddressOf cambiodefase
+			AddHandler sets(i).Click, AddressOf set9_Click
+		Next
+		mute_master = obvobex.mute_master_bafles
+		gain_master = obvobex.gain_master_bafles
+		delay_master = obvobex.delay_master_bafles
+	End Sub
+
 End Class

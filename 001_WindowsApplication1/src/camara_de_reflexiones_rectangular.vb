@@ -123,6 +123,11 @@ Public Class camara_de_reflexiones_rectangular
 		
 		' The images copy the source's settings as they are at call time. Call this again after
 		' any source change so the images keep matching it.
+		subbajo_abajo(indice).max_spl = sub_reflejado.max_spl
+		subbajo_arriba(indice).max_spl = sub_reflejado.max_spl
+		subbajo_izquierdo(indice).max_spl = sub_reflejado.max_spl
+		subbajo_derecho(indice).max_spl = sub_reflejado.max_spl
+		
 		subbajo_abajo(indice).gain = sub_reflejado.gain
 		subbajo_arriba(indice).gain = sub_reflejado.gain
 		subbajo_izquierdo(indice).gain = sub_reflejado.gain

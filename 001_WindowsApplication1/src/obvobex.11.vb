@@ -344,7 +344,13 @@ Partial Public Class obvobex
 
     End Sub
 
-    Private Sub guardarproyecto_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub guardarproyecto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click, Button19.Click
+        guarda_variable_proyecto()
+        If ruta_proyecto_guardado <> "" Then
+            IO.File.WriteAllText(ruta_proyecto_guardado, proyecto)
+            proyecto_guardado = True
+            Exit Sub
+        End If
         SaveFileDialog1.Filter = "Guardar Proyecto G.P.A. Elipsis |*.obvobex"
         SaveFileDialog1.Title = "Guarda un Proyecto G.P.A."
         ' FileName is cleared so the dialog opens without the previous name.
@@ -352,7 +358,7 @@ Partial Public Class obvobex
         SaveFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles acercade.Click
         creditos.Visible = True
         creditos.Focus()
     End Sub

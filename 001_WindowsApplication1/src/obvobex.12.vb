@@ -1201,6 +1201,8 @@ Partial Public Class obvobex
 
         controles_deshabilitados = False
 
+        ajusta_crossover_al_inicio()
+
         seleccionar_colores_dibujo(1)
 
         For i = 1 To numeromaximodecajasconcert

@@ -1,7 +1,12 @@
 Partial Public Class obvobex
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click, Button31.Click
+        OpenFileDialog1.Filter = "Proyecto G.P.A. Elipsis |*.obvobex"
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK And OpenFileDialog1.FileName <> "" Then
+            abre_archivo_proyecto(IO.File.ReadAllText(OpenFileDialog1.FileName), OpenFileDialog1.FileName)
+        End If
     End Sub
 
     Private Sub zoomin_aereo()
@@ -358,6 +363,7 @@ Partial Public Class obvobex
             bodega.barraxrespaldo.Image = bodega.barrax_grande.Image
             bodega.borra.Image = bodega.borra_grande.Image
 
+            If TabControl1.Height > 50 Then tabcontrol1_alto = TabControl1.Height
             TabControl1.Height = 25
 
             panelrespuesta.Parent = panelmicrofonos
@@ -597,7 +603,7 @@ Partial Public Class obvobex
     Private Sub SCROLLL()
     End Sub
 
-    Private Sub supermousewheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub supermousewheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
 
         ' The flags are tested independently, so several views can act on one wheel event.
         ' Negative Delta, the wheel turned toward the user, zooms in. AutoScroll is switched off

@@ -500,7 +500,7 @@ Partial Public Class obvobex
     ''' Starts a blank project. cuidado_con_los_cambios runs before anything is cleared, while the
     ''' current project is still in place.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click, Button22.Click
 
         cuidado_con_los_cambios()
         Me.Text = version
@@ -640,6 +640,7 @@ Partial Public Class obvobex
         ' Toggles between a collapsed height of 25 and tabcontrol1_alto. Any height above 50
         ' counts as expanded.
         If TabControl1.Height > 50 Then
+            tabcontrol1_alto = TabControl1.Height
             TabControl1.Height = 25
 
         Else

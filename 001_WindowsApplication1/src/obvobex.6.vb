@@ -12,11 +12,12 @@ Partial Public Class obvobex
     ''' sources as phasors at every band frequency, averages the magnitudes and paints a block of
     ''' vel by vel pixels.
     ''' </summary>
-    Private Sub respaldo_2_generador()
+    Private Sub generadorfantastico() Handles botongenerar.Click
 
         ' This must run first, because drawing goes into the existing bitmap of PictureBox1 and
         ' points left unpainted keep what it holds.
         borrar_campo() 'esta sub borra la imagen y ademas setea en 0 las variables de enceramiento de plano
+        If camara_de_reflexiones.estado = True Then actualiza_subs_reflejados()
 
         Dim rdelta(), t, valor, d, tempainicio(), tempafinal() As Double
         Dim x, y As Integer
@@ -622,6 +623,8 @@ Partial Public Class obvobex
                         End If
                     Next
 
+                    ' With the chamber on, the subwoofers' images behind the enabled walls add in too.
+                    If camara_de_reflexiones.estado = True Then suma_subs_reflejados(punt, d, tempa, tempo)
                     t = Sqrt(tempo ^ 2 + tempa ^ 2)
                     cosa2 = cosa2 + t
                     ' Resetting per frequency keeps each band sample a separate sum; cosa2

@@ -2,7 +2,7 @@ Imports System.Drawing.Drawing2D
 Partial Public Class obvobex
     Inherits System.Windows.Forms.Form
 
-    Private Sub genera_respuesta_frecuencia_respaldo()
+    Private Sub genera_respuesta_frecuencia()
         Dim a, d, factor As Double
         Dim repartidor As Single
         Dim reduccion As Integer

@@ -189,7 +189,7 @@ Partial Public Class planner
     End Sub
 
 
-    Private Sub baflex9_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles baflex9.ValueChanged, baflex8.ValueChanged, baflex7.ValueChanged, baflex6.ValueChanged, baflex5.ValueChanged, baflex4.ValueChanged, baflex3.ValueChanged, baflex2.ValueChanged, baflex1.ValueChanged, baflex10.ValueChanged
+    Private Sub baflex9_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles baflex9.ValueChanged, baflex8.ValueChanged, baflex7.ValueChanged, baflex6.ValueChanged, baflex5.ValueChanged, baflex4.ValueChanged, baflex3.ValueChanged, baflex2.ValueChanged, baflex1.ValueChanged, baflex10.ValueChanged, baflex11.ValueChanged, baflex12.ValueChanged, baflex13.ValueChanged, baflex14.ValueChanged, baflex15.ValueChanged, baflex16.ValueChanged
 
         If controles_deshabilitados = True Then Exit Sub
 
@@ -207,7 +207,7 @@ Partial Public Class planner
 
     End Sub
 
-    Private Sub bafley9_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bafley9.ValueChanged, bafley8.ValueChanged, bafley7.ValueChanged, bafley6.ValueChanged, bafley5.ValueChanged, bafley4.ValueChanged, bafley3.ValueChanged, bafley2.ValueChanged, bafley1.ValueChanged, bafley10.ValueChanged
+    Private Sub bafley9_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bafley9.ValueChanged, bafley8.ValueChanged, bafley7.ValueChanged, bafley6.ValueChanged, bafley5.ValueChanged, bafley4.ValueChanged, bafley3.ValueChanged, bafley2.ValueChanged, bafley1.ValueChanged, bafley10.ValueChanged, bafley11.ValueChanged, bafley12.ValueChanged, bafley13.ValueChanged, bafley14.ValueChanged, bafley15.ValueChanged, bafley16.ValueChanged
 
         If controles_deshabilitados = True Then Exit Sub
 

@@ -26,7 +26,7 @@ Partial Class planner
         Me.NumericUpDown4.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown4.Location = New System.Drawing.Point(231, 297)
         Me.NumericUpDown4.Maximum = New Decimal(New Integer() {180, 0, 0, 0})
-        Me.NumericUpDown4.Minimum = New Decimal(New Integer() {-180, 0, 0, -2147483648})
+        Me.NumericUpDown4.Minimum = New Decimal(New Integer() {180, 0, 0, -2147483648})
         Me.NumericUpDown4.Name = "NumericUpDown4"
         Me.NumericUpDown4.Size = New System.Drawing.Size(45, 22)
         Me.NumericUpDown4.TabIndex = 1152
@@ -48,7 +48,7 @@ Partial Class planner
         Me.NumericUpDown2.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown2.Location = New System.Drawing.Point(231, 148)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {180, 0, 0, 0})
-        Me.NumericUpDown2.Minimum = New Decimal(New Integer() {-180, 0, 0, -2147483648})
+        Me.NumericUpDown2.Minimum = New Decimal(New Integer() {180, 0, 0, -2147483648})
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(45, 22)
         Me.NumericUpDown2.TabIndex = 1150

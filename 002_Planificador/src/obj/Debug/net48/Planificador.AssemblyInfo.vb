@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Planificador"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+ef47d0c1fae7e2430cc9b7eaffc08be2770efd1d"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+e3e6da9fc615f272132d6d71f7dc0327aa58f0c2"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Planificador"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Planificador"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
