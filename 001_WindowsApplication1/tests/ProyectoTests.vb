@@ -1,32 +1,13 @@
 Imports System.IO
 
-' Project file: the form's own save and open, New, and the rules of the text format.
+' Project file: the form's own save and open, New, and the rules of the text format. The window is
+' the program's own (ApoyoPlano.NuevoObvobex), which desea_guardar reaches as obvobex.
 Public Class ProyectoTests
-
-    ''' <summary>A started obvobex (Load has run), as the program shows it.</summary>
-    Friend Shared Function Arranca() As obvobex
-        Dim f As New obvobex
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    ''' <summary>Clicks a button as a user does: its tab brought to front first.</summary>
-    Friend Shared Sub Pulsa(ByVal boton As Button)
-        Dim c As Control = boton
-        While c IsNot Nothing
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-        Application.DoEvents()
-        boton.PerformClick()
-        Application.DoEvents()
-    End Sub
 
     <Fact>
     Public Sub Guardar_y_abrir_devuelve_el_mismo_proyecto()
         Dim ruta = Path.Combine(Path.GetTempPath(), "prueba_ida_y_vuelta.obvobex")
-        Dim f = Arranca()
+        Dim f = NuevoObvobex()
         f.arrayelipsis.estado = True
         f.arrayelipsis.numerodealtavoces = 6
         f.speaker(2).estado = True
@@ -52,14 +33,14 @@ Public Class ProyectoTests
         f.palabra(1).text = "escenario" : f.palabra(1).estado = True
         f.circulo(2).estado = True : f.circulo(2).radio = 4
         f.camara_de_reflexiones.estado = True
-        f.blocdenotas.Text = "notas: con dos puntos"
-        f.cajafrecuencia.Value = 500
+        Ctl(f, "blocdenotas").Text = "notas: con dos puntos"
+        CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 500
         f.ruta_proyecto_guardado = ruta
-        Pulsa(f.Button29)
+        Clic(f, "Button29")
         Dim guardado = File.ReadAllText(ruta)
         f.Close()
 
-        Dim g = Arranca()
+        Dim g = NuevoObvobex()
         g.abre_archivo_proyecto(File.ReadAllText(ruta), ruta)
         Assert.Equal(guardado, g.proyecto)
         Assert.True(g.speaker(2).estado)
@@ -74,15 +55,15 @@ Public Class ProyectoTests
         Assert.Equal("escenario", g.palabra(1).text)
         Assert.Equal(4.0, g.circulo(2).radio)
         Assert.True(g.camara_de_reflexiones.estado)
-        Assert.Equal("notas: con dos puntos", g.blocdenotas.Text)
-        Assert.Equal(500D, g.cajafrecuencia.Value)
+        Assert.Equal("notas: con dos puntos", Ctl(g, "blocdenotas").Text)
+        Assert.Equal(500D, CType(Ctl(g, "cajafrecuencia"), NumericUpDown).Value)
         Assert.Equal(ruta, g.ruta_proyecto_guardado)
         g.Close()
     End Sub
 
     <Fact>
     Public Sub Nuevo_pregunta_solo_si_hay_cambios()
-        Dim f = Arranca()
+        Dim f = NuevoObvobex()
         Dim preguntas As Integer = 0
         Dim reloj As New Timer With {.Interval = 50}
         AddHandler reloj.Tick, Sub()
@@ -94,10 +75,10 @@ Public Class ProyectoTests
                                    Next
                                End Sub
         reloj.Start()
-        Pulsa(f.Button13)
+        Clic(f, "Button13")
         Assert.Equal(0, preguntas)
         f.subbajo(1).estado = True
-        Pulsa(f.Button13)
+        Clic(f, "Button13")
         reloj.Stop()
         Assert.Equal(1, preguntas)
         Assert.False(f.subbajo(1).estado)
@@ -118,14 +99,14 @@ Public Class ProyectoTests
 
     <Fact>
     Public Sub Abrir_elige_el_lector_por_la_version_del_archivo()
-        Dim f = Arranca()
+        Dim f = NuevoObvobex()
         f.circulo(2).estado = True
         f.guarda_variable_proyecto()
         Dim actual = f.proyecto
         f.Close()
         ' Circles came in with 2.49: a file marked 2.35 goes to the 2.35 reader, which has none.
         Dim antiguo = actual.Replace("versionactualdegpa" & f.version & ":", "versionactualdegpaOBVOBEX 2.35:")
-        Dim g = Arranca()
+        Dim g = NuevoObvobex()
         g.abre_archivo_proyecto(antiguo, "antiguo.obvobex")
         Assert.False(g.circulo(2).estado)
         g.abre_archivo_proyecto(actual, "actual.obvobex")
