@@ -31,6 +31,20 @@ Partial Public Class obvobex
         arrayelipsis = New arreglo
         linea_utilitaria = New linea
 
+        ' vista inicial del plano (los mismos limites que el planificador) y de la respuesta de frecuencia
+        anchomaximo = 150 : anchominimo = 5 : altomaximo = 90 : altominimo = 15
+        xmaximo = 150 : xminimo = -50 : ymaximo = 90 : yminimo = -50
+        ancho_maximo_aereo = anchomaximo : ancho_minimo_aereo = anchominimo : xmaximo_aereo = xmaximo : xminimo_aereo = xminimo : zmaximo_aereo = ymaximo : zminimo_aereo = yminimo
+        xizquierdo = 0 : yabajo = 0 : ancho = 50
+        factorzoom = PictureBox1.Width / 10 / ancho
+        alto = PictureBox1.Height / 10 / factorzoom
+        xderecho = xizquierdo + ancho : yarriba = yabajo + alto
+        zabajo_aereo = (-15) / factorzoom
+        maximonps = 112 : minimonps = 78
+        frecuencia_izquierda = 20 : octavas = 10 : frecuencia_derecha = frecuencia_izquierda * 2 ^ octavas
+        nivel_db_abajo = 40 : rango_dinamico_db = 100 : nivel_db_arriba = nivel_db_abajo + rango_dinamico_db
+        factorzoom_db = rango_dinamico_db / respfrecuencia.Height
+
         ReDim circulo(numero_maximo_de_circulos), ubicacion_circulo_x(3), ubicacion_circulo_y(3), radio_circulo(3), estado_circulo(3), boton_set_circulo(3)
         ReDim palabra(numero_maximo_de_palabras), check_palabra(5), x_palabra(5), y_palabra(5), set_palabra(5), size_palabra(5), vertical_palabra(5), frase(5)
         ReDim grupo(4, 20), grupo_check(4, 20)
@@ -40,7 +54,7 @@ Partial Public Class obvobex
         ReDim mic(10), micro(10), mxx(10), myy(10), check_mic(10), borramic(10), nps_inmediato(10)
         ReDim speaker(16), subbajo(20), concert(numeromaximodecajasconcert)
         ReDim piso(numero_maximo_de_superficies), reductor(10), humano(numero_maximo_de_humanos), linea(1000)
-        ReDim Reduccion_polar(31, 72), reduccion_frecuencia_bajos(31), colornps(400), colorescambiados(9)
+        ReDim Reduccion_polar(31, 72), reduccion_frecuencia_bajos(31), colornps(475), colorescambiados(9)
 
         mic1 = New microfono : mic2 = New microfono : mic3 = New microfono : mic4 = New microfono : mic5 = New microfono
         mic6 = New microfono : mic7 = New microfono : mic8 = New microfono : mic9 = New microfono : mic10 = New microfono
@@ -1201,8 +1215,6 @@ Partial Public Class obvobex
 
         controles_deshabilitados = False
 
-        ajusta_crossover_al_inicio()
-
         seleccionar_colores_dibujo(1)
 
         For i = 1 To numeromaximodecajasconcert
@@ -1211,6 +1223,7 @@ Partial Public Class obvobex
             concert(i).actualizarp()
         Next i
 
+        ajusta_crossover_al_inicio()
 
         variacion_respuesta_frecuencia()
 

@@ -193,7 +193,7 @@ Partial Public Class obvobex
     End Sub
 
     Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged
-        If controles_deshabilitados Then Return
+        If controles_deshabilitados Or Not OBVOBEX_ESTA_ENCENDIDO Then Return
         camara_de_reflexiones.estado = CheckBox3.Checked
         camara_de_reflexiones.estado_izquierdo = CheckBox4.Checked
         camara_de_reflexiones.estado_derecho = CheckBox5.Checked
@@ -203,7 +203,7 @@ Partial Public Class obvobex
     End Sub
 
     Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged, CheckBox12.CheckedChanged
-        If controles_deshabilitados Then Return
+        If controles_deshabilitados Or Not OBVOBEX_ESTA_ENCENDIDO Then Return
         camara_de_reflexiones.mostrar_fuentes_imaginarias = CheckBox12.Checked
         camara_de_reflexiones.mostrar_lineas_de_fuentes_imaginarias = CheckBox11.Checked
         variacion_respuesta_frecuencia()
@@ -214,7 +214,7 @@ Partial Public Class obvobex
     ''' two opposite walls closer than the chamber allows is undone.
     ''' </summary>
     Private Sub esquinas_camara_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown20.ValueChanged, NumericUpDown30.ValueChanged, NumericUpDown31.ValueChanged, NumericUpDown32.ValueChanged
-        If controles_deshabilitados Then Return
+        If controles_deshabilitados Or Not OBVOBEX_ESTA_ENCENDIDO Then Return
         Dim p1, p2 As PointF
         p1 = camara_de_reflexiones.p1
         p2 = camara_de_reflexiones.p2

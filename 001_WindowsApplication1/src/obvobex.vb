@@ -259,7 +259,7 @@ Partial Public Class obvobex
     'predeterminados
     Public paneles_punto_auxiliar() As Point
 
-    Public controles_deshabilitados As Boolean
+    Public controles_deshabilitados As Boolean = True
 
     Public shift_apretado_en_campo_sonoro As Boolean
 
