@@ -71,7 +71,7 @@ Partial Class desea_guardar
         Me.MinimizeBox = False
         Me.Name = "desea_guardar"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "G.P.A."
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -44,6 +44,7 @@ Partial Public Class obvobex
         frecuencia_izquierda = 20 : octavas = 10 : frecuencia_derecha = frecuencia_izquierda * 2 ^ octavas
         nivel_db_abajo = 40 : rango_dinamico_db = 100 : nivel_db_arriba = nivel_db_abajo + rango_dinamico_db
         factorzoom_db = rango_dinamico_db / respfrecuencia.Height
+        vel = presicionvelocidad.Value
 
         ReDim circulo(numero_maximo_de_circulos), ubicacion_circulo_x(3), ubicacion_circulo_y(3), radio_circulo(3), estado_circulo(3), boton_set_circulo(3)
         ReDim palabra(numero_maximo_de_palabras), check_palabra(5), x_palabra(5), y_palabra(5), set_palabra(5), size_palabra(5), vertical_palabra(5), frase(5)
@@ -98,6 +99,10 @@ Partial Public Class obvobex
         radio_circulo(1) = NumericUpDown37
         radio_circulo(2) = NumericUpDown40
         radio_circulo(3) = NumericUpDown43
+        ' Each circle starts with the radius its control shows, which a project file also carries.
+        For i = 1 To numero_maximo_de_circulos
+            circulo(i).radio = radio_circulo(i).Value
+        Next i
 
         estado_circulo(1) = CheckBox13
         estado_circulo(2) = CheckBox14

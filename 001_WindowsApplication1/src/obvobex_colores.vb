@@ -11,6 +11,9 @@ Partial Public Class obvobex
     Private Sub definicion_colores_spl()
 
         Dim id As Integer
+        ' Levels below the scale and above it (as in the planner's table).
+        colornpscero = Color.FromArgb(255, 0, 0, 45)
+        colorpotente = Color.FromArgb(255, 80, 0, 0)
         ' The top band is computed rather than listed. Red falls by 2 per index, from 156 at 400
         ' to 6 at 475, while green and blue stay 0. Raising the upper bound past 478 would make
         ' red negative, and Color.FromArgb throws ArgumentException for any component outside

@@ -37,6 +37,7 @@ Public Class ArrayTests
     <Fact>
     Public Sub Crear_array_cuelga_las_cajas_y_las_dibuja()
         Dim f = ventana()
+        f.seleccionar_colores_dibujo(2) ' black pens: the placeholder canvas is white
         Dim antes As New Bitmap(pieza(Of PictureBox)(f, "PictureBox1").Image)
         crea_array(f, 4, 6, 5)
         Assert.True(f.arrayelipsis.estado)
@@ -125,6 +126,21 @@ Public Class ArrayTests
         crea_array(f, 3, 6, 8)
         Assert.True(f.tamaño_adecuado_panelarray() > tres)
         Assert.Equal(f.coordenadax(8).Bottom + 5, f.tamaño_adecuado_panelarray())
+    End Sub
+
+    <Fact>
+    Public Sub Sin_vista_aerea_el_plano_vuelve_a_la_altura_de_sus_controles()
+        Dim f = ventana()
+        Dim panel1 = pieza(Of Panel)(f, "Panel1")
+        pieza(Of CheckBox)(f, "onoffvistaaerea").Checked = True
+        Assert.Equal(737, panel1.Height)
+        pieza(Of CheckBox)(f, "onoffvistaaerea").Checked = False
+        Dim abajo = 0
+        For Each c As Control In panel1.Controls
+            abajo = Math.Max(abajo, c.Bottom)
+        Next
+        Assert.Equal(abajo + 5, panel1.Height)
+        Assert.True(panel1.Height < 737)
     End Sub
 
     Private Function distinta(ByVal a As Bitmap, ByVal b As Image) As Boolean
