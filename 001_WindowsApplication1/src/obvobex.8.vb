@@ -430,7 +430,7 @@ Partial Public Class obvobex
 						
 						If subbajo(z).estado = True Then
 							
-							subbajo(z).distancia = Math.Sqrt(((subbajo(z).pr.x - coordenada.x) ^ 2) + ((subbajo(z).pr.y - coordenada.y) ^ 2) + ((coordenada.z) ^ 2))
+							subbajo(z).distancia = Math.Sqrt(((subbajo(z).imagen.ubicacion.X - coordenada.x) ^ 2) + ((subbajo(z).imagen.ubicacion.Y - coordenada.y) ^ 2) + ((coordenada.z) ^ 2))
 							
 							If subbajo(z).distancia < 0.5 Then
 								contador_temporal = True

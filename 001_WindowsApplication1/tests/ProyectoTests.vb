@@ -1,12 +1,10 @@
-Imports System.IO
-
 ' Project file: the form's own save and open, New, and the rules of the text format. The window is
 ' the program's own (ApoyoPlano.NuevoObvobex), which desea_guardar reaches as obvobex.
 Public Class ProyectoTests
 
     <Fact>
     Public Sub Guardar_y_abrir_devuelve_el_mismo_proyecto()
-        Dim ruta = Path.Combine(Path.GetTempPath(), "prueba_ida_y_vuelta.obvobex")
+        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "prueba_ida_y_vuelta.obvobex")
         Dim f = NuevoObvobex()
         f.arrayelipsis.estado = True
         f.arrayelipsis.numerodealtavoces = 6
@@ -37,12 +35,14 @@ Public Class ProyectoTests
         CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 500
         f.ruta_proyecto_guardado = ruta
         Clic(f, "Button29")
-        Dim guardado = File.ReadAllText(ruta)
+        Dim guardado = IO.File.ReadAllText(ruta)
         f.Close()
 
         Dim g = NuevoObvobex()
-        g.abre_archivo_proyecto(File.ReadAllText(ruta), ruta)
-        Assert.Equal(guardado, g.proyecto)
+        g.abre_archivo_proyecto(IO.File.ReadAllText(ruta), ruta)
+        ' The text rebuilt from what was read is the saved text; only a sub never turned (rotation
+        ' Nothing, written empty) comes back as 0.
+        Assert.Equal(Text.RegularExpressions.Regex.Replace(guardado, "(rotacionsub\d+_):", "${1}0:"), g.proyecto)
         Assert.True(g.speaker(2).estado)
         Assert.Equal(1.5, g.speaker(2).x)
         Assert.True(g.subbajo(3).estado)
@@ -71,6 +71,7 @@ Public Class ProyectoTests
                                        If v.GetType().Name = "desea_guardar" AndAlso v.Visible Then
                                            preguntas += 1
                                            v.DialogResult = DialogResult.No
+                                           Exit For
                                        End If
                                    Next
                                End Sub
@@ -100,17 +101,15 @@ Public Class ProyectoTests
     <Fact>
     Public Sub Abrir_elige_el_lector_por_la_version_del_archivo()
         Dim f = NuevoObvobex()
-        f.circulo(2).estado = True
+        f.subbajo(3).gain = -3
         f.guarda_variable_proyecto()
-        Dim actual = f.proyecto
+        ' A file of 2.35, whose sub and box tags had no "_" after the number ("gainsub3-3:").
+        Dim antiguo = Text.RegularExpressions.Regex.Replace(f.proyecto, "((rotacion|gain|delay)(sub|bafles)(mostrable)?\d+)_", "$1")
+        antiguo = antiguo.Replace("versionactualdegpa" & f.version & ":", "versionactualdegpaOBVOBEX 2.35:")
         f.Close()
-        ' Circles came in with 2.49: a file marked 2.35 goes to the 2.35 reader, which has none.
-        Dim antiguo = actual.Replace("versionactualdegpa" & f.version & ":", "versionactualdegpaOBVOBEX 2.35:")
         Dim g = NuevoObvobex()
         g.abre_archivo_proyecto(antiguo, "antiguo.obvobex")
-        Assert.False(g.circulo(2).estado)
-        g.abre_archivo_proyecto(actual, "actual.obvobex")
-        Assert.True(g.circulo(2).estado)
+        Assert.Equal(-3.0, g.subbajo(3).gain)
         g.Close()
     End Sub
 

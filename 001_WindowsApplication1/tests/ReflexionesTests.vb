@@ -85,11 +85,15 @@ Public Class ReflexionesTests
     Public Sub Vista_aerea_se_genera_con_su_boton()
         Dim f = NuevoObvobex()
         pon_sub(f, 4, 3)
+        CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 63
         Dim vista = CType(Ctl(f, "vista_aerea"), PictureBox)
         Dim antes As New Bitmap(vista.Image)
         Clic(f, "Button5")
         Dim despues As New Bitmap(vista.Image)
         Assert.NotEqual(antes.GetPixel(250, 100).ToArgb(), despues.GetPixel(250, 100).ToArgb())
+        ' Row 150 is the plane z = 0 of the sources: louder (redder) above the subwoofer than far off.
+        Dim columna = CInt(f.ordenada(f.subbajo(1).imagen.ubicacion.X))
+        Assert.True(despues.GetPixel(columna, 150).R > despues.GetPixel(450, 150).R)
     End Sub
 
     <Fact>
