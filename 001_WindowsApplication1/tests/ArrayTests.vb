@@ -37,7 +37,6 @@ Public Class ArrayTests
     <Fact>
     Public Sub Crear_array_cuelga_las_cajas_y_las_dibuja()
         Dim f = ventana()
-        f.seleccionar_colores_dibujo(2) ' black pens: the placeholder canvas is white
         Dim antes As New Bitmap(pieza(Of PictureBox)(f, "PictureBox1").Image)
         crea_array(f, 4, 6, 5)
         Assert.True(f.arrayelipsis.estado)

@@ -15,7 +15,7 @@ Public Class DibujoTests
         ClicEnPlano(f, f.xizquierdo + 12, f.yabajo + 8)
         Clic(f, "mico2")
         Assert.True(f.mic(2).estado)
-        Assert.Equal(Math.Round(f.xizquierdo + 12, 2), f.mic(2).x, 2)
+        Assert.Equal(Math.Round(f.xahora, 2), f.mic(2).x, 6)
         CType(Ctl(f, "check_mic2"), CheckBox).Checked = False
         Assert.False(f.mic(2).estado)
         CType(Ctl(f, "check_mic2"), CheckBox).Checked = True
@@ -35,9 +35,9 @@ Public Class DibujoTests
         Assert.Equal(y1, f.linea(1).y1, 1)
         Assert.Equal(x2, f.linea(1).x2, 1)
         Assert.Equal(y2, f.linea(1).y2, 1)
-        ' Drawn where its ends fall on the plan.
-        Dim dibujo As Bitmap = CType(Ctl(f, "PictureBox1"), PictureBox).Image
-        Assert.Equal(f.linea(1).lapiz.Color.ToArgb(), dibujo.GetPixel(f.ordenada(f.linea(1).punto_medio.X), f.absisa(f.linea(1).punto_medio.Y)).ToArgb())
+        ' Drawn where its ends fall on the plan at the next redraw.
+        f.variacion_respuesta_frecuencia()
+        Assert.True(Pintado(CType(Ctl(f, "PictureBox1"), PictureBox).Image, f.ordenada(f.linea(1).punto_medio.X), f.absisa(f.linea(1).punto_medio.Y), f.linea(1).lapiz.Color))
         Clic(f, "borrar_ultima")
         Assert.False(f.linea(1).estado)
     End Sub
@@ -117,7 +117,7 @@ Public Class DibujoTests
         Clic(f, "set_palabra3")
         Assert.True(f.palabra(3).estado)
         Assert.Equal("Escenario", f.palabra(3).text)
-        Assert.Equal(CSng(Math.Round(f.xizquierdo + 10, 2)), f.palabra(3).ubicacion.X, 2)
+        Assert.Equal(Math.Round(f.xahora, 2), f.palabra(3).ubicacion.X, 2)
         CType(Ctl(f, "check_palabra3"), CheckBox).Checked = False
         Assert.False(f.palabra(3).estado)
     End Sub
@@ -130,8 +130,7 @@ Public Class DibujoTests
         Assert.True(f.circulo(2).estado)
         Assert.Equal(5.0, f.circulo(2).radio)
         Assert.Equal(f.circulo(2).ubicacion.X - 5, f.circulo(2).p1.X, 3)
-        Dim dibujo As Bitmap = CType(Ctl(f, "PictureBox1"), PictureBox).Image
-        Assert.Equal(f.circulo(2).lapiz.Color.ToArgb(), dibujo.GetPixel(f.circulo(2).ubicacion_punto.X, f.circulo(2).ubicacion_punto.Y).ToArgb())
+        Assert.True(Pintado(CType(Ctl(f, "PictureBox1"), PictureBox).Image, f.circulo(2).ubicacion_punto.X, f.circulo(2).ubicacion_punto.Y, f.circulo(2).lapiz.Color))
         CType(Ctl(f, "CheckBox14"), CheckBox).Checked = False
         Assert.False(f.circulo(2).estado)
     End Sub

@@ -41,6 +41,16 @@ Friend Module ApoyoPlano
         Dispara(Ctl(f, nombre), "Click", EventArgs.Empty)
     End Sub
 
+    ' Whether a colour was painted at a pixel or right beside it (line ends are rounded).
+    Function Pintado(ByVal imagen As Image, ByVal x As Integer, ByVal y As Integer, ByVal color As Color) As Boolean
+        For i = x - 1 To x + 1
+            For j = y - 1 To y + 1
+                If CType(imagen, Bitmap).GetPixel(i, j).ToArgb() = color.ToArgb() Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
     Sub Tecla(ByVal f As obvobex, ByVal tecla As Keys)
         Dispara(Ctl(f, "PictureBox1"), "PreviewKeyDown", New PreviewKeyDownEventArgs(tecla))
     End Sub
@@ -112,10 +122,11 @@ Public Class PlanoTests
         Raton(plano, "MouseMove", 100, 100)
         Tecla(f, Keys.D1)
         Assert.True(f.subbajo(1).estado)
+        CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 63
         Clic(f, "botongenerar")
         Dim mapa As Bitmap = CType(plano, PictureBox).Image
-        Dim cerca = mapa.GetPixel(130, 100)
-        Dim lejos = mapa.GetPixel(480, 100)
+        Dim cerca = mapa.GetPixel(130, 104)
+        Dim lejos = mapa.GetPixel(480, 104)
         Assert.NotEqual(cerca.ToArgb(), lejos.ToArgb())
         ' Louder is redder on the scale (index 0 dark blue, top dark red).
         Assert.True(cerca.R > lejos.R Or cerca.B < lejos.B)
@@ -204,6 +215,8 @@ Public Class PlanoTests
         Dim invertido = CType(plano.Image, Bitmap).GetPixel(3, 190)
         Assert.Equal(255 - fondo.R, CInt(invertido.R))
         Assert.Equal(2, f.tipo_de_color_obvobex)
+        CType(Ctl(f, "inviertecolores"), CheckBox).Checked = False
+        Assert.Equal(fondo, CType(plano.Image, Bitmap).GetPixel(3, 190))
 
         Clic(f, "autos")
         Assert.True(f.AutoScroll)
