@@ -242,16 +242,17 @@ Partial Public Class bajos
 
         For i = 1 To obvobex.numeromaximodesubbajos
             ' Math.Round rounds halves to even, so 2.5 gives 2 before the value is stored in the
-            ' integer Point.
-            cuadritos(i, 0).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).x))
+            ' integer Point. The box spans the plan outline of the sub (imagen, where the plan and the
+            ' level take it from): its corners 4 and 2 below, 3 and 5 above, back and front edges.
+            cuadritos(i, 0).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).imagen.ubicacion.X))
             cuadritos(i, 0).Y = 150
-            cuadritos(i, 1).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).p1.x))
+            cuadritos(i, 1).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).imagen.p(4).X))
             cuadritos(i, 1).Y = Math.Round(150 + 4 * obvobex.factorzoom) ' punto
-            cuadritos(i, 2).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).p2.x))
+            cuadritos(i, 2).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).imagen.p(2).X))
             cuadritos(i, 2).Y = Math.Round(150 + 4 * obvobex.factorzoom) ' punto
-            cuadritos(i, 3).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).p3.x))
+            cuadritos(i, 3).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).imagen.p(3).X))
             cuadritos(i, 3).Y = Math.Round(150 - 4 * obvobex.factorzoom) ' punto
-            cuadritos(i, 4).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).p4.x))
+            cuadritos(i, 4).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).imagen.p(5).X))
             cuadritos(i, 4).Y = Math.Round(150 - 4 * obvobex.factorzoom) ' punto
             'pa que la cajita me quede bonita-------------------------------------------
             cuadritos(i, 5).X = Math.Round(obvobex.ordenada(obvobex.subbajo(i).p5.x))

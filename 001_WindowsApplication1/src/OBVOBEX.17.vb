@@ -125,6 +125,7 @@ Partial Public Class obvobex
         actualizarcoordenadas_array()
 
         variacion_respuesta_frecuencia()
+        If panelinstalacion.Visible Then actualizaydibuja_instalacion()
     End Sub
 
     Private Sub xsuperior_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xsuperior.ValueChanged
@@ -285,6 +286,7 @@ Partial Public Class obvobex
 
     Private Sub recipiente_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles recipiente.MouseEnter
         mouse_instalacion = True
+        recipiente.Focus()
     End Sub
 
     Private Sub recipiente_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles recipiente.MouseLeave
@@ -296,13 +298,13 @@ Partial Public Class obvobex
         Dim y As System.Drawing.Graphics
 
 
-        ' Fresh copies of the blank backup images are drawn on each time. Without them, new labels
-        ' would be drawn over the old ones.
-        Dim Barrax As System.Drawing.Image = bodega.barraxrespaldo.Image
+        ' Fresh copies of the blank rulers of this view (the images the designer gives the two
+        ' boxes) are drawn on each time. Without them, new labels would be drawn over the old ones.
+        Dim Barrax As System.Drawing.Image = My.Resources.Resources.barray_instalacion_clara
         Dim Barrax2 As New Bitmap(Barrax)
         barrax_instalacion.Image = Barrax2
 
-        Dim Barray As System.Drawing.Image = bodega.barrayrespaldo.Image
+        Dim Barray As System.Drawing.Image = My.Resources.Resources.barrax_instalacion_clara
         Dim Barray2 As New Bitmap(Barray)
         barray_instalacion.Image = Barray2
 

@@ -615,7 +615,10 @@ Partial Public Class obvobex
         End If
 
         If mouse_aereo = True Then
-
+            If e.Delta < 0 Then zoomin_aereo()
+            If e.Delta > 0 Then zoomout_aereo()
+            variacion_dibujo_campo_sonoro()
+            actualizarejillas()
         End If
 
         If mouse_frecuencia = True Then

@@ -42,7 +42,14 @@ Partial Public Class obvobex
 
 
     Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boton_instalacion.Click
-
+        ' Opens or closes the rigging view. On opening, the scale fits the number of boxes as a
+        ' change of that number does (a project opened before sets no scale).
+        panelinstalacion.Visible = Not panelinstalacion.Visible
+        If Not panelinstalacion.Visible Then Exit Sub
+        zoom_actual_instalacion = Math.Max(arrayelipsis.numerodealtavoces / 5.3, 1)
+        factorzoom_instalacion = zoom_actual_instalacion
+        panelinstalacion.BringToFront()
+        actualizaydibuja_instalacion()
     End Sub
 
     Private Sub botonopciones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles botonopciones.Click

@@ -486,9 +486,11 @@ Partial Public Class obvobex
     End Sub
 
     Private Sub onoffvistaaerea_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles onoffvistaaerea.CheckedChanged
+        panelvistaaerea.Visible = sender.checked
         If sender.checked Then
             ' Fixed expanded height while the aerial view is on. When it is off, the height comes
             ' from tamaño_adecuado.
+            panelvistaaerea.BringToFront()
             Panel1.Height = 737
         Else
             Panel1.Height = tamaño_adecuado(Panel1)

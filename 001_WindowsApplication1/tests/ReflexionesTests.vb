@@ -18,10 +18,10 @@ Public Class ReflexionesTests
         Assert.True(f.subbajo(1).estado)
         ' A subwoofer band, below the crossover.
         CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 63
-        Dim en_blanco = color_en(f, 15, 8)
+        Dim en_blanco = color_en(f, 16, 8)
         Clic(f, "botongenerar")
         Dim sin_camara = color_en(f, 2, 8)
-        Assert.NotEqual(en_blanco, color_en(f, 15, 8))
+        Assert.NotEqual(en_blanco, color_en(f, 16, 8))
 
         CType(Ctl(f, "CheckBox3"), CheckBox).Checked = True
         Assert.True(f.camara_de_reflexiones.estado)
@@ -36,7 +36,7 @@ Public Class ReflexionesTests
         Clic(f, "botongenerar")
         Assert.NotEqual(sin_camara, color_en(f, 2, 8))
         ' Only the inside of the chamber is painted.
-        Assert.Equal(en_blanco, color_en(f, 15, 8))
+        Assert.Equal(en_blanco, color_en(f, 16, 8))
     End Sub
 
     <Fact>
