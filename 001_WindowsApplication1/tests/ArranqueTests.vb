@@ -13,6 +13,7 @@ Public Class ArranqueTests
         Assert.Same(f.obvobex_1.reductor, f.speaker(16).reductor)
         Assert.Equal(f.sub_true_omni.name, f.modelo_bajos(20).Items(0))
         Assert.False(f.controles_deshabilitados)
+        Assert.Contains("versionactualdegpa" & f.version, f.proyecto_vacio_para_comparacion)
         Assert.StartsWith(f.version, f.Text)
         Assert.Equal(CDbl(Ctl(f, "PictureBox1").Width), f.factorzoom * 10 * f.ancho, 6)
     End Sub
