@@ -12,11 +12,11 @@ Partial Public Class obvobex
     Private Sub zoomin_aereo()
 
         Dim xder As Double
-        Dim xcentro As Double = Val(xinmediato.Text)
+        Dim xcentro As Double = Val(x3d.Text)
         Dim x As Double
         Dim y As Double
         Dim zarr As Double
-        Dim ycentro As Double = Val(yinmediato.Text)
+        Dim ycentro As Double = Val(z3d.Text)
 
         If ancho = ancho_minimo_aereo Then
             Exit Sub
@@ -141,7 +141,7 @@ Partial Public Class obvobex
     Private Sub zoomout_aereo()
 
         Dim xder As Double
-        ' Centres on x3d and z3d, while zoomin_aereo centres on xinmediato and yinmediato.
+        ' Centres on x3d and z3d, the cursor over the aerial view, as zoomin_aereo does.
         Dim xcentro As Double = Val(x3d.Text)
         Dim x As Double
         Dim y As Double
@@ -615,6 +615,7 @@ Partial Public Class obvobex
         End If
 
         If mouse_aereo = True Then
+            ' The aerial zoom moves the plan's scale too, so the plan and its rulers are redrawn.
             If e.Delta < 0 Then zoomin_aereo()
             If e.Delta > 0 Then zoomout_aereo()
             variacion_dibujo_campo_sonoro()

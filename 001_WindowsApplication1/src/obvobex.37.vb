@@ -489,8 +489,9 @@ Partial Public Class obvobex
         panelvistaaerea.Visible = sender.checked
         If sender.checked Then
             ' Fixed expanded height while the aerial view is on. When it is off, the height comes
-            ' from tamaño_adecuado.
+            ' from tamaño_adecuado. The view lies under the plan, below the colour legend.
             panelvistaaerea.BringToFront()
+            colores.BringToFront()
             Panel1.Height = 737
         Else
             Panel1.Height = tamaño_adecuado(Panel1)

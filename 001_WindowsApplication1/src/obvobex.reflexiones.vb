@@ -246,6 +246,7 @@ Partial Public Class obvobex
 
     Private Sub vista_aerea_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles vista_aerea.MouseEnter
         mouse_aereo = True
+        vista_aerea.Focus()
     End Sub
 
     Private Sub vista_aerea_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles vista_aerea.MouseLeave

@@ -51,6 +51,7 @@ Public Class InstalacionTests
         aerea.Checked = True
         Assert.True(Ctl(f, "panelvistaaerea").Visible)
         Assert.True(Ctl(f, "Panel1").Height > 400)
+        CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 63
         Clic(f, "Button5")
         Dim mapa As Bitmap = CType(Ctl(f, "vista_aerea"), PictureBox).Image
         Assert.NotEqual(mapa.GetPixel(220, 150).ToArgb(), mapa.GetPixel(480, 10).ToArgb())
