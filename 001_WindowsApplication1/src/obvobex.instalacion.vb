@@ -17,6 +17,10 @@ Partial Public Class obvobex
         panelvistaaerea.Parent = Me
         panelvistaaerea.Bounds = New Rectangle(Panel1.Left + PictureBox1.Left - vista_aerea.Left, Panel1.Bottom, vista_aerea.Right, tamaño_adecuado(panelvistaaerea))
         onoffvistaaerea.Visible = True
+        ' The audience surfaces (needed by the auto-angle) get their tools shown too.
+        dubujasuperficie_boton.Visible = True
+        panelsuperficies.Bounds = New Rectangle(Panel17.Right + 10, Panel17.Top, TabPage5.Width - Panel17.Right - 15, tamaño_adecuado(panelsuperficies))
+        panelsuperficies.Visible = True
     End Sub
 
     ''' <summary>
