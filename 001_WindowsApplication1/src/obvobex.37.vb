@@ -598,6 +598,22 @@ Partial Public Class obvobex
 
         Next
         numerodelineas = 0
+        For veces = 1 To numeromaximodesubbajos
+            For grupo_n As Integer = 1 To 4
+                grupo(grupo_n, veces) = False
+                grupo_check(grupo_n, veces).Checked = False
+            Next
+        Next
+        For veces = 1 To numero_maximo_de_circulos
+            circulo(veces).estado = False
+            estado_circulo(veces).Checked = False
+        Next
+        For veces = 1 To numero_maximo_de_palabras
+            palabra(veces).estado = False
+            check_palabra(veces).Checked = False
+        Next
+        camara_de_reflexiones.estado = False
+        CheckBox3.Checked = False
         colores_cambiados = 0
         blocdenotas.Text = ""
         arrayelipsis.estado = 0

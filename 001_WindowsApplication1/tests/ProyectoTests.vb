@@ -79,10 +79,12 @@ Public Class ProyectoTests
         Clic(f, "Button13")
         Assert.Equal(0, preguntas)
         f.subbajo(1).estado = True
+        f.circulo(2).estado = True
         Clic(f, "Button13")
         reloj.Stop()
         Assert.Equal(1, preguntas)
         Assert.False(f.subbajo(1).estado)
+        Assert.False(f.circulo(2).estado)
         f.Close()
     End Sub
 

@@ -279,6 +279,7 @@ Public Class TrabajosTests
         Clic("dibujoactivado")
         Arrastra(5, 5, 15, 5)
         C("blocdenotas").Text = "sala: 2 plantas"
+        C("CheckBox21").Checked = True
 
         ' Guardar como: Button14 builds the text, the dialog's OK writes it.
         f.guarda_variable_proyecto()
@@ -296,6 +297,7 @@ Public Class TrabajosTests
         Clic("Button13")
         Assert.False(f.concert(4).estado)
         Assert.False(C("check_bafle_4").Checked)
+        Assert.False(C("CheckBox21").Checked)
         Assert.Equal(0, f.numerodelineas)
         Assert.Equal("", C("blocdenotas").Text)
         Assert.Equal("", f.ruta_proyecto_guardado)
