@@ -344,7 +344,7 @@ Partial Public Class obvobex
 
     End Sub
 
-    Private Sub guardarproyecto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click, Button19.Click
+    Friend Sub guardarproyecto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click, Button19.Click
         guarda_variable_proyecto()
         If ruta_proyecto_guardado <> "" Then
             IO.File.WriteAllText(ruta_proyecto_guardado, proyecto)
