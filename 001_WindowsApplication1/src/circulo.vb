@@ -9,8 +9,10 @@ Public Class circulo
     Public lapiz As Pen
     Public estado As Boolean
 
+    ' Green, like the measuring line: seleccionar_colores_dibujo never recolours circle pens, so
+    ' the colour must show on the black plan and on the inverted white one.
     Public Sub New()
-        lapiz = New Pen(Color.Black, 1)
+        lapiz = New Pen(Color.Green, 1)
     End Sub
 
     ' p1 is the top-left corner (smaller x, larger y), p2 the bottom-right one.

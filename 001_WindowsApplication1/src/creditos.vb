@@ -1,10 +1,10 @@
 Public Class creditos
 
     ''' <summary>
-    ''' The version comes from the assembly (My.Application.Info), so it follows each build.
+    ''' The program's version, the one obvobex_Load puts in the window's title.
     ''' </summary>
     Private Sub creditos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label3.Text = "Versión " & My.Application.Info.Version.ToString
+        Label3.Text = obvobex.version
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -137,6 +137,7 @@ Partial Class obvobex
         Me.reflexiones.Controls.Add(Me.CheckBox10)
         Me.reflexiones.Controls.Add(Me.CheckBox11)
         Me.reflexiones.Controls.Add(Me.CheckBox12)
+        Me.reflexiones.Controls.Add(Me.trazado_de_rayos_activo)
         Me.reflexiones.Controls.Add(Me.indicacion_reflexiones_es)
         Me.reflexiones.Controls.Add(Me.CheckBox7)
         Me.reflexiones.Controls.Add(Me.CheckBox6)
@@ -239,6 +240,16 @@ Partial Class obvobex
         Me.CheckBox12.TabIndex = 1309
         Me.CheckBox12.Text = "Mostrar fuentes imaginarias"
         Me.CheckBox12.UseVisualStyleBackColor = True
+        '
+        'trazado_de_rayos_activo
+        '
+        Me.trazado_de_rayos_activo.AutoSize = True
+        Me.trazado_de_rayos_activo.Location = New System.Drawing.Point(17, 413)
+        Me.trazado_de_rayos_activo.Name = "trazado_de_rayos_activo"
+        Me.trazado_de_rayos_activo.Size = New System.Drawing.Size(140, 17)
+        Me.trazado_de_rayos_activo.TabIndex = 1315
+        Me.trazado_de_rayos_activo.Text = "Trazado de rayos activo"
+        Me.trazado_de_rayos_activo.UseVisualStyleBackColor = True
         '
         'indicacion_reflexiones_es
         '

@@ -209,6 +209,12 @@ Partial Public Class obvobex
         variacion_respuesta_frecuencia()
     End Sub
 
+    Private Sub trazado_de_rayos_activo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trazado_de_rayos_activo.CheckedChanged
+        If controles_deshabilitados Or Not OBVOBEX_ESTA_ENCENDIDO Then Return
+        encender_proyecto_rayos = trazado_de_rayos_activo.Checked
+        variacion_respuesta_frecuencia()
+    End Sub
+
     ''' <summary>
     ''' Corners of the chamber: 20/30 lower left (p1), 31/32 upper right (p2). A move that brings
     ''' two opposite walls closer than the chamber allows is undone.

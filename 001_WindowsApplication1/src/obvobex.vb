@@ -126,6 +126,7 @@ Partial Public Class obvobex
     Friend WithEvents CheckBox10 As CheckBox
     Friend WithEvents CheckBox11 As CheckBox
     Friend WithEvents CheckBox12 As CheckBox
+    Friend WithEvents trazado_de_rayos_activo As CheckBox
     Friend WithEvents indicacion_reflexiones_en As TextBox
     Friend WithEvents Panel17 As Panel
     Friend WithEvents NumericUpDown37 As NumericUpDown

@@ -1059,6 +1059,7 @@ Partial Public Class obvobex
         Me.CheckBox10 = New System.Windows.Forms.CheckBox
         Me.CheckBox11 = New System.Windows.Forms.CheckBox
         Me.CheckBox12 = New System.Windows.Forms.CheckBox
+        Me.trazado_de_rayos_activo = New System.Windows.Forms.CheckBox
         Me.indicacion_reflexiones_es = New System.Windows.Forms.TextBox
         Me.CheckBox7 = New System.Windows.Forms.CheckBox
         Me.CheckBox6 = New System.Windows.Forms.CheckBox

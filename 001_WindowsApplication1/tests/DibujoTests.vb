@@ -130,7 +130,13 @@ Public Class DibujoTests
         Assert.True(f.circulo(2).estado)
         Assert.Equal(5.0, f.circulo(2).radio)
         Assert.Equal(f.circulo(2).ubicacion.X - 5, f.circulo(2).p1.X, 3)
-        Assert.True(Pintado(CType(Ctl(f, "PictureBox1"), PictureBox).Image, f.circulo(2).ubicacion_punto.X, f.circulo(2).ubicacion_punto.Y, f.circulo(2).lapiz.Color))
+        ' Drawn in a colour other than the plan's background (a corner pixel), in both colour modes.
+        For Each invertido In New Boolean() {False, True}
+            CType(Ctl(f, "inviertecolores"), CheckBox).Checked = invertido
+            Dim plano = CType(Ctl(f, "PictureBox1"), PictureBox).Image
+            Assert.NotEqual(CType(plano, Bitmap).GetPixel(1, 1).ToArgb(), f.circulo(2).lapiz.Color.ToArgb())
+            Assert.True(Pintado(plano, f.circulo(2).ubicacion_punto.X, f.circulo(2).ubicacion_punto.Y, f.circulo(2).lapiz.Color))
+        Next
         CType(Ctl(f, "CheckBox14"), CheckBox).Checked = False
         Assert.False(f.circulo(2).estado)
     End Sub

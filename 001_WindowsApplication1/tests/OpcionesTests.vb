@@ -38,6 +38,7 @@ Public Class OpcionesTests
             If v.GetType().Name = "creditos" AndAlso v.Visible Then creditos = v
         Next
         Assert.NotNull(creditos)
+        Assert.Equal(f.Text, creditos.Controls.Find("Label3", True)(0).Text)
         creditos.Close()
         f.Close()
     End Sub

@@ -57,12 +57,28 @@ Public Class ReflexionesTests
         Assert.False(f.camara_de_reflexiones.mostrar_fuentes_imaginarias)
     End Sub
 
+    ' Ray 2 of a sub leaves at 10 degrees: at x = 8 it is drawn in the sub's red pen.
+    Private Function rayo_dibujado(ByVal f As obvobex, ByVal i As Integer) As Boolean
+        Dim origen = f.subbajo(i).imagen.ubicacion
+        Dim y = origen.Y + (8 - origen.X) * Math.Tan(Math.PI / 18)
+        Return Pintado(CType(Ctl(f, "PictureBox1"), PictureBox).Image, f.ordenada(8), f.absisa(y), f.subbajo(i).lapiz.Color)
+    End Function
+
     <Fact>
     Public Sub Rayos_rebotan_en_las_paredes_activas_y_salen_por_las_apagadas()
         Dim f = NuevoObvobex()
         pon_sub(f, 4, 3)
-        f.encender_proyecto_rayos = True
+        Raton(Ctl(f, "PictureBox1"), "MouseMove", f.ordenada(6), f.absisa(7))
+        Tecla(f, Keys.D2)
         CType(Ctl(f, "CheckBox3"), CheckBox).Checked = True
+        Dim rayos = CType(Ctl(f, "trazado_de_rayos_activo"), CheckBox)
+        rayos.Checked = True
+        Assert.True(rayo_dibujado(f, 1))
+        Assert.True(rayo_dibujado(f, 2))
+        rayos.Checked = False
+        Assert.False(rayo_dibujado(f, 1))
+        Assert.False(rayo_dibujado(f, 2))
+        rayos.Checked = True
         Dim sub_x = f.subbajo(1).imagen.ubicacion.X, sub_y = f.subbajo(1).imagen.ubicacion.Y
         With f.subbajo(1).rayos
             Assert.Equal(36, .numero_de_rayos)
