@@ -70,27 +70,17 @@ Partial Public Class planner
     End Sub
 
     ''' <summary>
-    ''' Paints the colores strip on a new bitmap, loudest at the top, one row per tenth of a dB as
-    ''' the SPL map indexes colornps; with colores_cambiados, the nine colorescambiados bands of
-    ''' 5 dB (50 rows) each, clamped to 1..9.
+    ''' Paints the colores strip on a new bitmap: row fila stands for maximonps - (fila - 50) / 10
+    ''' dB, the scale that maneja_valores_versus_colores_tabla_nps writes on it (maximonps at row
+    ''' 50, 6 dB lower every 60 rows), in the colour color_spl gives that level on the SPL map.
     ''' </summary>
     Public Sub pinta_colores_tabla_nps()
         Dim bmp As New Bitmap(colores.Width, colores.Height)
         Dim juego As Graphics = Graphics.FromImage(bmp)
         Dim lapiz As New Pen(Color.Black, 1)
-        Dim fila, nivel, banda As Integer
+        Dim fila As Integer
         For fila = 0 To colores.Height - 1
-            nivel = colores.Height - 1 - fila
-            If colores_cambiados Then
-                banda = Math.Truncate(nivel / 50) + 1
-                If banda > 9 Then banda = 9
-                If banda < 1 Then banda = 1
-                lapiz.Color = colorescambiados(banda)
-            ElseIf nivel <= 400 Then
-                lapiz.Color = colornps(nivel)
-            Else
-                lapiz.Color = colorpotente
-            End If
+            lapiz.Color = color_spl(maximonps - (fila - 50) / 10)
             juego.DrawLine(lapiz, 0, fila, colores.Width, fila)
         Next
         colores.Image = bmp

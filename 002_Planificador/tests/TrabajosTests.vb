@@ -232,6 +232,14 @@ Public Class TrabajosTests
         Assert.Equal(Color.FromArgb(80, 0, 0).ToArgb(), Pixel(11, 20).ToArgb())
         ' 35 m down the axis, about 99 dB: the cyan-green part of the table.
         Assert.True(Pixel(45, 20).G > 200 And Pixel(45, 20).R < 120)
+        ' 10 m, 110 dB: the strip shows that colour between its labels 112 (row 50) and 106 (row
+        ' 110), nearer 112.
+        Dim tira As Bitmap = C("colores").Image
+        Dim fila As Integer = 0
+        Do While tira.GetPixel(tira.Width \ 2, fila).ToArgb() <> Pixel(20, 20).ToArgb()
+            fila += 1
+        Loop
+        Assert.InRange(fila, 51, 79)
 
         ' 5 m: 130 - 20 log10(5) on the axis; behind the box, outside its wedge, 10 dB less.
         Raton("OnMouseMove", 15, 20)
