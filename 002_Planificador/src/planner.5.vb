@@ -30,12 +30,13 @@ Partial Public Class planner
         Dim b As Bitmap
 
         PW0 = bodega2.barraxrespaldo.Image
-        ' New Bitmap(PW0) draws into a copy, so the backup image stays unmarked and repeated calls
-        ' do not stack labels.
-        Bmpt = New Bitmap(PW0)
+        ' New Bitmap(PW0, ...) draws into a copy, so the backup image stays unmarked and repeated
+        ' calls do not stack labels; each copy takes its ruler's size, which the form scales by its
+        ' font as it scales PictureBox1.
+        Bmpt = New Bitmap(PW0, barrax.Size)
         barrax.Image = Bmpt
         PW1 = bodega2.barrayrespaldo.Image
-        Bmp1 = New Bitmap(PW1)
+        Bmp1 = New Bitmap(PW1, barray.Size)
         barray.Image = Bmp1
         a = barrax.Image
 
@@ -75,9 +76,8 @@ Partial Public Class planner
 
         Next
 
-        ' Unlike the Y ruler, the X ticks stop at a fixed 499 px rather than following
-        ' PictureBox1's width.
-        For i = 50 To 499 Step 50
+        ' As on the Y ruler, the X ticks run every 50 px up to the picture width.
+        For i = 50 To PictureBox1.Width - 1 Step 50
 
             Grp0.DrawLine(P1, i, 0, i, 10)
 
@@ -378,6 +378,8 @@ Partial Public Class planner
         ' Draws the rulers at load, using whatever factorzoom, xizquierdo and yabajo hold at this
         ' point.
         actualizarejillas()
+        ' The blank plan takes PictureBox1's size, as the rulers do, before anything is drawn on it.
+        borrar_campo()
         Me.Text = version
 
 

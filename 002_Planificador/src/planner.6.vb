@@ -43,8 +43,9 @@ Partial Public Class planner
         Dim objeto_bitmap As Bitmap
 
         ' Drawing goes onto a new bitmap built from bodega2.borra.Image, so that image is never
-        ' painted on.
-        objeto_bitmap = New Bitmap(bodega2.borra.Image)
+        ' painted on. The bitmap takes PictureBox1's size, which the form scales by its font, so
+        ' that it covers the area ordenada, absisa and the mouse map over.
+        objeto_bitmap = New Bitmap(bodega2.borra.Image, PictureBox1.Size)
         PictureBox1.Image = objeto_bitmap
     End Sub
 

@@ -84,6 +84,14 @@ Public Class TrabajosTests
         Assert.Equal(5.0, f.concert(13).y)
         C("check_bafle_3").Checked = False
         Assert.False(f.concert(3).estado)
+
+        ' A click near the plan's bottom-right corner places a box drawn where clicked.
+        Dim plano As PictureBox = C("PictureBox1")
+        Dim esquina As New MouseEventArgs(MouseButtons.Left, 1, plano.Width - 20, plano.Height - 10, 0)
+        Evento(plano, "OnMouseMove", esquina)
+        Evento(plano, "OnMouseClick", esquina)
+        Clic("set_bafle4")
+        Assert.NotEqual(Color.White.ToArgb(), Pixel(f.concert(4).x, f.concert(4).y).ToArgb())
     End Sub
 
     <Fact>
