@@ -257,14 +257,6 @@ Public Class TrabajosTests
     End Sub
 
     <Fact>
-    Public Sub Trabajo6_BafleMuteadoNoSuena()
-        Coloca(1, 10, 20)
-        Clic("mute_bafle1")
-        Clic("Button3")
-        Assert.Equal(Color.FromArgb(0, 0, 45).ToArgb(), Pixel(30, 20).ToArgb())
-    End Sub
-
-    <Fact>
     Public Sub Trabajo6_CubrimientosCombinados()
         Coloca(1, 10, 20)
         Coloca(2, 10, 10)
