@@ -156,10 +156,26 @@ Partial Public Class planner
 
         proyecto = ""
         For i = 1 To numeromaximodecajasconcert
-            If concert(i).mute = 0 Then mute_concert &= "0" Else mute_concert &= "1"
-            If concert(i).polaridad = Math.PI Then fase_concert &= "1" Else fase_concert &= "0"
-            If concert(i).estado Then estado_concert &= "1" Else estado_concert &= "0"
-            If concert(i).tipo = "omni" Then omni_concert &= "1" Else omni_concert &= "0"
+            If concert(i).mute = 0 Then
+                mute_concert &= "0"
+            Else
+                mute_concert &= "1"
+            End If
+            If concert(i).polaridad = Math.PI Then
+                fase_concert &= "1"
+            Else
+                fase_concert &= "0"
+            End If
+            If concert(i).estado Then
+                estado_concert &= "1"
+            Else
+                estado_concert &= "0"
+            End If
+            If concert(i).tipo = "omni" Then
+                omni_concert &= "1"
+            Else
+                omni_concert &= "0"
+            End If
             ubicacionbaflesx &= "ubicacionbaflesx" & i & "_" & concert(i).x & ":"
             ubicacionbaflesy &= "ubicacionbaflesy" & i & "_" & concert(i).y & ":"
             rotacionbafles &= "rotacionbafles" & i & "_" & concert(i).rotacion & ":"
@@ -176,7 +192,11 @@ Partial Public Class planner
             lineay2 &= "lineasy2_" & i & "_" & linea(i).y2 & ":"
             posicionlineas &= "lineaestado" & i & linea(i).estado & ":"
         Next
-        If colores_cambiados Then colores_texto = "1:" Else colores_texto = "0:"
+        If colores_cambiados Then
+            colores_texto = "1:"
+        Else
+            colores_texto = "0:"
+        End If
 
         agrega_a_proyecto("versionactualdegpa" & version & ":")
         agrega_a_proyecto("gain_master_bafles" & concert(1).gain_master & ":")

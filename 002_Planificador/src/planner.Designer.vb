@@ -8,7 +8,7 @@ Partial Class planner
     Private Sub InitializeComponentPart2()
         Me.NumericUpDown6.Size = New System.Drawing.Size(45, 22)
         Me.NumericUpDown6.TabIndex = 1154
-        Me.NumericUpDown6.Tag = "8"
+        Me.NumericUpDown6.Tag = "12"
         Me.NumericUpDown3.BackColor = System.Drawing.Color.Silver
         Me.NumericUpDown3.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumericUpDown3.ForeColor = System.Drawing.Color.Black

@@ -140,7 +140,10 @@ Public Class TrabajosTests
     Public Sub Trabajo3_OpcionesDeDibujo()
         Coloca(1, 10, 20)
         f.numerodelineas = 1
-        f.linea(1).x1 = 5 : f.linea(1).y1 = 5 : f.linea(1).x2 = 25 : f.linea(1).y2 = 5
+        f.linea(1).x1 = 5
+        f.linea(1).y1 = 5
+        f.linea(1).x2 = 25
+        f.linea(1).y2 = 5
         f.linea(1).estado = True
         Assert.True(Cuenta(Color.Gray) > 0)
         C("CheckBox2").Checked = False
