@@ -70,27 +70,17 @@ Partial Public Class planner
     End Sub
 
     ''' <summary>
-    ''' Paints the colores strip on a new bitmap, loudest at the top, one row per tenth of a dB as
-    ''' the SPL map indexes colornps; with colores_cambiados, the nine colorescambiados bands of
-    ''' 5 dB (50 rows) each, clamped to 1..9.
+    ''' Paints the colores strip on a new bitmap: row fila stands for maximonps - (fila - 50) / 10
+    ''' dB, the scale that maneja_valores_versus_colores_tabla_nps writes on it (maximonps at row
+    ''' 50, 6 dB lower every 60 rows), in the colour color_spl gives that level on the SPL map.
     ''' </summary>
     Public Sub pinta_colores_tabla_nps()
         Dim bmp As New Bitmap(colores.Width, colores.Height)
         Dim juego As Graphics = Graphics.FromImage(bmp)
         Dim lapiz As New Pen(Color.Black, 1)
-        Dim fila, nivel, banda As Integer
+        Dim fila As Integer
         For fila = 0 To colores.Height - 1
-            nivel = colores.Height - 1 - fila
-            If colores_cambiados Then
-                banda = Math.Truncate(nivel / 50) + 1
-                If banda > 9 Then banda = 9
-                If banda < 1 Then banda = 1
-                lapiz.Color = colorescambiados(banda)
-            ElseIf nivel <= 400 Then
-                lapiz.Color = colornps(nivel)
-            Else
-                lapiz.Color = colorpotente
-            End If
+            lapiz.Color = color_spl(maximonps - (fila - 50) / 10)
             juego.DrawLine(lapiz, 0, fila, colores.Width, fila)
         Next
         colores.Image = bmp
@@ -166,10 +156,26 @@ Partial Public Class planner
 
         proyecto = ""
         For i = 1 To numeromaximodecajasconcert
-            If concert(i).mute = 0 Then mute_concert &= "0" Else mute_concert &= "1"
-            If concert(i).polaridad = Math.PI Then fase_concert &= "1" Else fase_concert &= "0"
-            If concert(i).estado Then estado_concert &= "1" Else estado_concert &= "0"
-            If concert(i).tipo = "omni" Then omni_concert &= "1" Else omni_concert &= "0"
+            If concert(i).mute = 0 Then
+                mute_concert &= "0"
+            Else
+                mute_concert &= "1"
+            End If
+            If concert(i).polaridad = Math.PI Then
+                fase_concert &= "1"
+            Else
+                fase_concert &= "0"
+            End If
+            If concert(i).estado Then
+                estado_concert &= "1"
+            Else
+                estado_concert &= "0"
+            End If
+            If concert(i).tipo = "omni" Then
+                omni_concert &= "1"
+            Else
+                omni_concert &= "0"
+            End If
             ubicacionbaflesx &= "ubicacionbaflesx" & i & "_" & concert(i).x & ":"
             ubicacionbaflesy &= "ubicacionbaflesy" & i & "_" & concert(i).y & ":"
             rotacionbafles &= "rotacionbafles" & i & "_" & concert(i).rotacion & ":"
@@ -186,7 +192,11 @@ Partial Public Class planner
             lineay2 &= "lineasy2_" & i & "_" & linea(i).y2 & ":"
             posicionlineas &= "lineaestado" & i & linea(i).estado & ":"
         Next
-        If colores_cambiados Then colores_texto = "1:" Else colores_texto = "0:"
+        If colores_cambiados Then
+            colores_texto = "1:"
+        Else
+            colores_texto = "0:"
+        End If
 
         agrega_a_proyecto("versionactualdegpa" & version & ":")
         agrega_a_proyecto("gain_master_bafles" & concert(1).gain_master & ":")

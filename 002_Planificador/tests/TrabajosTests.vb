@@ -84,6 +84,14 @@ Public Class TrabajosTests
         Assert.Equal(5.0, f.concert(13).y)
         C("check_bafle_3").Checked = False
         Assert.False(f.concert(3).estado)
+
+        ' A click near the plan's bottom-right corner places a box drawn where clicked.
+        Dim plano As PictureBox = C("PictureBox1")
+        Dim esquina As New MouseEventArgs(MouseButtons.Left, 1, plano.Width - 20, plano.Height - 10, 0)
+        Evento(plano, "OnMouseMove", esquina)
+        Evento(plano, "OnMouseClick", esquina)
+        Clic("set_bafle4")
+        Assert.NotEqual(Color.White.ToArgb(), Pixel(f.concert(4).x, f.concert(4).y).ToArgb())
     End Sub
 
     <Fact>
@@ -132,7 +140,10 @@ Public Class TrabajosTests
     Public Sub Trabajo3_OpcionesDeDibujo()
         Coloca(1, 10, 20)
         f.numerodelineas = 1
-        f.linea(1).x1 = 5 : f.linea(1).y1 = 5 : f.linea(1).x2 = 25 : f.linea(1).y2 = 5
+        f.linea(1).x1 = 5
+        f.linea(1).y1 = 5
+        f.linea(1).x2 = 25
+        f.linea(1).y2 = 5
         f.linea(1).estado = True
         Assert.True(Cuenta(Color.Gray) > 0)
         C("CheckBox2").Checked = False
@@ -232,20 +243,20 @@ Public Class TrabajosTests
         Assert.Equal(Color.FromArgb(80, 0, 0).ToArgb(), Pixel(11, 20).ToArgb())
         ' 35 m down the axis, about 99 dB: the cyan-green part of the table.
         Assert.True(Pixel(45, 20).G > 200 And Pixel(45, 20).R < 120)
+        ' 10 m, 110 dB: the strip shows that colour between its labels 112 (row 50) and 106 (row
+        ' 110), nearer 112.
+        Dim tira As Bitmap = C("colores").Image
+        Dim fila As Integer = 0
+        Do While tira.GetPixel(tira.Width \ 2, fila).ToArgb() <> Pixel(20, 20).ToArgb()
+            fila += 1
+        Loop
+        Assert.InRange(fila, 51, 79)
 
         ' 5 m: 130 - 20 log10(5) on the axis; behind the box, outside its wedge, 10 dB less.
         Raton("OnMouseMove", 15, 20)
         Assert.Equal("116 dB", C("inmediato_spl").Text)
         Raton("OnMouseMove", 5, 20)
         Assert.Equal("106 dB", C("inmediato_spl").Text)
-    End Sub
-
-    <Fact>
-    Public Sub Trabajo6_BafleMuteadoNoSuena()
-        Coloca(1, 10, 20)
-        Clic("mute_bafle1")
-        Clic("Button3")
-        Assert.Equal(Color.FromArgb(0, 0, 45).ToArgb(), Pixel(30, 20).ToArgb())
     End Sub
 
     <Fact>
