@@ -157,7 +157,7 @@ Partial Public Class obvobex
             If palabra(i).estado Then
                 fuentecita(i) = New Font("arial", palabra(i).size * factorzoom)
 
-                juego.DrawString(palabra(i).text, fuentecita(i), pinta_color_texto, ordenada(palabra(i).ubicacion.X), absisa(palabra(i).ubicacion.Y), If(vertical_palabra(i).Checked, New StringFormat(StringFormatFlags.DirectionVertical), New StringFormat()))
+                juego.DrawString(palabra(i).text, fuentecita(i), pinta_color_texto, ordenada(palabra(i).ubicacion.X), absisa(palabra(i).ubicacion.Y))
 
             End If
         Next
