@@ -1279,6 +1279,10 @@ Partial Public Class obvobex
 
         Panelarray.Location = Panelcreararray.Location
 
+        ' the array forms' flags and the rigging and aerial views, in this order
+        obvobex_Load_arrays()
+        obvobex_Load_instalacion()
+
     End Sub
 
 

@@ -19,7 +19,7 @@ Partial Public Class obvobex
     ''' writes only the main window's rows. The Bafles tab takes the cajas_concert handlers, and the
     ''' auto-angle follows the array model shown.
     ''' </summary>
-    Private Sub obvobex_Load_arrays(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub obvobex_Load_arrays()
         esmiprimeravez = True
         esmiprimeravezsubbajo = True
         cajas_concert.apunta_a_obvobex()

@@ -6,7 +6,7 @@ Partial Public Class obvobex
     ''' to the array panel, beside the auto-angle, and the view opens over the plan. The aerial view
     ''' (panelvistaaerea) lies under the plan, in the room Panel1 takes when onoffvistaaerea is on.
     ''' </summary>
-    Private Sub obvobex_Load_instalacion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub obvobex_Load_instalacion()
         boton_instalacion.Parent = Panelarray
         boton_instalacion.Location = New Point(autoangulamiento.Right + 5, autoangulamiento.Top)
         boton_instalacion.AutoSize = True
