@@ -685,6 +685,18 @@ Partial Public Class obvobex
         dibuja_superficies()
 
         dibujamicrofonos()
+        dibuja_lineas_humanos_y_palabras()
+
+        actualiza_cositas()
+        bodega.memoria2.Image = PictureBox1.Image
+
+    End Sub
+
+    ''' <summary>
+    ''' The drawings that go over the microphones: lines, listeners, the measuring line, the texts
+    ''' and the selection box. dibujador and the plan's MouseMove draw them.
+    ''' </summary>
+    Public Sub dibuja_lineas_humanos_y_palabras()
         dibuja_lineas()
         dibuja_humanos()
         dibuja_linea_medicion()
@@ -695,10 +707,6 @@ Partial Public Class obvobex
         If borrando = True And boton_izquierdo_apretado = True And (xahora <> xapreta) And (yahora <> yapreta) Then
             dibuja_cuadradito_seleccion()
         End If
-
-        actualiza_cositas()
-        bodega.memoria2.Image = PictureBox1.Image
-
     End Sub
 
     ''' <summary>

@@ -292,13 +292,7 @@ Partial Public Class obvobex
         If borrando Or (e.Button = Windows.Forms.MouseButtons.Left And (dibujando Or dibujando_superficie Or midiendo)) Then
             dibujamicrofonos()
             dibuja_superficies()
-            dibuja_lineas()
-            dibuja_humanos()
-            dibuja_linea_medicion()
-            dibuja_palabras()
-            If borrando = True And boton_izquierdo_apretado = True And (xahora <> xapreta) And (yahora <> yapreta) Then
-                dibuja_cuadradito_seleccion()
-            End If
+            dibuja_lineas_humanos_y_palabras()
         End If
     End Sub
 
