@@ -32,17 +32,36 @@ Partial Public Class obvobex
         linea_utilitaria = New linea
 
         ' vista inicial del plano (los mismos limites que el planificador) y de la respuesta de frecuencia
-        anchomaximo = 150 : anchominimo = 5 : altomaximo = 90 : altominimo = 15
-        xmaximo = 150 : xminimo = -50 : ymaximo = 90 : yminimo = -50
-        ancho_maximo_aereo = anchomaximo : ancho_minimo_aereo = anchominimo : xmaximo_aereo = xmaximo : xminimo_aereo = xminimo : zmaximo_aereo = ymaximo : zminimo_aereo = yminimo
-        xizquierdo = 0 : yabajo = 0 : ancho = 50
+        anchomaximo = 150
+        anchominimo = 5
+        altomaximo = 90
+        altominimo = 15
+        xmaximo = 150
+        xminimo = -50
+        ymaximo = 90
+        yminimo = -50
+        ancho_maximo_aereo = anchomaximo
+        ancho_minimo_aereo = anchominimo
+        xmaximo_aereo = xmaximo
+        xminimo_aereo = xminimo
+        zmaximo_aereo = ymaximo
+        zminimo_aereo = yminimo
+        xizquierdo = 0
+        yabajo = 0
+        ancho = 50
         factorzoom = PictureBox1.Width / 10 / ancho
         alto = PictureBox1.Height / 10 / factorzoom
-        xderecho = xizquierdo + ancho : yarriba = yabajo + alto
+        xderecho = xizquierdo + ancho
+        yarriba = yabajo + alto
         zabajo_aereo = (-15) / factorzoom
-        maximonps = 112 : minimonps = 78
-        frecuencia_izquierda = 20 : octavas = 10 : frecuencia_derecha = frecuencia_izquierda * 2 ^ octavas
-        nivel_db_abajo = 40 : rango_dinamico_db = 100 : nivel_db_arriba = nivel_db_abajo + rango_dinamico_db
+        maximonps = 112
+        minimonps = 78
+        frecuencia_izquierda = 20
+        octavas = 10
+        frecuencia_derecha = frecuencia_izquierda * 2 ^ octavas
+        nivel_db_abajo = 40
+        rango_dinamico_db = 100
+        nivel_db_arriba = nivel_db_abajo + rango_dinamico_db
         factorzoom_db = rango_dinamico_db / respfrecuencia.Height
         vel = presicionvelocidad.Value
 
@@ -57,24 +76,77 @@ Partial Public Class obvobex
         ReDim piso(numero_maximo_de_superficies), reductor(10), humano(numero_maximo_de_humanos), linea(1000)
         ReDim Reduccion_polar(31, 72), reduccion_frecuencia_bajos(31), colornps(475), colorescambiados(9)
 
-        mic1 = New microfono : mic2 = New microfono : mic3 = New microfono : mic4 = New microfono : mic5 = New microfono
-        mic6 = New microfono : mic7 = New microfono : mic8 = New microfono : mic9 = New microfono : mic10 = New microfono
-        altavozarray1 = New altavozarray : altavozarray2 = New altavozarray : altavozarray3 = New altavozarray : altavozarray4 = New altavozarray
-        altavozarray5 = New altavozarray : altavozarray6 = New altavozarray : altavozarray7 = New altavozarray : altavozarray8 = New altavozarray
-        altavozarray9 = New altavozarray : altavozarray10 = New altavozarray : altavozarray11 = New altavozarray : altavozarray12 = New altavozarray
-        altavozarray13 = New altavozarray : altavozarray14 = New altavozarray : altavozarray15 = New altavozarray : altavozarray16 = New altavozarray
-        subbajo1 = New subbajo : subbajo2 = New subbajo : subbajo3 = New subbajo : subbajo4 = New subbajo : subbajo5 = New subbajo
-        subbajo6 = New subbajo : subbajo7 = New subbajo : subbajo8 = New subbajo : subbajo9 = New subbajo : subbajo10 = New subbajo
-        subbajo11 = New subbajo : subbajo12 = New subbajo : subbajo13 = New subbajo : subbajo14 = New subbajo : subbajo15 = New subbajo
-        subbajo16 = New subbajo : subbajo17 = New subbajo : subbajo18 = New subbajo : subbajo19 = New subbajo : subbajo20 = New subbajo
-        altavocete1 = New altavocete : altavocete2 = New altavocete : altavocete3 = New altavocete : altavocete4 = New altavocete
-        altavocete5 = New altavocete : altavocete6 = New altavocete : altavocete7 = New altavocete : altavocete8 = New altavocete
-        altavocete9 = New altavocete : altavocete10 = New altavocete : altavocete11 = New altavocete : altavocete12 = New altavocete
-        altavocete13 = New altavocete : altavocete14 = New altavocete : altavocete15 = New altavocete : altavocete16 = New altavocete
+        mic1 = New microfono
+        mic2 = New microfono
+        mic3 = New microfono
+        mic4 = New microfono
+        mic5 = New microfono
+        mic6 = New microfono
+        mic7 = New microfono
+        mic8 = New microfono
+        mic9 = New microfono
+        mic10 = New microfono
+        altavozarray1 = New altavozarray
+        altavozarray2 = New altavozarray
+        altavozarray3 = New altavozarray
+        altavozarray4 = New altavozarray
+        altavozarray5 = New altavozarray
+        altavozarray6 = New altavozarray
+        altavozarray7 = New altavozarray
+        altavozarray8 = New altavozarray
+        altavozarray9 = New altavozarray
+        altavozarray10 = New altavozarray
+        altavozarray11 = New altavozarray
+        altavozarray12 = New altavozarray
+        altavozarray13 = New altavozarray
+        altavozarray14 = New altavozarray
+        altavozarray15 = New altavozarray
+        altavozarray16 = New altavozarray
+        subbajo1 = New subbajo
+        subbajo2 = New subbajo
+        subbajo3 = New subbajo
+        subbajo4 = New subbajo
+        subbajo5 = New subbajo
+        subbajo6 = New subbajo
+        subbajo7 = New subbajo
+        subbajo8 = New subbajo
+        subbajo9 = New subbajo
+        subbajo10 = New subbajo
+        subbajo11 = New subbajo
+        subbajo12 = New subbajo
+        subbajo13 = New subbajo
+        subbajo14 = New subbajo
+        subbajo15 = New subbajo
+        subbajo16 = New subbajo
+        subbajo17 = New subbajo
+        subbajo18 = New subbajo
+        subbajo19 = New subbajo
+        subbajo20 = New subbajo
+        altavocete1 = New altavocete
+        altavocete2 = New altavocete
+        altavocete3 = New altavocete
+        altavocete4 = New altavocete
+        altavocete5 = New altavocete
+        altavocete6 = New altavocete
+        altavocete7 = New altavocete
+        altavocete8 = New altavocete
+        altavocete9 = New altavocete
+        altavocete10 = New altavocete
+        altavocete11 = New altavocete
+        altavocete12 = New altavocete
+        altavocete13 = New altavocete
+        altavocete14 = New altavocete
+        altavocete15 = New altavocete
+        altavocete16 = New altavocete
 
-        lapiz_array = New Pen(Color.White, 1) : lapiz_sub = New Pen(Color.White, 1) : lapiz_concert = New Pen(Color.White, 1)
-        lapiz_superficies = New Pen(Color.White, 1) : lapiz_humanos = New Pen(Color.White, 1) : lapiz_microfonos = New Pen(Color.White, 1)
-        lapiz_cuadradito_seleccion = New Pen(Color.White, 1) : lapiz_blanco = New Pen(Color.White, 1)
+        lapiz_array = New Pen(Color.White, 1)
+        lapiz_sub = New Pen(Color.White, 1)
+        lapiz_concert = New Pen(Color.White, 1)
+        lapiz_superficies = New Pen(Color.White, 1)
+        lapiz_humanos = New Pen(Color.White, 1)
+        lapiz_microfonos = New Pen(Color.White, 1)
+        lapiz_cuadradito_seleccion = New Pen(Color.White, 1)
+        lapiz_blanco = New Pen(Color.White, 1)
 
         ' Circles are filled from index 1 up to numero_maximo_de_circulos. Only circles 1 to 3 get
         ' controls below, so any circle above 3 has no editor on the form.

@@ -8,9 +8,9 @@ Partial Public Class obvobex
 
     Private Shared Function lienzo(ByVal ancho As Integer, ByVal alto As Integer, ByVal fondo As Color) As Bitmap
         Dim imagen As New Bitmap(ancho, alto)
-        Using dibujo As Graphics = Graphics.FromImage(imagen)
-            dibujo.Clear(fondo)
-        End Using
+        Dim dibujo As Graphics = Graphics.FromImage(imagen)
+        dibujo.Clear(fondo)
+        dibujo.Dispose()
         Return imagen
     End Function
 
@@ -193,7 +193,11 @@ Partial Public Class obvobex
         For i = 1 To numeromaximodesubbajos
             If grupo(grupito.Value, i) And subbajo(i).mute = 0 Then mute_grupal = 1
         Next
-        If mute_grupal = 0 Then mutegrupos.Image = bodega.muteon.Image Else mutegrupos.Image = bodega.muteoff.Image
+        If mute_grupal = 0 Then
+            mutegrupos.Image = bodega.muteon.Image
+        Else
+            mutegrupos.Image = bodega.muteoff.Image
+        End If
         For i = 1 To numeromaximodesubbajos
             If grupo(grupito.Value, i) Then
                 subbajo(i).mute = mute_grupal

@@ -232,11 +232,31 @@ Partial Public Class obvobex
         ElseIf sender Is dubujasuperficie_boton Or sender Is dibujasuperficie Then
             dibujasuperficie_Click(sender, e)
         End If
-        If dibujando Then dibujoactivado_boton.Image = bodega.dibujoactivado_boton_on.Image Else dibujoactivado_boton.Image = bodega.dibujoactivado_boton.Image
-        If borrando Then borrar_boton.Image = bodega.borrar_boton_on.Image Else borrar_boton.Image = bodega.borrar_boton.Image
-        If dibujando_humanos Then dibujahumano_boton.Image = bodega.dibujahumano_boton_on.Image Else dibujahumano_boton.Image = bodega.dibujahumano_boton.Image
-        If midiendo Then medirdistancia_boton.Image = bodega.medirdistancia_boton_on.Image Else medirdistancia_boton.Image = bodega.medirdistancia_boton.Image
-        If dibujando_superficie Then dubujasuperficie_boton.Image = bodega.dubujasuperficie_boton_on.Image Else dubujasuperficie_boton.Image = bodega.dubujasuperficie_boton.Image
+        If dibujando Then
+            dibujoactivado_boton.Image = bodega.dibujoactivado_boton_on.Image
+        Else
+            dibujoactivado_boton.Image = bodega.dibujoactivado_boton.Image
+        End If
+        If borrando Then
+            borrar_boton.Image = bodega.borrar_boton_on.Image
+        Else
+            borrar_boton.Image = bodega.borrar_boton.Image
+        End If
+        If dibujando_humanos Then
+            dibujahumano_boton.Image = bodega.dibujahumano_boton_on.Image
+        Else
+            dibujahumano_boton.Image = bodega.dibujahumano_boton.Image
+        End If
+        If midiendo Then
+            medirdistancia_boton.Image = bodega.medirdistancia_boton_on.Image
+        Else
+            medirdistancia_boton.Image = bodega.medirdistancia_boton.Image
+        End If
+        If dibujando_superficie Then
+            dubujasuperficie_boton.Image = bodega.dubujasuperficie_boton_on.Image
+        Else
+            dubujasuperficie_boton.Image = bodega.dubujasuperficie_boton.Image
+        End If
     End Sub
 
     ''' <summary>
@@ -309,19 +329,31 @@ Partial Public Class obvobex
         For i = 1 To 1000
             If linea(i).estado Then
                 d = distancia_2d(linea(i).punto_medio, cursor)
-                If d < dmenor Then dmenor = d : indicedmenor = i : indicador_borrar = 1
+                If d < dmenor Then
+                    dmenor = d
+                    indicedmenor = i
+                    indicador_borrar = 1
+                End If
             End If
         Next
         For i = 1 To numero_maximo_de_humanos
             If humano(i).estado Then
                 d = distancia_2d(New PointF(humano(i).corazon.x, humano(i).corazon.y), cursor)
-                If d < dmenor Then dmenor = d : indicedmenor = i : indicador_borrar = 2
+                If d < dmenor Then
+                    dmenor = d
+                    indicedmenor = i
+                    indicador_borrar = 2
+                End If
             End If
         Next
         For i = 1 To numero_maximo_de_superficies
             If piso(i).estado Then
                 d = distancia_2d(New PointF((piso(i).p1.x + piso(i).p2.x) / 2, (piso(i).p1.y + piso(i).p2.y) / 2), cursor)
-                If d < dmenor Then dmenor = d : indicedmenor = i : indicador_borrar = 3
+                If d < dmenor Then
+                    dmenor = d
+                    indicedmenor = i
+                    indicador_borrar = 3
+                End If
             End If
         Next
     End Sub
@@ -411,8 +443,16 @@ Partial Public Class obvobex
             Graphics.FromImage(bmp).DrawImage(fondo.Image, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, negativo)
             fondo.Image = bmp
         Next
-        If cambio_visual Then bodega.borra.Image = bodega.borra_grande.Image Else bodega.borra.Image = bodega.borra_chico.Image
-        If inviertecolores.Checked Then tipo_de_color_obvobex = 2 Else tipo_de_color_obvobex = 1
+        If cambio_visual Then
+            bodega.borra.Image = bodega.borra_grande.Image
+        Else
+            bodega.borra.Image = bodega.borra_chico.Image
+        End If
+        If inviertecolores.Checked Then
+            tipo_de_color_obvobex = 2
+        Else
+            tipo_de_color_obvobex = 1
+        End If
         seleccionar_colores_dibujo(tipo_de_color_obvobex)
         variacion_dibujo_campo_sonoro()
     End Sub
@@ -425,7 +465,11 @@ Partial Public Class obvobex
     ' Scroll bars for small screens; supermousewheel switches them off while zooming.
     Private Sub autos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autos.Click
         Me.AutoScroll = Not Me.AutoScroll
-        If Me.AutoScroll Then autos.BackColor = Color.Red Else autos.BackColor = Color.LightGray
+        If Me.AutoScroll Then
+            autos.BackColor = Color.Red
+        Else
+            autos.BackColor = Color.LightGray
+        End If
     End Sub
 
     ' A/B comparison: Button48 keeps a copy of the plan in bodega.memoria1, Button46 shows it and

@@ -60,11 +60,20 @@ Partial Public Class obvobex
             .name = modelo.name
             .max_spl = modelo.max_spl
             .reductor = modelo.reductor
-            .p1p2 = modelo.p1p2 : .p1p3 = modelo.p1p3 : .p1p4 = modelo.p1p4
-            .p1p5 = modelo.p1p5 : .p1p6 = modelo.p1p6 : .p1pr = modelo.p1pr : .xypr = modelo.xypr
-            .anguloxyp1 = modelo.anguloxyp1 : .angulop1p2 = modelo.angulop1p2 : .angulop1p3 = modelo.angulop1p3
-            .angulop1p4 = modelo.angulop1p4 : .angulop1p5 = modelo.angulop1p5
-            .angulop1p6 = modelo.angulop1p6 : .angulop1pr = modelo.angulop1pr
+            .p1p2 = modelo.p1p2
+            .p1p3 = modelo.p1p3
+            .p1p4 = modelo.p1p4
+            .p1p5 = modelo.p1p5
+            .p1p6 = modelo.p1p6
+            .p1pr = modelo.p1pr
+            .xypr = modelo.xypr
+            .anguloxyp1 = modelo.anguloxyp1
+            .angulop1p2 = modelo.angulop1p2
+            .angulop1p3 = modelo.angulop1p3
+            .angulop1p4 = modelo.angulop1p4
+            .angulop1p5 = modelo.angulop1p5
+            .angulop1p6 = modelo.angulop1p6
+            .angulop1pr = modelo.angulop1pr
             .lugarnumerox = modelo.lugarnumerox
             .lugarnumeroy = modelo.lugarnumeroy
             .imagen.numero_de_puntos = modelo.imagen.numero_de_puntos
@@ -87,10 +96,18 @@ Partial Public Class obvobex
             .name = modelo.name
             .max_spl = modelo.max_spl
             .reductor = modelo.reductor
-            .p1p2 = modelo.p1p2 : .p1p3 = modelo.p1p3 : .p1p4 = modelo.p1p4
-            .p1p5 = modelo.p1p5 : .p1p6 = modelo.p1p6 : .p1pr = modelo.p1pr
-            .angulop1p2 = modelo.angulop1p2 : .angulop1p3 = modelo.angulop1p3 : .angulop1p4 = modelo.angulop1p4
-            .angulop1p5 = modelo.angulop1p5 : .angulop1p6 = modelo.angulop1p6 : .angulop1pr = modelo.angulop1pr
+            .p1p2 = modelo.p1p2
+            .p1p3 = modelo.p1p3
+            .p1p4 = modelo.p1p4
+            .p1p5 = modelo.p1p5
+            .p1p6 = modelo.p1p6
+            .p1pr = modelo.p1pr
+            .angulop1p2 = modelo.angulop1p2
+            .angulop1p3 = modelo.angulop1p3
+            .angulop1p4 = modelo.angulop1p4
+            .angulop1p5 = modelo.angulop1p5
+            .angulop1p6 = modelo.angulop1p6
+            .angulop1pr = modelo.angulop1pr
             .lugarnumerox = modelo.lugarnumerox
             .lugarnumeroy = modelo.lugarnumeroy
             .correccion_maxnivel = modelo.correccion_maxnivel

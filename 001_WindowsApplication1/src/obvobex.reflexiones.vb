@@ -5,19 +5,27 @@ Partial Public Class obvobex
 
     Private Function pared_activa(ByVal pared As Integer) As Boolean
         Select Case pared
-            Case 1 : Return camara_de_reflexiones.estado_izquierdo
-            Case 2 : Return camara_de_reflexiones.estado_derecho
-            Case 3 : Return camara_de_reflexiones.estado_arriba
-            Case Else : Return camara_de_reflexiones.estado_abajo
+            Case 1
+                Return camara_de_reflexiones.estado_izquierdo
+            Case 2
+                Return camara_de_reflexiones.estado_derecho
+            Case 3
+                Return camara_de_reflexiones.estado_arriba
+            Case Else
+                Return camara_de_reflexiones.estado_abajo
         End Select
     End Function
 
     Private Function subbajo_reflejado(ByVal pared As Integer, ByVal i As Integer) As subbajo
         Select Case pared
-            Case 1 : Return camara_de_reflexiones.subbajo_izquierdo(i)
-            Case 2 : Return camara_de_reflexiones.subbajo_derecho(i)
-            Case 3 : Return camara_de_reflexiones.subbajo_arriba(i)
-            Case Else : Return camara_de_reflexiones.subbajo_abajo(i)
+            Case 1
+                Return camara_de_reflexiones.subbajo_izquierdo(i)
+            Case 2
+                Return camara_de_reflexiones.subbajo_derecho(i)
+            Case 3
+                Return camara_de_reflexiones.subbajo_arriba(i)
+            Case Else
+                Return camara_de_reflexiones.subbajo_abajo(i)
         End Select
     End Function
 
@@ -26,10 +34,14 @@ Partial Public Class obvobex
     ''' </summary>
     Private Function refleja(ByVal p As PointF, ByVal pared As Integer) As PointF
         Select Case pared
-            Case 1 : p.X = 2 * camara_de_reflexiones.p1.X - p.X
-            Case 2 : p.X = 2 * camara_de_reflexiones.p2.X - p.X
-            Case 3 : p.Y = 2 * camara_de_reflexiones.p2.Y - p.Y
-            Case Else : p.Y = 2 * camara_de_reflexiones.p1.Y - p.Y
+            Case 1
+                p.X = 2 * camara_de_reflexiones.p1.X - p.X
+            Case 2
+                p.X = 2 * camara_de_reflexiones.p2.X - p.X
+            Case 3
+                p.Y = 2 * camara_de_reflexiones.p2.Y - p.Y
+            Case Else
+                p.Y = 2 * camara_de_reflexiones.p1.Y - p.Y
         End Select
         Return p
     End Function
@@ -109,13 +121,23 @@ Partial Public Class obvobex
     Private Function golpe_en_pared(ByVal desde As PointF, ByVal dx As Double, ByVal dy As Double, ByRef pared As Integer) As PointF
         Dim t, ty As Double
         t = Double.MaxValue
-        If dx > 0 Then t = (camara_de_reflexiones.p2.X - desde.X) / dx : pared = 2
-        If dx < 0 Then t = (camara_de_reflexiones.p1.X - desde.X) / dx : pared = 1
+        If dx > 0 Then
+            t = (camara_de_reflexiones.p2.X - desde.X) / dx
+            pared = 2
+        End If
+        If dx < 0 Then
+            t = (camara_de_reflexiones.p1.X - desde.X) / dx
+            pared = 1
+        End If
         If dy > 0 Then ty = (camara_de_reflexiones.p2.Y - desde.Y) / dy
         If dy < 0 Then ty = (camara_de_reflexiones.p1.Y - desde.Y) / dy
         If dy <> 0 And ty < t Then
             t = ty
-            pared = If(dy > 0, 3, 4)
+            If dy > 0 Then
+                pared = 3
+            Else
+                pared = 4
+            End If
         End If
         Return New PointF(desde.X + t * dx, desde.Y + t * dy)
     End Function
@@ -146,11 +168,19 @@ Partial Public Class obvobex
                     rayo.numero_de_puntos(r) = 2
                     rayo2.numero_de_puntos(r) = 0
                     If pared_activa(pared) Then
-                        If pared <= 2 Then dx = -dx Else dy = -dy
+                        If pared <= 2 Then
+                            dx = -dx
+                        Else
+                            dy = -dy
+                        End If
                         rayo.puntos(r, 3) = golpe_en_pared(rayo.puntos(r, 2), dx, dy, pared)
                         rayo.numero_de_puntos(r) = 3
                         If pared_activa(pared) Then
-                            If pared <= 2 Then dx = -dx Else dy = -dy
+                            If pared <= 2 Then
+                                dx = -dx
+                            Else
+                                dy = -dy
+                            End If
                             rayo2.puntos(r, 1) = rayo.puntos(r, 3)
                             rayo2.puntos(r, 2) = golpe_en_pared(rayo2.puntos(r, 1), dx, dy, pared)
                             rayo2.numero_de_puntos(r) = 2
@@ -223,7 +253,15 @@ Partial Public Class obvobex
         If Not camara_de_reflexiones.autorizacion_variacion_p1_p2() Then
             camara_de_reflexiones.p1 = p1
             camara_de_reflexiones.p2 = p2
-            sender.Value = CDec(If(sender Is NumericUpDown20, p1.X, If(sender Is NumericUpDown30, p1.Y, If(sender Is NumericUpDown31, p2.X, p2.Y))))
+            If sender Is NumericUpDown20 Then
+                sender.Value = CDec(p1.X)
+            ElseIf sender Is NumericUpDown30 Then
+                sender.Value = CDec(p1.Y)
+            ElseIf sender Is NumericUpDown31 Then
+                sender.Value = CDec(p2.X)
+            Else
+                sender.Value = CDec(p2.Y)
+            End If
             Return
         End If
         variacion_respuesta_frecuencia()

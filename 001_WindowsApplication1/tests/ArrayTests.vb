@@ -92,7 +92,10 @@ Public Class ArrayTests
         pieza(Of ComboBox)(f, "elige_tipo_de_array").Text = "Jbl Vertec 4889"
         ' An audience line on the floor, ahead of and below the array.
         With f.piso(1)
-            .p1.x = 10 : .p1.y = 0 : .p2.x = 40 : .p2.y = 0
+            .p1.x = 10
+            .p1.y = 0
+            .p2.x = 40
+            .p2.y = 0
             .estado = True
         End With
         f.piso(1).actualizar_valores()

@@ -23,13 +23,22 @@ Public Class ProyectoTests
         f.mic(4).x = 7
         f.mic(4).y = 8
         f.numerodelineas = 1
-        f.linea(1).x1 = 1 : f.linea(1).y1 = 2 : f.linea(1).x2 = 3 : f.linea(1).y2 = 4
+        f.linea(1).x1 = 1
+        f.linea(1).y1 = 2
+        f.linea(1).x2 = 3
+        f.linea(1).y2 = 4
         f.linea(1).estado = True
         f.numero_de_humanos = 1
-        f.humano(1).x = 6 : f.humano(1).y = 2 : f.humano(1).estado = True
-        f.piso(1).p1.x = 0 : f.piso(1).p2.x = 10 : f.piso(1).estado = True
-        f.palabra(1).text = "escenario" : f.palabra(1).estado = True
-        f.circulo(2).estado = True : f.circulo(2).radio = 4
+        f.humano(1).x = 6
+        f.humano(1).y = 2
+        f.humano(1).estado = True
+        f.piso(1).p1.x = 0
+        f.piso(1).p2.x = 10
+        f.piso(1).estado = True
+        f.palabra(1).text = "escenario"
+        f.palabra(1).estado = True
+        f.circulo(2).estado = True
+        f.circulo(2).radio = 4
         f.camara_de_reflexiones.estado = True
         Ctl(f, "blocdenotas").Text = "notas: con dos puntos"
         CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 500
