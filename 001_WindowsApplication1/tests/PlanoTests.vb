@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The form as the program runs it: its default instance (the one bajos, bodega and the other
 ''' forms reach as obvobex), new and shown, so Load has run. Events are raised on the real controls,

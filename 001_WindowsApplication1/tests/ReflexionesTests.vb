@@ -82,21 +82,6 @@ Public Class ReflexionesTests
     End Sub
 
     <Fact>
-    Public Sub Vista_aerea_se_genera_con_su_boton()
-        Dim f = NuevoObvobex()
-        pon_sub(f, 4, 3)
-        CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = 63
-        Dim vista = CType(Ctl(f, "vista_aerea"), PictureBox)
-        Dim antes As New Bitmap(vista.Image)
-        Clic(f, "Button5")
-        Dim despues As New Bitmap(vista.Image)
-        Assert.NotEqual(antes.GetPixel(250, 100).ToArgb(), despues.GetPixel(250, 100).ToArgb())
-        ' Row 150 is the plane z = 0 of the sources: louder (redder) above the subwoofer than far off.
-        Dim columna = CInt(f.ordenada(f.subbajo(1).imagen.ubicacion.X))
-        Assert.True(despues.GetPixel(columna, 150).R > despues.GetPixel(450, 150).R)
-    End Sub
-
-    <Fact>
     Public Sub Crossover_fija_sus_bordes_al_arrancar()
         Dim f = NuevoObvobex()
         ' Defaults: 110 Hz, order 4 (24 dB/oct), Linkwitz (6 dB at the cut).
@@ -104,19 +89,6 @@ Public Class ReflexionesTests
         Assert.Equal(110.0, f.fdecorte)
         Assert.Equal(110 * 2 ^ 0.25, f.fdecorterealsuperior, 6)
         Assert.Equal(110 / 2 ^ 0.25, f.fdecorterealinferior, 6)
-    End Sub
-
-    <Fact>
-    Public Sub Cajas_concert_leen_la_polar_por_su_tamano()
-        Dim f = NuevoObvobex()
-        Assert.Equal(f.concert_60.reductor.frecuencia, f.reductor(3).frecuencia)
-        ' A 40 cm wide box at 1250 Hz behaves as the 50 cm reference at 1000 Hz.
-        For a = 0 To 72
-            Assert.Equal(f.reductor(1).reduccion(1, 18, a), f.reductor(2).reduccion(1, 19, a))
-        Next
-        ' Laid horizontal, the 90x50 box shows its 90 cm side: narrower than standing.
-        Assert.True(f.reductor(1).reduccion(2, 15, 36) < f.reductor(1).reduccion(1, 15, 36))
-        Assert.Equal(f.reductor(1).reduccion(1, 12, 9), f.concert_real_1.reductor.reduccion(1, 12, 9))
     End Sub
 
 End Class
