@@ -694,7 +694,8 @@ Partial Public Class obvobex
 
     ''' <summary>
     ''' The drawings that go over the microphones: lines, listeners, the measuring line, the texts
-    ''' and the selection box. dibujador and the plan's MouseMove draw them.
+    ''' and the selection box. dibujador, dibujador_asociado_a_variacion_dibujo and the plan's
+    ''' MouseMove draw them.
     ''' </summary>
     Public Sub dibuja_lineas_humanos_y_palabras()
         dibuja_lineas()
@@ -731,14 +732,7 @@ Partial Public Class obvobex
         bodega.memoriavisual.Image = PictureBox1.Image
         dibuja_superficies()
         dibujamicrofonos()
-        dibuja_lineas()
-        dibuja_humanos()
-        dibuja_linea_medicion()
-        dibuja_palabras()
-
-        If borrando = True And boton_izquierdo_apretado = True And (xahora <> xapreta) And (yahora <> yapreta) Then
-            dibuja_cuadradito_seleccion()
-        End If
+        dibuja_lineas_humanos_y_palabras()
 
         bodega.memoria2.Image = PictureBox1.Image
 
