@@ -143,6 +143,17 @@ Partial Public Class obvobex
     End Function
 
     ''' <summary>
+    ''' A ray bouncing off a side wall (1, 2) turns its x direction; off the top or bottom (3, 4), its y.
+    ''' </summary>
+    Private Sub refleja_en_pared(ByVal pared As Integer, ByRef dx As Double, ByRef dy As Double)
+        If pared <= 2 Then
+            dx = -dx
+        Else
+            dy = -dy
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Traces 36 rays, one every 10 degrees, from each active subwoofer inside the chamber. rayos
     ''' holds the source, the first hit and, if that wall reflects, the second hit; rayos_2do_orden
     ''' the leg after the second reflection. A disabled wall lets the ray out, ending its chain.
@@ -168,19 +179,11 @@ Partial Public Class obvobex
                     rayo.numero_de_puntos(r) = 2
                     rayo2.numero_de_puntos(r) = 0
                     If pared_activa(pared) Then
-                        If pared <= 2 Then
-                            dx = -dx
-                        Else
-                            dy = -dy
-                        End If
+                        refleja_en_pared(pared, dx, dy)
                         rayo.puntos(r, 3) = golpe_en_pared(rayo.puntos(r, 2), dx, dy, pared)
                         rayo.numero_de_puntos(r) = 3
                         If pared_activa(pared) Then
-                            If pared <= 2 Then
-                                dx = -dx
-                            Else
-                                dy = -dy
-                            End If
+                            refleja_en_pared(pared, dx, dy)
                             rayo2.puntos(r, 1) = rayo.puntos(r, 3)
                             rayo2.puntos(r, 2) = golpe_en_pared(rayo2.puntos(r, 1), dx, dy, pared)
                             rayo2.numero_de_puntos(r) = 2
