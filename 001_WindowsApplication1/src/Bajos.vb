@@ -172,6 +172,7 @@ Partial Public Class bajos
             Else
                 coordenadax(j).Value = 0
                 coordenaday(j).Value = 0
+                coordenadax(j).Enabled = False
                 coordenaday(j).Enabled = False
             End If
 
@@ -225,6 +226,8 @@ Partial Public Class bajos
         Next i
 
         dibujo.DrawImage(mapa, 0, 0)
+        posiciones.Dispose()
+        dibujo.Dispose()
         obvobex.PictureBox1.Image = mapa
     End Sub
 
@@ -283,6 +286,8 @@ Partial Public Class bajos
         Next i
 
         dibujo.DrawImage(mapa, 0, 0)
+        posiciones.Dispose()
+        dibujo.Dispose()
         obvobex.vista_aerea.Image = mapa
     End Sub
     Private Sub cajadelosx_valuechangued(ByVal sender As Object, ByVal e As System.EventArgs) Handles cajay1_bajos.ValueChanged, cajay2_bajos.ValueChanged, cajay3_bajos.ValueChanged, cajay4_bajos.ValueChanged, cajay5_bajos.ValueChanged, cajay6_bajos.ValueChanged, cajay7_bajos.ValueChanged, cajay8_bajos.ValueChanged, cajay9_bajos.ValueChanged, cajay10_bajos.ValueChanged
