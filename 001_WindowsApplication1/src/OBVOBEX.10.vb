@@ -110,12 +110,13 @@ Partial Public Class obvobex
 
 
                 ' This finds the table interval with frecuencia(cuenta) < st <= frecuencia(cuenta
-                ' + 1), so the list must be ascending. If st matches no interval, the bounds and
+                ' + 1), or st = frecuencia(1) for the first interval, so the list must be
+                ' ascending. If st matches no interval, the bounds and
                 ' index keep the values from the last match, or zero on the first call.
                 For cuenta = 1 To Me.speaker(1).reductor.numero_de_frecuencias - 1
 
 
-                    If st > Me.speaker(1).reductor.frecuencia(cuenta) And st <= Me.speaker(1).reductor.frecuencia(cuenta + 1) Then
+                    If (st > Me.speaker(1).reductor.frecuencia(cuenta) Or (cuenta = 1 And st = Me.speaker(1).reductor.frecuencia(cuenta))) And st <= Me.speaker(1).reductor.frecuencia(cuenta + 1) Then
 
                         frecuenciadearriba = Me.speaker(1).reductor.frecuencia(cuenta + 1)
                         frecuenciadeabajo = Me.speaker(1).reductor.frecuencia(cuenta)
@@ -774,6 +775,9 @@ Partial Public Class obvobex
             k = k + 1
 
         Loop Until k > 10
+
+        lapiz.Dispose()
+        grafico.Dispose()
 
 
     End Sub
