@@ -597,7 +597,6 @@ Partial Public Class obvobex
                     ' phasors of different frequencies would add into one magnitude.
                     sumasin = 0
                     sumacos = 0
-                    bandera = False
                 Next
 
                 ' Mean of the dB values, not of energy, over the 2 * anchobandaarray + 1
@@ -641,6 +640,8 @@ Partial Public Class obvobex
         Next
         lienzo2.DrawImage(esquinadelholograma2, 0, 0)
         PictureBox1.Image = esquinadelholograma2
+        lienzo2.Dispose()
+        pen2.Dispose()
         ' The grid is drawn after the map so its lines sit on top.
         If grilladibujada = True Then
             dibujargrilla()
