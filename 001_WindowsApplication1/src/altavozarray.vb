@@ -123,7 +123,7 @@ Public Class altavozarray
 
             Dim i As Integer
             ' This picks the band with frecuencia(i) < f1 <= frecuencia(i+1). If no band matches,
-            ' ind_elegido, inf and sup stay 0.
+            ' the nearest band at the edge of the table is used.
             For i = 1 To reductor.numero_de_frecuencias - 1
                 If f1 > reductor.frecuencia(i) And f1 <= reductor.frecuencia(i + 1) Then
                     sup = reductor.frecuencia(i + 1)
@@ -131,6 +131,15 @@ Public Class altavozarray
                     ind_elegido = i
                 End If
             Next
+            If ind_elegido = 0 Then
+                If f1 <= reductor.frecuencia(1) Then
+                    ind_elegido = 1
+                Else
+                    ind_elegido = reductor.numero_de_frecuencias - 1
+                End If
+                inf = reductor.frecuencia(ind_elegido)
+                sup = reductor.frecuencia(ind_elegido + 1)
+            End If
             ind_bajo = ind_elegido
             ind_alto = ind_elegido + 1
 
@@ -138,7 +147,7 @@ Public Class altavozarray
 
             fref = inf
             fsup = sup
-            fprom = f1
+            fprom = Math.Min(Math.Max(f1, inf), sup)
 
             Dim difx As Single
             Dim dify As Single
