@@ -107,7 +107,6 @@ Public Class arreglo
 
         ' A hidden form is left alone, so its boxes can be stale when it is shown again.
         If Not array.Visible Then Exit Sub
-        MsgBox("shitty")
         For x As Integer = 1 To obvobex.arrayelipsis.numeromaximodealtavoces
             If obvobex.speaker(x).estado Then
                 array.coordenadax(x).Text = obvobex.speaker(x).x
@@ -197,6 +196,7 @@ Public Class arreglo
 
         Display.DrawImage(bm, 0, 0)
         obvobex.PictureBox1.Image = bm
+        Display.Dispose()
     End Sub
 
     Sub dibujaarray_aereo()
@@ -207,8 +207,6 @@ Public Class arreglo
 
         Dim bm As Bitmap
         Dim x As Integer
-
-        Dim miFuente As Font
 
         For x = 1 To obvobex.numeromaximodesubbajos
 
@@ -250,11 +248,10 @@ Public Class arreglo
         End If
 
 
-        miFuente = New Font("arial", 5 * obvobex.factorzoom)
-
 
         Display.DrawImage(bm, 0, 0)
         obvobex.vista_aerea.Image = bm
+        Display.Dispose()
 
 
     End Sub
