@@ -168,9 +168,9 @@ Public Class caja_concert
                 reduccion_crossover = 0
             End If
 
-            ' Avoids log10(0). This fixed value is not multiplied by mute.
+            ' Avoids log10(0). This fixed value is also multiplied by mute.
             If distancia = 0 Then
-                amplitud = 100000
+                amplitud = 100000 * mute
             Else
                 ' Pressure ratio falls by 20·log10(distancia). At distancia 10 the level is 20 dB
                 ' below max_spl plus the gains.
