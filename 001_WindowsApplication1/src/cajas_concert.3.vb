@@ -22,6 +22,7 @@ Partial Public Class cajas_concert
 			Else
 				coordenadax(i).Value = 0
 				coordenaday(i).Value = 0
+				coordenadax(i).Enabled = False
 				coordenaday(i).Enabled = False
 			End If
 			
@@ -101,6 +102,9 @@ Partial Public Class cajas_concert
 		Next
 		
 		cuadro.DrawImage(bm, 0, 0)
+		cuadro.Dispose()
+		lapiz_concert.Dispose()
+		cajita.Dispose()
 		obvobex.PictureBox1.Image = bm
 		
 	End Sub
@@ -206,6 +210,8 @@ Partial Public Class cajas_concert
 		cuadroaaux.DrawLine(lapiz_falso, 10, 10, 100, 100)
 		
 		cuadroaaux.DrawImage(bm, 0, 0)
+		cuadroaaux.Dispose()
+		lapiz_falso.Dispose()
 
 		obvobex.PictureBox1.Image = bm
 	End Sub
