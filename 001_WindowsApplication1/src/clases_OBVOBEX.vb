@@ -161,7 +161,7 @@ Public Class subbajo
         ' The log term below has no finite value at zero distance, so a fixed amplitude is used
         ' there instead.
         If distancia = 0 Then
-            amplitud = 100000
+            amplitud = 100000 * mute
         Else
             ' dB at 1 m minus 20·log10(distance), turned into linear amplitude. For example, 130
             ' dB at 10 m gives 10^5.5 ≈ 316228, which is 110 dB. mute multiplies the result, so 0
