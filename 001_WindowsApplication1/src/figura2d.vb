@@ -45,8 +45,8 @@ Public Class figura2d
             p(i).Y = vertice(i).Y
         Next
 
-        ' Vertex 1 is copied and shifted but never rotated.
-        For i = 2 To numero_de_puntos
+        ' Every vertex is rotated around the origin.
+        For i = 1 To numero_de_puntos
             p(i) = rotar(p(i), rotacion)
         Next
 
