@@ -19,7 +19,7 @@ Partial Public Class obvobex
         ysuelta = yahora
         xfinal = e.Location.X
         yfinal = e.Location.Y
-        If dibujando Then
+        If dibujando AndAlso numerodelineas < 1000 Then
             ' The count is raised before use, so line slots start at 1 and numerodelineas always
             ' points at the last filled slot.
             numerodelineas += 1
@@ -94,7 +94,7 @@ Partial Public Class obvobex
 
                     End If
                 Next i
-                For i = 1 To 5
+                For i = numerodesuperficies To 1 Step -1
 
                     ' Both corners of the surface must lie inside the box.
                     If piso(i).p1.x > xapreta And piso(i).p1.x < xahora And
@@ -386,6 +386,7 @@ Partial Public Class obvobex
 
         ' The round trip through JPEG is lossy.
         imagen_final.Save(ms, ImageFormat.Jpeg)
+        ms.Position = 0
 
 
         imagen.Dispose()
