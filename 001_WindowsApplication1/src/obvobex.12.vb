@@ -1336,15 +1336,18 @@ Partial Public Class obvobex
             ' A missing or unreadable path makes the StreamReader constructor throw before any
             ' project is opened.
             reader = New StreamReader(arguments(1))
+            Try
 
-            Dim texto_guardado_en_disco As String = reader.ReadToEnd
+                Dim texto_guardado_en_disco As String = reader.ReadToEnd
 
-            ' The whole file is read into memory first. abre_archivo_proyecto receives the text
-            ' together with its path, not the stream.
-            abre_archivo_proyecto(texto_guardado_en_disco, arguments(1))
+                ' The whole file is read into memory first. abre_archivo_proyecto receives the text
+                ' together with its path, not the stream.
+                abre_archivo_proyecto(texto_guardado_en_disco, arguments(1))
 
-            reader.Close()
-            reader.Dispose()
+            Finally
+                reader.Close()
+                reader.Dispose()
+            End Try
         End If
 
         'muestra el panel array
