@@ -339,6 +339,11 @@ Partial Public Class obvobex
         g.DrawImage(mapa2, 0, 0)
         barrax_aereo.Image = mapa2
 
+        myfont.Dispose()
+        mypen.Dispose()
+        g2.Dispose()
+        g.Dispose()
+
     End Sub
 
     Private Sub cambio_de_visualizacion()
@@ -531,6 +536,11 @@ Partial Public Class obvobex
         g.DrawImage(mapa2, 0, 0)
         barrax.Image = mapa2
 
+        myfont.Dispose()
+        mypen.Dispose()
+        g2.Dispose()
+        g.Dispose()
+
 
     End Sub
 
@@ -584,6 +594,11 @@ Partial Public Class obvobex
         g.DrawImage(mapa2, 0, 0)
 
         rejilla_frecuencias.Image = mapa2
+
+        myfont.Dispose()
+        mypen.Dispose()
+        g2.Dispose()
+        g.Dispose()
 
     End Sub
 
