@@ -20,6 +20,7 @@ Partial Public Class obvobex
         ' there.
         bmp2 = New Bitmap(imagen)
         colores.Image = bmp2
+        imagen.Dispose()
         bmp = colores.Image
         juego = Graphics.FromImage(bmp)
         color_texto = Color.Black
@@ -38,6 +39,9 @@ Partial Public Class obvobex
         Next
         juego.DrawImage(bmp, 0, 0)
         colores.Image = bmp
+        juego.Dispose()
+        lapizunolarguito.Dispose()
+        fuentecita.Dispose()
     End Sub
 
 
@@ -68,7 +72,12 @@ Partial Public Class obvobex
         ' whatever PictureBox1.Image holds.
         Dim imagen As Image = bodega.memoriavisual.Image
         bmp = New Bitmap(imagen)
+        Dim imagen_anterior As Image = PictureBox1.Image
         PictureBox1.Image = bmp
+        ' bodega.memoria2 keeps the last drawn plan for Button47, so that image stays.
+        If imagen_anterior IsNot Nothing AndAlso imagen_anterior IsNot imagen AndAlso imagen_anterior IsNot bodega.memoria2.Image Then
+            imagen_anterior.Dispose()
+        End If
 
         'dibuja corazones de micrifonos
         Dim lineadeleft(10), lineaderight(10) As Point
@@ -138,6 +147,8 @@ Partial Public Class obvobex
         Next
         juego.DrawImage(bmp, 0, 0) 'finalmente los miceros
         PictureBox1.Image = bmp
+        juego.Dispose()
+        fuentecita.Dispose()
 
 
     End Sub
@@ -158,12 +169,14 @@ Partial Public Class obvobex
                 fuentecita(i) = New Font("arial", palabra(i).size * factorzoom)
 
                 juego.DrawString(palabra(i).text, fuentecita(i), pinta_color_texto, ordenada(palabra(i).ubicacion.X), absisa(palabra(i).ubicacion.Y))
+                fuentecita(i).Dispose()
 
             End If
         Next
 
         juego.DrawImage(bmp, 0, 0) 'finalmente los miceros
         PictureBox1.Image = bmp
+        juego.Dispose()
 
     End Sub
     Private Sub mico10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mico10.Click, mico9.Click, mico8.Click, mico7.Click, mico6.Click, mico5.Click, mico4.Click, mico3.Click, mico2.Click, mico1.Click
@@ -275,6 +288,8 @@ Partial Public Class obvobex
 
         juego.DrawImage(bmp, 0, 0)
         PictureBox1.Image = bmp
+        juego.Dispose()
+        lapizunolarguito.Dispose()
 
     End Sub
     Public Sub dibuja_lineas()
@@ -351,6 +366,7 @@ Partial Public Class obvobex
 
         juego.DrawImage(bmp, 0, 0)
         PictureBox1.Image = bmp
+        juego.Dispose()
 
     End Sub
     Public Sub dibuja_circulos()
@@ -375,6 +391,7 @@ Partial Public Class obvobex
         Next
         juego.DrawImage(bmp, 0, 0)
         PictureBox1.Image = bmp
+        juego.Dispose()
     End Sub
     Public Sub dibuja_rejilla_campo_sonoro()
         Dim juego As Graphics
@@ -403,6 +420,8 @@ Partial Public Class obvobex
 
         juego.DrawImage(bmp, 0, 0)
         PictureBox1.Image = bmp
+        juego.Dispose()
+        lapizunolarguito.Dispose()
 
 
     End Sub
@@ -459,6 +478,7 @@ Partial Public Class obvobex
 
         juego.DrawImage(bmp, 0, 0)
         PictureBox1.Image = bmp
+        juego.Dispose()
     End Sub
     ''' <summary>
     ''' No return type is declared, so the Double is returned as Object.
