@@ -223,7 +223,7 @@ Partial Public Class obvobex
 
         ProgressBar1.Visible = True
         ProgressBar1.Minimum = 1
-        ProgressBar1.Maximum = (rotacion_maxima - rotacion_minima) * numero_pasos * 6 * 6 * 6
+        ProgressBar1.Maximum = (rotacion_maxima - rotacion_minima + 1) * numero_pasos * 6 * 6 * 6
         ProgressBar1.Value = 1
         ProgressBar1.Step = 1
 
@@ -467,6 +467,8 @@ Partial Public Class obvobex
                                             If speaker(contadori).indicepolar >= 72 Then
                                                 MsgBox(contadori)
                                                 MsgBox(speaker(contadori).angulo)
+                                                raya.Dispose()
+                                                trama.Dispose()
                                                 Exit Sub
                                             End If
 
@@ -695,6 +697,8 @@ Partial Public Class obvobex
             rotaciones(contador).Value = CDec(speaker(contador).rotacionmostrable)
         Next
         rotaciontotal.Value = CDec(arrayelipsis.rotaciontotal)
+        raya.Dispose()
+        trama.Dispose()
 
     End Sub
     ''' <summary>
