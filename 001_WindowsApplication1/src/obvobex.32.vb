@@ -134,7 +134,7 @@ Partial Public Class obvobex
         Next
 
         j = texto.IndexOf("mute_bafles", k)
-        numero = texto.Substring(j + 11, Me.numeromaximodesubbajos)
+        numero = texto.Substring(j + 11, Me.numeromaximodecajasconcert)
         For i = 1 To Me.numeromaximodecajasconcert
             vale = numero.Substring(i - 1, 1)
             If vale = "0" Then
