@@ -135,7 +135,7 @@ Partial Public Class obvobex
 
         loc = texto.IndexOf("mute_bafles", startPoint)
 
-        subtext = texto.Substring(loc + "mute_bafles".Length, numeromaximodesubbajos)
+        subtext = texto.Substring(loc + "mute_bafles".Length, numeromaximodecajasconcert)
         ' bafles activos o no
         For k = 1 To numeromaximodecajasconcert
             If subtext.Substring(k - 1, 1) = "0" Then concert(k).mute = 0
