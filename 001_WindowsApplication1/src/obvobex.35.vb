@@ -116,7 +116,7 @@ Partial Public Class obvobex
             End If
         Next
         b = texto.IndexOf("mute_bafles", x)
-        d = texto.Substring(b + "mute_bafles".Length, numeromaximodesubbajos)
+        d = texto.Substring(b + "mute_bafles".Length, numeromaximodecajasconcert)
         For a = 1 To numeromaximodecajasconcert
             If d.Substring(a - 1, 1) = "0" Then
                 concert(a).mute = 0
