@@ -123,7 +123,7 @@ Partial Public Class obvobex
         Next
 
         i1 = texto.IndexOf("mute_bafles", indice)
-        extrador = texto.Substring(i1 + "mute_bafles".Length, numeromaximodesubbajos)
+        extrador = texto.Substring(i1 + "mute_bafles".Length, numeromaximodecajasconcert)
         For i = 1 To numeromaximodecajasconcert
             If extrador.Substring(i - 1, 1) = "0" Then concert(i).mute = 0
         Next
