@@ -11,10 +11,6 @@ Partial Public Class obvobex
     Private Sub dibujargrilla()
 
 
-        Dim image2 As Image = PictureBox1.Image
-
-        Dim bitmap As New Bitmap(image2)
-
         Dim im As Bitmap
         im = PictureBox1.Image
 
@@ -859,7 +855,6 @@ Partial Public Class obvobex
                     ' in vz.
                     suma_y = 0
                     suma_x = 0
-                    x_positivo = False
 
                 Next
                 ' Mean magnitude over the 2*anchod+1 frequencies that were computed.
@@ -926,6 +921,8 @@ Partial Public Class obvobex
 
         ciz.DrawImage(imagenpicture, 0, 0)
         PictureBox1.Image = imagenpicture
+        ciz.Dispose()
+        pluma.Dispose()
 
         ' The grid is drawn after the field so it stays visible over the colours. dibujador runs
         ' last, so what it draws sits above both.
