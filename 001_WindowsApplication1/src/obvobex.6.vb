@@ -631,7 +631,6 @@ Partial Public Class obvobex
                     ' collects their magnitudes.
                     tempo = 0
                     tempa = 0
-                    acabodecirenviada = False
                 Next
                 ' This is the mean of linear magnitudes over the 2 * espacio + 1 samples, not a
                 ' mean of dB values.
@@ -692,6 +691,8 @@ Partial Public Class obvobex
             Next x
         Next y
         image.DrawImage(nickimage, 0, 0)
+        image.Dispose()
+        dib.Dispose()
         PictureBox1.Image = nickimage
 
         If grilladibujada = True Then
