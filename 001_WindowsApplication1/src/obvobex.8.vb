@@ -687,8 +687,6 @@ Partial Public Class obvobex
 					amplitudtotal = 0
 					amplitudtotal2 = 0
 					
-					contador_temporal = False
-					
 				Next 
 				
 				' Averages over the 2k + 1 evaluated frequencies. With k = 0 this divides by 1.
@@ -766,6 +764,9 @@ Partial Public Class obvobex
 		
 		grafico.DrawImage(imagen, 0, 0)
 		vista_aerea.Image = imagen
+		
+		peine.Dispose()
+		grafico.Dispose()
 		
 		' The grid and source symbols are drawn after the map so they sit on top of it.
 		If grilladibujada = True Then
