@@ -448,6 +448,8 @@ Partial Public Class obvobex
         Next
         dib.DrawImage(imagen, 0, 0)
         respfrecuencia.Image = imagen
+        pincel.Dispose()
+        dib.Dispose()
     End Sub
     Public Sub dibujar_grilla_frecuencia()
         Dim color1 As Drawing.Color
@@ -471,6 +473,8 @@ Partial Public Class obvobex
         End If
         dib.DrawImage(imagen, 0, 0)
         respfrecuencia.Image = imagen
+        pincel.Dispose()
+        dib.Dispose()
     End Sub
 
     Private Sub respfrecuencia_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles respfrecuencia.MouseMove
