@@ -115,7 +115,7 @@ Partial Public Class obvobex
         Next k
 
         i1 = texto.IndexOf("mute_bafles", i2)
-        cadena_aux = texto.Substring(i1 + "mute_bafles".Length, numeromaximodesubbajos)
+        cadena_aux = texto.Substring(i1 + "mute_bafles".Length, numeromaximodecajasconcert)
         For k = 1 To numeromaximodecajasconcert
             If cadena_aux.Substring(k - 1, 1) = "0" Then
                 concert(k).mute = 0
