@@ -10,6 +10,7 @@ Partial Public Class planner
         '
         'baflex14
         '
+        Me.baflex14.DecimalPlaces = 2
         Me.baflex14.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.baflex14.ForeColor = System.Drawing.Color.Black
         Me.baflex14.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
