@@ -576,8 +576,8 @@ Partial Public Class obvobex
                     If Me.speaker(cuenta).estado Then
                         If Me.speaker(cuenta).distancia = 0 Then
                             ' At distance exactly 0 the log of the distance cannot be taken, so a
-                            ' fixed amplitude is used. Mute is not applied in that case.
-                            Me.speaker(cuenta).amplitud = 100000
+                            ' fixed amplitude is used, muted as the other branch.
+                            Me.speaker(cuenta).amplitud = 100000 * Me.speaker(cuenta).mute
 
                         Else
 
@@ -603,7 +603,7 @@ Partial Public Class obvobex
                 For cuenta = 1 To Me.numeromaximodesubbajos
                     If Me.subbajo(cuenta).estado Then
                         If Me.subbajo(cuenta).distancia = 0 Then
-                            Me.subbajo(cuenta).amplitud = 100000
+                            Me.subbajo(cuenta).amplitud = 100000 * Me.subbajo(cuenta).mute
                         Else
 
                             ' Subwoofers also add reduccion_frecuencia, which loudspeakers and
@@ -626,7 +626,7 @@ Partial Public Class obvobex
                 For cuenta = 1 To Me.numeromaximodecajasconcert
                     If Me.concert(cuenta).estado Then
                         If Me.concert(cuenta).distancia = 0 Then
-                            Me.concert(cuenta).amplitud = 100000
+                            Me.concert(cuenta).amplitud = 100000 * Me.concert(cuenta).mute
                         Else
 
                             Me.concert(cuenta).amplitud = 10 ^ ((Me.concert(cuenta).max_spl + _

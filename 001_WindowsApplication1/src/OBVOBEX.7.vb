@@ -486,9 +486,8 @@ Partial Public Class obvobex
                     For contador = 1 To arrayelipsis.numeromaximodealtavoces
                         If speaker(contador).estado = True Then
                             If speaker(contador).distancia = 0 Then
-                                ' At zero distance a fixed amplitude is used and mute is not
-                                ' applied.
-                                speaker(contador).amplitud = 100000
+                                ' At zero distance a fixed amplitude is used, also muted.
+                                speaker(contador).amplitud = 100000 * speaker(contador).mute
                             Else
                                 ' 10^(dB / 20) / distancia, so the level falls 6 dB per doubling
                                 ' of distance. Example: 100 dB total at 2 units gives 10^5 / 2 =
@@ -503,7 +502,7 @@ Partial Public Class obvobex
                     For contador = 1 To numeromaximodesubbajos
                         If subbajo(contador).estado = True Then
                             If subbajo(contador).distancia = 0 Then
-                                subbajo(contador).amplitud = 100000
+                                subbajo(contador).amplitud = 100000 * subbajo(contador).mute
                             Else
                                 ' Subwoofers take reduccion_frecuencia where the other sources
                                 ' take reduccion_angulo, so this method gives them no directivity.
@@ -515,7 +514,7 @@ Partial Public Class obvobex
                     For contador = 1 To numeromaximodecajasconcert
                         If concert(contador).estado = True Then
                             If concert(contador).distancia = 0 Then
-                                concert(contador).amplitud = 100000
+                                concert(contador).amplitud = 100000 * concert(contador).mute
                             Else
                                 concert(contador).amplitud = (10 ^ ((concert(contador).max_spl + concert(contador).gain + concert(contador).reduccion_angulo + concert(contador).reduccion_crossover + concert(contador).gain_master) / 20 - Math.Log10(concert(contador).distancia)))
                                 concert(contador).amplitud = concert(contador).amplitud * concert(contador).mute

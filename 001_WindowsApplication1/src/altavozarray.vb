@@ -215,7 +215,7 @@ Public Class altavozarray
             End If
 
             If distancia = 0 Then
-                amplitud = 100000
+                amplitud = 100000 * mute
             Else
                 ' Subtracting log10(distancia) gives 1/r falloff: doubling the distance halves the
                 ' amplitude (-6 dB). mute is 0 or 1.

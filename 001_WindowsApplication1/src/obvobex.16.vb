@@ -520,7 +520,7 @@ Partial Public Class obvobex
                                     For contadori = 1 To arrayelipsis.numeromaximodealtavoces
                                         If speaker(contadori).estado Then
                                             If speaker(contadori).distancia = 0 Then
-                                                speaker(contadori).amplitud = 100000
+                                                speaker(contadori).amplitud = 100000 * speaker(contadori).mute
                                             Else
                                                 speaker(contadori).amplitud = 10 ^ ((speaker(contadori).gain + speaker(contadori).reduccion_angulo + speaker(contadori).reduccion_crossover + speaker(contadori).gain_master) / 20) / speaker(contadori).distancia
                                                 speaker(contadori).amplitud = speaker(contadori).amplitud * speaker(contadori).mute
@@ -531,7 +531,7 @@ Partial Public Class obvobex
                                     For contadori = 1 To numeromaximodesubbajos
                                         If subbajo(contadori).estado Then
                                             If subbajo(contadori).distancia = 0 Then
-                                                subbajo(contadori).amplitud = 100000
+                                                subbajo(contadori).amplitud = 100000 * subbajo(contadori).mute
                                             Else
                                                 subbajo(contadori).amplitud = 10 ^ ((subbajo(contadori).gain + subbajo(contadori).reduccion_crossover + subbajo(contadori).reduccion_frecuencia + subbajo(contadori).gain_master) / 20) / subbajo(contadori).distancia
                                                 subbajo(contadori).amplitud = subbajo(contadori).amplitud * subbajo(contadori).mute

@@ -715,7 +715,7 @@ Partial Public Class obvobex
                         If speaker(cuenta).estado = True Then
 
                             If speaker(cuenta).distancia = 0 Then
-                                speaker(cuenta).amplitud = 100000
+                                speaker(cuenta).amplitud = 100000 * speaker(cuenta).mute
                             Else
                                 ' The level in dB becomes pressure with 1/distance spreading:
                                 ' 10^(L/20 - log10 d) = 10^(L/20)/d. Example: L = 100 dB at d = 2
@@ -731,7 +731,7 @@ Partial Public Class obvobex
                     For cuenta = 1 To numeromaximodesubbajos
                         If subbajo(cuenta).estado = True Then
                             If subbajo(cuenta).distancia = 0 Then
-                                subbajo(cuenta).amplitud = 100000
+                                subbajo(cuenta).amplitud = 100000 * subbajo(cuenta).mute
                             Else
                                 ' Subwoofers take reduccion_frecuencia where the other sources
                                 ' take the angular term, so they carry no directivity.
@@ -746,7 +746,7 @@ Partial Public Class obvobex
                         If concert(cuenta).estado = True Then
 
                             If concert(cuenta).distancia = 0 Then
-                                concert(cuenta).amplitud = 100000
+                                concert(cuenta).amplitud = 100000 * concert(cuenta).mute
                             Else
                                 concert(cuenta).amplitud = 10 ^ ((concert(cuenta).max_spl + concert(cuenta).gain + concert(cuenta).reduccion_angulo + concert(cuenta).reduccion_crossover + concert(cuenta).gain_master) / 20 - Math.Log10(concert(cuenta).distancia))
                                 concert(cuenta).amplitud = concert(cuenta).amplitud * concert(cuenta).mute

@@ -517,7 +517,7 @@ Partial Public Class obvobex
                             ' A distance of 0 would make Log10 infinite. 100000 is the pressure of
                             ' 100 dB.
                             If speaker(z).distancia = 0 Then
-                                speaker(z).amplitud = 100000
+                                speaker(z).amplitud = 100000 * speaker(z).mute
                             Else
                                 ' The dB sum is the level at 1 unit. Subtracting log10 of the
                                 ' distance divides the pressure by the distance, which is 6 dB
@@ -533,7 +533,7 @@ Partial Public Class obvobex
                     For z = 1 To numeromaximodesubbajos
                         If subbajo(z).estado = True Then
                             If subbajo(z).distancia = 0 Then
-                                subbajo(z).amplitud = 100000
+                                subbajo(z).amplitud = 100000 * subbajo(z).mute
                             Else
                                 ' This is the same law as for speakers, plus reduccion_frecuencia,
                                 ' which only subwoofers add.
@@ -546,7 +546,7 @@ Partial Public Class obvobex
                     For z = 1 To numeromaximodecajasconcert
                         If concert(z).estado = True Then
                             If concert(z).distancia = 0 Then
-                                concert(z).amplitud = 100000
+                                concert(z).amplitud = 100000 * concert(z).mute
                             Else
                                 concert(z).amplitud = 10 ^ (((concert(z).max_spl) + (concert(z).gain) + (concert(z).reduccion_angulo) + (concert(z).reduccion_crossover) + (concert(z).gain_master)) / 20 - Math.Log10(concert(z).distancia))
                                 concert(z).amplitud = concert(z).amplitud * concert(z).mute

@@ -569,7 +569,7 @@ Partial Public Class obvobex
 							' amplitude is used instead.
 							If speaker(z).distancia = 0 Then
 								
-								speaker(z).amplitud = 100000
+								speaker(z).amplitud = 100000 * speaker(z).mute
 								
 							Else
 								
@@ -591,7 +591,7 @@ Partial Public Class obvobex
 							
 							If subbajo(z).distancia = 0 Then
 								
-								subbajo(z).amplitud = 100000
+								subbajo(z).amplitud = 100000 * subbajo(z).mute
 								
 							Else
 								

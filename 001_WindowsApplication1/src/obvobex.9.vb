@@ -316,7 +316,7 @@ Partial Public Class obvobex
                                 ' At zero distance Log10 would return negative infinity, so a
                                 ' fixed amplitude of 100000 (100 dB) is used instead.
                                 If speaker(carajo).distancia = 0 Then
-                                    speaker(carajo).amplitud = 100000
+                                    speaker(carajo).amplitud = 100000 * speaker(carajo).mute
                                 Else
                                     ' The level in dB is turned into pressure and divided by
                                     ' distance, because subtracting Log10(d) in the exponent gives
@@ -330,7 +330,7 @@ Partial Public Class obvobex
                         For carajo = 1 To numeromaximodesubbajos
                             If subbajo(carajo).estado = True Then
                                 If subbajo(carajo).distancia = 0 Then
-                                    subbajo(carajo).amplitud = 100000
+                                    subbajo(carajo).amplitud = 100000 * subbajo(carajo).mute
                                 Else
                                     subbajo(carajo).amplitud = 10 ^ ((subbajo(carajo).max_spl + subbajo(carajo).gain + subbajo(carajo).reduccion_frecuencia + subbajo(carajo).reduccion_angulo + subbajo(carajo).reduccion_crossover + subbajo(carajo).gain_master) / 20 - Math.Log10(subbajo(carajo).distancia))
                                     subbajo(carajo).amplitud *= subbajo(carajo).mute
@@ -341,7 +341,7 @@ Partial Public Class obvobex
                         For carajo = 1 To numeromaximodecajasconcert
                             If concert(carajo).estado = True Then
                                 If concert(carajo).distancia = 0 Then
-                                    concert(carajo).amplitud = 100000
+                                    concert(carajo).amplitud = 100000 * concert(carajo).mute
                                 Else
                                     concert(carajo).amplitud = 10 ^ ((concert(carajo).max_spl + concert(carajo).gain + concert(carajo).reduccion_angulo + concert(carajo).reduccion_crossover + concert(carajo).gain_master) / 20 - Math.Log10(concert(carajo).distancia))
                                     concert(carajo).amplitud *= concert(carajo).mute
