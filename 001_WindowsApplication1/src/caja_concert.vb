@@ -73,7 +73,8 @@ Public Class caja_concert
         Dim angulo1, angulo2, numero, numero1, numero2 As Integer
         If Me.estado = True Then
             Dim frecn As Integer = 1
-            ' There is no early exit, so the last matching bracket wins.
+            ' There is no early exit, so the last matching bracket wins. If none matches, the
+            ' nearest band at the edge of the table is used.
             For frecn = 1 To reductor.numero_de_frecuencias - 1
                 If f1 > reductor.frecuencia(frecn) And f1 <= reductor.frecuencia(frecn + 1) Then
 
@@ -82,12 +83,21 @@ Public Class caja_concert
                     numero = frecn
                 End If
             Next
+            If numero = 0 Then
+                If f1 <= reductor.frecuencia(1) Then
+                    numero = 1
+                Else
+                    numero = reductor.numero_de_frecuencias - 1
+                End If
+                frecuencia1 = reductor.frecuencia(numero)
+                frecuencia2 = reductor.frecuencia(numero + 1)
+            End If
             numero1 = numero
             numero2 = numero + 1
             frec = CSng(frecuencia1)
             frecp = CSng(frecuencia2)
 
-            Dim rezagof As Single = f1
+            Dim rezagof As Single = Math.Min(Math.Max(f1, frec), frecp)
             Dim rezagox, rezagoy As Single
             rezagox = CSng(actuall.x - pr.x)
             rezagoy = CSng(actuall.y - pr.y)
@@ -153,9 +163,7 @@ Public Class caja_concert
             reduccion_angulo = (rezagof - frec) * reduccion2 + (frecp - rezagof) * reduccion1
             reduccion_angulo = reduccion_angulo * (angulo2 - angulo) + ((rezagof - frec) * reduccion4 + (frecp - rezagof) * reduccion3) * (angulo - angulo1)
 
-            ' Bilinear interpolation over frequency and angle. f1 must lie above
-            ' reductor.frecuencia(1) and at or below the last table frequency, or numero, frec and
-            ' frecp stay 0.
+            ' Bilinear interpolation over frequency and angle.
             reduccion_angulo = (reduccion_angulo) / ((frecp - frec) * (angulo2 - angulo1))
 
             distancia = Math.Sqrt((pr.x - actuall.x) ^ 2 + (pr.y - actuall.y) ^ 2)

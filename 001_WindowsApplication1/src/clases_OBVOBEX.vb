@@ -75,9 +75,8 @@ Public Class subbajo
         Dim frecuenciamenor, frecuenciamayor As Double
         Dim indicainferior, indicemenor, indicesuperior, numeroentero As Integer
         numeroentero = 1
-        ' Precondition: f1 must be above frecuencia(1) and at most
-        ' frecuencia(numero_de_frecuencias); otherwise no band matches and both bounds stay 0.
-        ' Bands are open below and closed above, so f1 = 25 falls in the 19–25 band.
+        ' Bands are open below and closed above, so f1 = 25 falls in the 19–25 band. If no band
+        ' matches, the nearest band at the edge of the table is used.
         For i = numeroentero To reductor.numero_de_frecuencias - 1
             If f1 > reductor.frecuencia(i) And f1 <= reductor.frecuencia(i + 1) Then
                 frecuenciamayor = reductor.frecuencia(i + 1)
@@ -85,6 +84,15 @@ Public Class subbajo
                 indicainferior = i
             End If
         Next
+        If indicainferior = 0 Then
+            If f1 <= reductor.frecuencia(1) Then
+                indicainferior = 1
+            Else
+                indicainferior = reductor.numero_de_frecuencias - 1
+            End If
+            frecuenciamenor = reductor.frecuencia(indicainferior)
+            frecuenciamayor = reductor.frecuencia(indicainferior + 1)
+        End If
         indicemenor = indicainferior
         indicesuperior = indicainferior + 1
         'fin de búsqueda
@@ -92,7 +100,7 @@ Public Class subbajo
         Dim x1, x2, x3 As Single
         x1 = frecuenciamenor
         x2 = frecuenciamayor
-        x3 = f1
+        x3 = Math.Min(Math.Max(f1, x1), x2)
         Dim x4, y4 As Single
         x4 = puntovirtual.x - imagen.p(1).X
         y4 = puntovirtual.y - imagen.p(1).Y
