@@ -40,6 +40,10 @@ Public Class DibujoTests
         Assert.True(Pintado(CType(Ctl(f, "PictureBox1"), PictureBox).Image, f.ordenada(f.linea(1).punto_medio.X), f.absisa(f.linea(1).punto_medio.Y), f.linea(1).lapiz.Color))
         Clic(f, "borrar_ultima")
         Assert.False(f.linea(1).estado)
+        ' Erased lines keep their slots; once all 1000 are used, a new line is not kept.
+        f.numerodelineas = 1000
+        Arrastra(f, x1, y1, x2, y2)
+        Assert.Equal(1000, f.numerodelineas)
     End Sub
 
     <Fact>
@@ -89,6 +93,14 @@ Public Class DibujoTests
         Clic(f, "borra_todas_sup")
         Assert.Equal(0, f.numerodesuperficies)
         Assert.False(f.piso(1).estado)
+        ' A box over the first two of three surfaces takes both and leaves the third.
+        Arrastra(f, x0 + 5, y0 + 1, x0 + 10, y0 + 3)
+        Arrastra(f, x0 + 15, y0 + 1, x0 + 20, y0 + 3)
+        Arrastra(f, x0 + 30, y0 + 1, x0 + 35, y0 + 3)
+        Tecla(f, Keys.E)
+        Arrastra(f, x0 + 1, y0 + 9, x0 + 25, y0 + 0.5)
+        Assert.Equal(1, f.numerodesuperficies)
+        Assert.Equal(x0 + 30, f.piso(1).p1.x, 1)
     End Sub
 
     <Fact>

@@ -128,6 +128,16 @@ Public Class PlanoTests
         Assert.NotEqual(cerca.ToArgb(), lejos.ToArgb())
         ' Louder is redder on the scale (index 0 dark blue, top dark red).
         Assert.True(cerca.R > lejos.R Or cerca.B < lejos.B)
+        ' Within half a metre of the sub the map marks its place in black.
+        Dim xs As Integer = f.ordenada(f.subbajo(1).imagen.ubicacion.X)
+        Dim ys As Integer = f.absisa(f.subbajo(1).imagen.ubicacion.Y)
+        Dim negros = 0
+        For x = xs - 4 To xs + 4
+            For y = ys - 4 To ys + 4
+                If mapa.GetPixel(x, y).ToArgb() = Color.Black.ToArgb() Then negros += 1
+            Next
+        Next
+        Assert.True(negros > 0)
         ' The legend strip: row 50 stands for maximonps, painted as the map paints that level.
         Dim leyenda As Bitmap = CType(Ctl(f, "colores"), PictureBox).Image
         Assert.NotEqual(leyenda.GetPixel(20, 60).ToArgb(), leyenda.GetPixel(20, 300).ToArgb())
