@@ -110,12 +110,13 @@ Partial Public Class obvobex
 
 
                 ' This finds the table interval with frecuencia(cuenta) < st <= frecuencia(cuenta
-                ' + 1), so the list must be ascending. If st matches no interval, the bounds and
+                ' + 1), or st = frecuencia(1) for the first interval, so the list must be
+                ' ascending. If st matches no interval, the bounds and
                 ' index keep the values from the last match, or zero on the first call.
                 For cuenta = 1 To Me.speaker(1).reductor.numero_de_frecuencias - 1
 
 
-                    If st > Me.speaker(1).reductor.frecuencia(cuenta) And st <= Me.speaker(1).reductor.frecuencia(cuenta + 1) Then
+                    If (st > Me.speaker(1).reductor.frecuencia(cuenta) Or (cuenta = 1 And st = Me.speaker(1).reductor.frecuencia(cuenta))) And st <= Me.speaker(1).reductor.frecuencia(cuenta + 1) Then
 
                         frecuenciadearriba = Me.speaker(1).reductor.frecuencia(cuenta + 1)
                         frecuenciadeabajo = Me.speaker(1).reductor.frecuencia(cuenta)
@@ -575,8 +576,8 @@ Partial Public Class obvobex
                     If Me.speaker(cuenta).estado Then
                         If Me.speaker(cuenta).distancia = 0 Then
                             ' At distance exactly 0 the log of the distance cannot be taken, so a
-                            ' fixed amplitude is used. Mute is not applied in that case.
-                            Me.speaker(cuenta).amplitud = 100000
+                            ' fixed amplitude is used, muted as the other branch.
+                            Me.speaker(cuenta).amplitud = 100000 * Me.speaker(cuenta).mute
 
                         Else
 
@@ -602,7 +603,7 @@ Partial Public Class obvobex
                 For cuenta = 1 To Me.numeromaximodesubbajos
                     If Me.subbajo(cuenta).estado Then
                         If Me.subbajo(cuenta).distancia = 0 Then
-                            Me.subbajo(cuenta).amplitud = 100000
+                            Me.subbajo(cuenta).amplitud = 100000 * Me.subbajo(cuenta).mute
                         Else
 
                             ' Subwoofers also add reduccion_frecuencia, which loudspeakers and
@@ -625,7 +626,7 @@ Partial Public Class obvobex
                 For cuenta = 1 To Me.numeromaximodecajasconcert
                     If Me.concert(cuenta).estado Then
                         If Me.concert(cuenta).distancia = 0 Then
-                            Me.concert(cuenta).amplitud = 100000
+                            Me.concert(cuenta).amplitud = 100000 * Me.concert(cuenta).mute
                         Else
 
                             Me.concert(cuenta).amplitud = 10 ^ ((Me.concert(cuenta).max_spl + _
@@ -774,6 +775,9 @@ Partial Public Class obvobex
             k = k + 1
 
         Loop Until k > 10
+
+        lapiz.Dispose()
+        grafico.Dispose()
 
 
     End Sub

@@ -75,9 +75,8 @@ Public Class subbajo
         Dim frecuenciamenor, frecuenciamayor As Double
         Dim indicainferior, indicemenor, indicesuperior, numeroentero As Integer
         numeroentero = 1
-        ' Precondition: f1 must be above frecuencia(1) and at most
-        ' frecuencia(numero_de_frecuencias); otherwise no band matches and both bounds stay 0.
-        ' Bands are open below and closed above, so f1 = 25 falls in the 19–25 band.
+        ' Bands are open below and closed above, so f1 = 25 falls in the 19–25 band. If no band
+        ' matches, the nearest band at the edge of the table is used.
         For i = numeroentero To reductor.numero_de_frecuencias - 1
             If f1 > reductor.frecuencia(i) And f1 <= reductor.frecuencia(i + 1) Then
                 frecuenciamayor = reductor.frecuencia(i + 1)
@@ -85,6 +84,15 @@ Public Class subbajo
                 indicainferior = i
             End If
         Next
+        If indicainferior = 0 Then
+            If f1 <= reductor.frecuencia(1) Then
+                indicainferior = 1
+            Else
+                indicainferior = reductor.numero_de_frecuencias - 1
+            End If
+            frecuenciamenor = reductor.frecuencia(indicainferior)
+            frecuenciamayor = reductor.frecuencia(indicainferior + 1)
+        End If
         indicemenor = indicainferior
         indicesuperior = indicainferior + 1
         'fin de búsqueda
@@ -92,7 +100,7 @@ Public Class subbajo
         Dim x1, x2, x3 As Single
         x1 = frecuenciamenor
         x2 = frecuenciamayor
-        x3 = f1
+        x3 = Math.Min(Math.Max(f1, x1), x2)
         Dim x4, y4 As Single
         x4 = puntovirtual.x - imagen.p(1).X
         y4 = puntovirtual.y - imagen.p(1).Y
@@ -161,7 +169,7 @@ Public Class subbajo
         ' The log term below has no finite value at zero distance, so a fixed amplitude is used
         ' there instead.
         If distancia = 0 Then
-            amplitud = 100000
+            amplitud = 100000 * mute
         Else
             ' dB at 1 m minus 20·log10(distance), turned into linear amplitude. For example, 130
             ' dB at 10 m gives 10^5.5 ≈ 316228, which is 110 dB. mute multiplies the result, so 0

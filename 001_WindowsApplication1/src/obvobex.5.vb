@@ -11,10 +11,6 @@ Partial Public Class obvobex
     Private Sub dibujargrilla()
 
 
-        Dim image2 As Image = PictureBox1.Image
-
-        Dim bitmap As New Bitmap(image2)
-
         Dim im As Bitmap
         im = PictureBox1.Image
 
@@ -719,7 +715,7 @@ Partial Public Class obvobex
                         If speaker(cuenta).estado = True Then
 
                             If speaker(cuenta).distancia = 0 Then
-                                speaker(cuenta).amplitud = 100000
+                                speaker(cuenta).amplitud = 100000 * speaker(cuenta).mute
                             Else
                                 ' The level in dB becomes pressure with 1/distance spreading:
                                 ' 10^(L/20 - log10 d) = 10^(L/20)/d. Example: L = 100 dB at d = 2
@@ -735,7 +731,7 @@ Partial Public Class obvobex
                     For cuenta = 1 To numeromaximodesubbajos
                         If subbajo(cuenta).estado = True Then
                             If subbajo(cuenta).distancia = 0 Then
-                                subbajo(cuenta).amplitud = 100000
+                                subbajo(cuenta).amplitud = 100000 * subbajo(cuenta).mute
                             Else
                                 ' Subwoofers take reduccion_frecuencia where the other sources
                                 ' take the angular term, so they carry no directivity.
@@ -750,7 +746,7 @@ Partial Public Class obvobex
                         If concert(cuenta).estado = True Then
 
                             If concert(cuenta).distancia = 0 Then
-                                concert(cuenta).amplitud = 100000
+                                concert(cuenta).amplitud = 100000 * concert(cuenta).mute
                             Else
                                 concert(cuenta).amplitud = 10 ^ ((concert(cuenta).max_spl + concert(cuenta).gain + concert(cuenta).reduccion_angulo + concert(cuenta).reduccion_crossover + concert(cuenta).gain_master) / 20 - Math.Log10(concert(cuenta).distancia))
                                 concert(cuenta).amplitud = concert(cuenta).amplitud * concert(cuenta).mute
@@ -859,7 +855,6 @@ Partial Public Class obvobex
                     ' in vz.
                     suma_y = 0
                     suma_x = 0
-                    x_positivo = False
 
                 Next
                 ' Mean magnitude over the 2*anchod+1 frequencies that were computed.
@@ -926,6 +921,8 @@ Partial Public Class obvobex
 
         ciz.DrawImage(imagenpicture, 0, 0)
         PictureBox1.Image = imagenpicture
+        ciz.Dispose()
+        pluma.Dispose()
 
         ' The grid is drawn after the field so it stays visible over the colours. dibujador runs
         ' last, so what it draws sits above both.
