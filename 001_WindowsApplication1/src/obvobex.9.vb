@@ -91,171 +91,171 @@ Partial Public Class obvobex
                         ' The band is the first k with frecuencia(k) < f <= frecuencia(k + 1). If
                         ' f lies outside the table, no band matches and reduccion keeps its value
                         ' from the previous lookup. CInt rounds the band edges to whole hertz.
-                        For carajo = 1 To speaker(1).reductor.numero_de_frecuencias - 1
-                            If frecuencia_ahora > speaker(1).reductor.frecuencia(carajo) And frecuencia_ahora <= speaker(1).reductor.frecuencia(carajo + 1) Then
-                                frecuencia_superior = CInt(speaker(1).reductor.frecuencia(carajo + 1))
-                                frecuencia_inferior = CInt(speaker(1).reductor.frecuencia(carajo))
-                                reduccion = carajo
+                        For indice = 1 To speaker(1).reductor.numero_de_frecuencias - 1
+                            If frecuencia_ahora > speaker(1).reductor.frecuencia(indice) And frecuencia_ahora <= speaker(1).reductor.frecuencia(indice + 1) Then
+                                frecuencia_superior = CInt(speaker(1).reductor.frecuencia(indice + 1))
+                                frecuencia_inferior = CInt(speaker(1).reductor.frecuencia(indice))
+                                reduccion = indice
                             End If
                         Next
-                        For carajo = 1 To arrayelipsis.numeromaximodealtavoces
-                            If speaker(carajo).estado = True Then
-                                x = prueba.x - speaker(carajo).pr.x
-                                y = prueba.y - speaker(carajo).pr.y
+                        For indice = 1 To arrayelipsis.numeromaximodealtavoces
+                            If speaker(indice).estado = True Then
+                                x = prueba.x - speaker(indice).pr.x
+                                y = prueba.y - speaker(indice).pr.y
                                 ' Quadrant-by-quadrant arctangent giving the direction from the
                                 ' source to the microphone, in radians from 0 to 2π
                                 ' counterclockwise from +x. The x = 0 cases come after every
                                 ' branch that divides by x, so y / x is never evaluated with x =
                                 ' 0.
                                 If x < 0 And y > 0 Then
-                                    speaker(carajo).angulo = Math.PI - Math.Atan(Math.Abs(y / x))
+                                    speaker(indice).angulo = Math.PI - Math.Atan(Math.Abs(y / x))
                                 ElseIf x > 0 And y > 0 Then
-                                    speaker(carajo).angulo = Math.Atan(Math.Abs(y / x))
+                                    speaker(indice).angulo = Math.Atan(Math.Abs(y / x))
                                 ElseIf x > 0 And y < 0 Then
-                                    speaker(carajo).angulo = 2 * Math.PI - Math.Atan(Math.Abs(y / x))
+                                    speaker(indice).angulo = 2 * Math.PI - Math.Atan(Math.Abs(y / x))
                                 ElseIf x < 0 And y < 0 Then
-                                    speaker(carajo).angulo = Math.PI + Math.Atan(Math.Abs(y / x))
+                                    speaker(indice).angulo = Math.PI + Math.Atan(Math.Abs(y / x))
                                 ElseIf x = 0 And y > 0 Then
-                                    speaker(carajo).angulo = Math.PI / 2
+                                    speaker(indice).angulo = Math.PI / 2
                                 ElseIf x = 0 And y < 0 Then
-                                    speaker(carajo).angulo = 3 * Math.PI / 2
+                                    speaker(indice).angulo = 3 * Math.PI / 2
                                 ElseIf x > 0 And y = 0 Then
-                                    speaker(carajo).angulo = 0
+                                    speaker(indice).angulo = 0
                                 ElseIf x < 0 And y = 0 Then
-                                    speaker(carajo).angulo = Math.PI
+                                    speaker(indice).angulo = Math.PI
                                 ElseIf x = 0 And y = 0 Then
-                                    speaker(carajo).angulo = 0
+                                    speaker(indice).angulo = 0
                                 End If
-                                speaker(carajo).angulo = speaker(carajo).angulo * 180 / Math.PI + speaker(carajo).rotacion
+                                speaker(indice).angulo = speaker(indice).angulo * 180 / Math.PI + speaker(indice).rotacion
                                 ' Wrapping is done only once in each direction, so the result lies
                                 ' in [0, 360] only while rotacion stays within one turn. An angle
                                 ' of exactly 360 is kept, which gives indicepolar 72 and reads
                                 ' column 73 in the table.
-                                If speaker(carajo).angulo > 360 Then speaker(carajo).angulo -= 360
-                                If speaker(carajo).angulo < 0 Then speaker(carajo).angulo = 360 + speaker(carajo).angulo
-                                speaker(carajo).indicepolar = CInt(Math.Truncate(speaker(carajo).angulo / 5))
-                                angulo = speaker(carajo).indicepolar * 5
+                                If speaker(indice).angulo > 360 Then speaker(indice).angulo -= 360
+                                If speaker(indice).angulo < 0 Then speaker(indice).angulo = 360 + speaker(indice).angulo
+                                speaker(indice).indicepolar = CInt(Math.Truncate(speaker(indice).angulo / 5))
+                                angulo = speaker(indice).indicepolar * 5
                                 a2 = angulo + 5
                                 ' Every speaker reads speaker(1)'s reduction table, so all array
                                 ' elements share one directivity and only their angle differs.
-                                a = speaker(1).reductor.reduccion(1, reduccion, speaker(carajo).indicepolar)
-                                d = speaker(1).reductor.reduccion(1, reduccion + 1, speaker(carajo).indicepolar)
-                                anguloalinversodelalambda = speaker(1).reductor.reduccion(1, reduccion, speaker(carajo).indicepolar + 1)
-                                factor = speaker(1).reductor.reduccion(1, reduccion + 1, speaker(carajo).indicepolar + 1)
+                                a = speaker(1).reductor.reduccion(1, reduccion, speaker(indice).indicepolar)
+                                d = speaker(1).reductor.reduccion(1, reduccion + 1, speaker(indice).indicepolar)
+                                anguloalinversodelalambda = speaker(1).reductor.reduccion(1, reduccion, speaker(indice).indicepolar + 1)
+                                factor = speaker(1).reductor.reduccion(1, reduccion + 1, speaker(indice).indicepolar + 1)
                                 ' Bilinear interpolation over frequency and angle. Each of the
                                 ' four table values is weighted by its distance to the opposite
                                 ' corner, and the next line divides by band width times the 5
                                 ' degree step. Example: angle 37 gives indicepolar 7, angulo 35
                                 ' and a2 40, so the lower angle column weighs 3/5 and the upper
                                 ' one 2/5.
-                                speaker(carajo).reduccion_angulo = ((frecuencia_ahora - frecuencia_inferior) * d + (frecuencia_superior - frecuencia_ahora) * a) * (a2 - speaker(carajo).angulo) + ((frecuencia_ahora - frecuencia_inferior) * factor + (frecuencia_superior - frecuencia_ahora) * anguloalinversodelalambda) * (speaker(carajo).angulo - angulo)
-                                speaker(carajo).reduccion_angulo /= ((frecuencia_superior - frecuencia_inferior) * (a2 - angulo))
+                                speaker(indice).reduccion_angulo = ((frecuencia_ahora - frecuencia_inferior) * d + (frecuencia_superior - frecuencia_ahora) * a) * (a2 - speaker(indice).angulo) + ((frecuencia_ahora - frecuencia_inferior) * factor + (frecuencia_superior - frecuencia_ahora) * anguloalinversodelalambda) * (speaker(indice).angulo - angulo)
+                                speaker(indice).reduccion_angulo /= ((frecuencia_superior - frecuencia_inferior) * (a2 - angulo))
                             End If
                         Next
-                        For carajo = 1 To reductor(1).numero_de_frecuencias - 1
-                            If frecuencia_ahora > reductor(1).frecuencia(carajo) And frecuencia_ahora <= reductor(1).frecuencia(carajo + 1) Then
-                                frecuencia_superior = CInt(reductor(1).frecuencia(carajo + 1))
-                                frecuencia_inferior = CInt(reductor(1).frecuencia(carajo))
-                                reduccion = carajo
+                        For indice = 1 To reductor(1).numero_de_frecuencias - 1
+                            If frecuencia_ahora > reductor(1).frecuencia(indice) And frecuencia_ahora <= reductor(1).frecuencia(indice + 1) Then
+                                frecuencia_superior = CInt(reductor(1).frecuencia(indice + 1))
+                                frecuencia_inferior = CInt(reductor(1).frecuencia(indice))
+                                reduccion = indice
                             End If
                         Next
-                        For carajo = 1 To concert(1).reductor.numero_de_frecuencias - 1
-                            If frecuencia_ahora > concert(1).reductor.frecuencia(carajo) And frecuencia_ahora <= concert(1).reductor.frecuencia(carajo + 1) Then
-                                frecuencia_superior = CInt(concert(1).reductor.frecuencia(carajo + 1))
-                                frecuencia_inferior = CInt(concert(1).reductor.frecuencia(carajo))
-                                reduccion = carajo
+                        For indice = 1 To concert(1).reductor.numero_de_frecuencias - 1
+                            If frecuencia_ahora > concert(1).reductor.frecuencia(indice) And frecuencia_ahora <= concert(1).reductor.frecuencia(indice + 1) Then
+                                frecuencia_superior = CInt(concert(1).reductor.frecuencia(indice + 1))
+                                frecuencia_inferior = CInt(concert(1).reductor.frecuencia(indice))
+                                reduccion = indice
                             End If
                         Next
-                        For carajo = 1 To numeromaximodecajasconcert
-                            If concert(carajo).estado = True Then
-                                x = prueba.x - concert(carajo).pr.x
-                                y = prueba.y - concert(carajo).pr.y
+                        For indice = 1 To numeromaximodecajasconcert
+                            If concert(indice).estado = True Then
+                                x = prueba.x - concert(indice).pr.x
+                                y = prueba.y - concert(indice).pr.y
                                 If x < 0 And y > 0 Then
-                                    concert(carajo).angulo = Math.PI - Math.Atan(Math.Abs(y / x))
+                                    concert(indice).angulo = Math.PI - Math.Atan(Math.Abs(y / x))
                                 ElseIf x > 0 And y > 0 Then
-                                    concert(carajo).angulo = Math.Atan(Math.Abs(y / x))
+                                    concert(indice).angulo = Math.Atan(Math.Abs(y / x))
                                 ElseIf x > 0 And y < 0 Then
-                                    concert(carajo).angulo = 2 * Math.PI - Math.Atan(Math.Abs(y / x))
+                                    concert(indice).angulo = 2 * Math.PI - Math.Atan(Math.Abs(y / x))
                                 ElseIf x < 0 And y < 0 Then
-                                    concert(carajo).angulo = Math.PI + Math.Atan(Math.Abs(y / x))
+                                    concert(indice).angulo = Math.PI + Math.Atan(Math.Abs(y / x))
                                 ElseIf x = 0 And y > 0 Then
-                                    concert(carajo).angulo = Math.PI / 2
+                                    concert(indice).angulo = Math.PI / 2
                                 ElseIf x = 0 And y < 0 Then
-                                    concert(carajo).angulo = 3 * Math.PI / 2
+                                    concert(indice).angulo = 3 * Math.PI / 2
                                 ElseIf x > 0 And y = 0 Then
-                                    concert(carajo).angulo = 0
+                                    concert(indice).angulo = 0
                                 ElseIf x < 0 And y = 0 Then
-                                    concert(carajo).angulo = Math.PI
+                                    concert(indice).angulo = Math.PI
                                 ElseIf x = 0 And y = 0 Then
-                                    concert(carajo).angulo = 0
+                                    concert(indice).angulo = 0
                                 End If
-                                concert(carajo).angulo = concert(carajo).angulo * 180 / Math.PI + concert(carajo).rotacion
-                                If concert(carajo).angulo > 360 Then concert(carajo).angulo -= 360
-                                If concert(carajo).angulo < 0 Then concert(carajo).angulo = 360 + concert(carajo).angulo
-                                concert(carajo).indicepolar = CInt(Math.Truncate(concert(carajo).angulo / 5))
-                                angulo = concert(carajo).indicepolar * 5
+                                concert(indice).angulo = concert(indice).angulo * 180 / Math.PI + concert(indice).rotacion
+                                If concert(indice).angulo > 360 Then concert(indice).angulo -= 360
+                                If concert(indice).angulo < 0 Then concert(indice).angulo = 360 + concert(indice).angulo
+                                concert(indice).indicepolar = CInt(Math.Truncate(concert(indice).angulo / 5))
+                                angulo = concert(indice).indicepolar * 5
                                 a2 = angulo + 5
                                 ' The band index was found in concert(1)'s frequency list but is
                                 ' applied to each cabinet's own table, so every cabinet table
                                 ' needs the same frequency points.
-                                a = concert(carajo).reductor.reduccion(1, reduccion, concert(carajo).indicepolar)
-                                d = concert(carajo).reductor.reduccion(1, reduccion + 1, concert(carajo).indicepolar)
-                                anguloalinversodelalambda = concert(carajo).reductor.reduccion(1, reduccion, concert(carajo).indicepolar + 1)
-                                factor = concert(carajo).reductor.reduccion(1, reduccion + 1, concert(carajo).indicepolar + 1)
-                                concert(carajo).reduccion_angulo = ((frecuencia_ahora - frecuencia_inferior) * d + (frecuencia_superior - frecuencia_ahora) * a) * (a2 - concert(carajo).angulo) + ((frecuencia_ahora - frecuencia_inferior) * factor + (frecuencia_superior - frecuencia_ahora) * anguloalinversodelalambda) * (concert(carajo).angulo - angulo)
-                                concert(carajo).reduccion_angulo /= ((frecuencia_superior - frecuencia_inferior) * (a2 - angulo))
+                                a = concert(indice).reductor.reduccion(1, reduccion, concert(indice).indicepolar)
+                                d = concert(indice).reductor.reduccion(1, reduccion + 1, concert(indice).indicepolar)
+                                anguloalinversodelalambda = concert(indice).reductor.reduccion(1, reduccion, concert(indice).indicepolar + 1)
+                                factor = concert(indice).reductor.reduccion(1, reduccion + 1, concert(indice).indicepolar + 1)
+                                concert(indice).reduccion_angulo = ((frecuencia_ahora - frecuencia_inferior) * d + (frecuencia_superior - frecuencia_ahora) * a) * (a2 - concert(indice).angulo) + ((frecuencia_ahora - frecuencia_inferior) * factor + (frecuencia_superior - frecuencia_ahora) * anguloalinversodelalambda) * (concert(indice).angulo - angulo)
+                                concert(indice).reduccion_angulo /= ((frecuencia_superior - frecuencia_inferior) * (a2 - angulo))
                             End If
                         Next
 
-                        For carajo = 1 To subbajo(1).reductor.numero_de_frecuencias - 1
-                            If frecuencia_ahora > subbajo(1).reductor.frecuencia(carajo) And frecuencia_ahora <= subbajo(1).reductor.frecuencia(carajo + 1) Then
-                                frecuencia_superior = CInt(subbajo(1).reductor.frecuencia(carajo + 1))
-                                frecuencia_inferior = CInt(subbajo(1).reductor.frecuencia(carajo))
-                                reduccion = carajo
+                        For indice = 1 To subbajo(1).reductor.numero_de_frecuencias - 1
+                            If frecuencia_ahora > subbajo(1).reductor.frecuencia(indice) And frecuencia_ahora <= subbajo(1).reductor.frecuencia(indice + 1) Then
+                                frecuencia_superior = CInt(subbajo(1).reductor.frecuencia(indice + 1))
+                                frecuencia_inferior = CInt(subbajo(1).reductor.frecuencia(indice))
+                                reduccion = indice
                             End If
                         Next
 
-                        For carajo = 1 To numeromaximodesubbajos
-                            If subbajo(carajo).estado = True Then
+                        For indice = 1 To numeromaximodesubbajos
+                            If subbajo(indice).estado = True Then
                                 ' The sub's angle is measured from imagen.p(1), while its distance
                                 ' further down uses imagen.ubicacion.
-                                x = prueba.x - subbajo(carajo).imagen.p(1).X
-                                y = prueba.y - subbajo(carajo).imagen.p(1).Y
+                                x = prueba.x - subbajo(indice).imagen.p(1).X
+                                y = prueba.y - subbajo(indice).imagen.p(1).Y
                                 If x < 0 And y > 0 Then
-                                    subbajo(carajo).angulo = Math.PI - Math.Atan(Math.Abs(y / x))
+                                    subbajo(indice).angulo = Math.PI - Math.Atan(Math.Abs(y / x))
                                 ElseIf x > 0 And y > 0 Then
-                                    subbajo(carajo).angulo = Math.Atan(Math.Abs(y / x))
+                                    subbajo(indice).angulo = Math.Atan(Math.Abs(y / x))
                                 ElseIf x > 0 And y < 0 Then
-                                    subbajo(carajo).angulo = 2 * Math.PI - Math.Atan(Math.Abs(y / x))
+                                    subbajo(indice).angulo = 2 * Math.PI - Math.Atan(Math.Abs(y / x))
                                 ElseIf x < 0 And y < 0 Then
-                                    subbajo(carajo).angulo = Math.PI + Math.Atan(Math.Abs(y / x))
+                                    subbajo(indice).angulo = Math.PI + Math.Atan(Math.Abs(y / x))
                                 ElseIf x = 0 And y > 0 Then
-                                    subbajo(carajo).angulo = Math.PI / 2
+                                    subbajo(indice).angulo = Math.PI / 2
                                 ElseIf x = 0 And y < 0 Then
-                                    subbajo(carajo).angulo = 3 * Math.PI / 2
+                                    subbajo(indice).angulo = 3 * Math.PI / 2
                                 ElseIf x > 0 And y = 0 Then
-                                    subbajo(carajo).angulo = 0
+                                    subbajo(indice).angulo = 0
                                 ElseIf x < 0 And y = 0 Then
-                                    subbajo(carajo).angulo = Math.PI
+                                    subbajo(indice).angulo = Math.PI
                                 ElseIf x = 0 And y = 0 Then
-                                    subbajo(carajo).angulo = 0
+                                    subbajo(indice).angulo = 0
                                 End If
-                                subbajo(carajo).imagen.angulo = subbajo(carajo).angulo
-                                subbajo(carajo).imagen.angulo = subbajo(carajo).imagen.angulo * 180 / Math.PI + subbajo(carajo).imagen.rotacion
-                                If subbajo(carajo).imagen.angulo > 360 Then subbajo(carajo).imagen.angulo -= 360
-                                If subbajo(carajo).imagen.angulo < 0 Then subbajo(carajo).imagen.angulo = 360 + subbajo(carajo).imagen.angulo
-                                subbajo(carajo).indicepolar = CInt(Math.Truncate(subbajo(carajo).imagen.angulo / 5))
-                                angulo = subbajo(carajo).indicepolar * 5
+                                subbajo(indice).imagen.angulo = subbajo(indice).angulo
+                                subbajo(indice).imagen.angulo = subbajo(indice).imagen.angulo * 180 / Math.PI + subbajo(indice).imagen.rotacion
+                                If subbajo(indice).imagen.angulo > 360 Then subbajo(indice).imagen.angulo -= 360
+                                If subbajo(indice).imagen.angulo < 0 Then subbajo(indice).imagen.angulo = 360 + subbajo(indice).imagen.angulo
+                                subbajo(indice).indicepolar = CInt(Math.Truncate(subbajo(indice).imagen.angulo / 5))
+                                angulo = subbajo(indice).indicepolar * 5
                                 a2 = angulo + 5
 
                                 ' As with the cabinets, the band index comes from subbajo(1)'s
                                 ' frequency list and is applied to every sub's table.
-                                a = subbajo(carajo).reductor.reduccion(1, reduccion, subbajo(carajo).indicepolar)
-                                d = subbajo(carajo).reductor.reduccion(1, reduccion + 1, subbajo(carajo).indicepolar)
-                                anguloalinversodelalambda = subbajo(carajo).reductor.reduccion(1, reduccion, subbajo(carajo).indicepolar + 1)
-                                factor = subbajo(carajo).reductor.reduccion(1, reduccion + 1, subbajo(carajo).indicepolar + 1)
-                                subbajo(carajo).reduccion_angulo = ((frecuencia_ahora - frecuencia_inferior) * d + (frecuencia_superior - frecuencia_ahora) * a) * (a2 - subbajo(carajo).imagen.angulo) + ((frecuencia_ahora - frecuencia_inferior) * factor + (frecuencia_superior - frecuencia_ahora) * anguloalinversodelalambda) * (subbajo(carajo).imagen.angulo - angulo)
-                                subbajo(carajo).reduccion_angulo /= ((frecuencia_superior - frecuencia_inferior) * (a2 - angulo))
+                                a = subbajo(indice).reductor.reduccion(1, reduccion, subbajo(indice).indicepolar)
+                                d = subbajo(indice).reductor.reduccion(1, reduccion + 1, subbajo(indice).indicepolar)
+                                anguloalinversodelalambda = subbajo(indice).reductor.reduccion(1, reduccion, subbajo(indice).indicepolar + 1)
+                                factor = subbajo(indice).reductor.reduccion(1, reduccion + 1, subbajo(indice).indicepolar + 1)
+                                subbajo(indice).reduccion_angulo = ((frecuencia_ahora - frecuencia_inferior) * d + (frecuencia_superior - frecuencia_ahora) * a) * (a2 - subbajo(indice).imagen.angulo) + ((frecuencia_ahora - frecuencia_inferior) * factor + (frecuencia_superior - frecuencia_ahora) * anguloalinversodelalambda) * (subbajo(indice).imagen.angulo - angulo)
+                                subbajo(indice).reduccion_angulo /= ((frecuencia_superior - frecuencia_inferior) * (a2 - angulo))
                             End If
                         Next
                         'sacamos la distancia de cada uno de los micrófonos con cada altavoz
@@ -284,128 +284,128 @@ Partial Public Class obvobex
                             End If
                         Next
                         'obtenemos la reduccion de amplitud en el cruce por frecuencia para cada altavoz
-                        For carajo = 1 To arrayelipsis.numeromaximodealtavoces
+                        For indice = 1 To arrayelipsis.numeromaximodealtavoces
                             ' Crossover slope of pendiente dB per octave below
                             ' fdecorterealsuperior. Example: pendiente 24, cutoff 100 Hz and f =
                             ' 50 Hz give -24 dB. These loops set every element, whether active or
                             ' not.
                             If frecuencia_ahora < fdecorterealsuperior Then
-                                speaker(carajo).reduccion_crossover = -pendiente * Math.Log(fdecorterealsuperior / frecuencia_ahora) / Math.Log(2)
+                                speaker(indice).reduccion_crossover = -pendiente * Math.Log(fdecorterealsuperior / frecuencia_ahora) / Math.Log(2)
                             Else
-                                speaker(carajo).reduccion_crossover = 0
+                                speaker(indice).reduccion_crossover = 0
                             End If
                         Next
-                        For carajo = 1 To numeromaximodecajasconcert
+                        For indice = 1 To numeromaximodecajasconcert
                             If frecuencia_ahora < fdecorterealsuperior Then
-                                concert(carajo).reduccion_crossover = -pendiente * Math.Log(fdecorterealsuperior / frecuencia_ahora) / Math.Log(2)
+                                concert(indice).reduccion_crossover = -pendiente * Math.Log(fdecorterealsuperior / frecuencia_ahora) / Math.Log(2)
                             Else
-                                concert(carajo).reduccion_crossover = 0
+                                concert(indice).reduccion_crossover = 0
                             End If
                         Next
-                        For carajo = 1 To numeromaximodesubbajos
+                        For indice = 1 To numeromaximodesubbajos
                             ' Subwoofers are rolled off above fdecorterealinferior with the same
                             ' slope.
                             If frecuencia_ahora > fdecorterealinferior Then
-                                subbajo(carajo).reduccion_crossover = -pendiente * Math.Log(frecuencia_ahora / fdecorterealinferior) / Math.Log(2)
+                                subbajo(indice).reduccion_crossover = -pendiente * Math.Log(frecuencia_ahora / fdecorterealinferior) / Math.Log(2)
                             Else
-                                subbajo(carajo).reduccion_crossover = 0
+                                subbajo(indice).reduccion_crossover = 0
                             End If
                         Next
-                        For carajo = 1 To arrayelipsis.numeromaximodealtavoces
-                            If speaker(carajo).estado = True Then
+                        For indice = 1 To arrayelipsis.numeromaximodealtavoces
+                            If speaker(indice).estado = True Then
                                 ' At zero distance Log10 would return negative infinity, so a
                                 ' fixed amplitude of 100000 (100 dB) is used instead.
-                                If speaker(carajo).distancia = 0 Then
-                                    speaker(carajo).amplitud = 100000 * speaker(carajo).mute
+                                If speaker(indice).distancia = 0 Then
+                                    speaker(indice).amplitud = 100000 * speaker(indice).mute
                                 Else
                                     ' The level in dB is turned into pressure and divided by
                                     ' distance, because subtracting Log10(d) in the exponent gives
                                     ' 1/d, that is -6 dB per doubling. Example: 100 dB in total at
                                     ' 2 m gives 10^5 / 2 = 50000, about 94 dB.
-                                    speaker(carajo).amplitud = 10 ^ ((speaker(carajo).max_spl + speaker(carajo).gain + speaker(carajo).reduccion_angulo + speaker(carajo).reduccion_crossover + speaker(carajo).gain_master) / 20 - Math.Log10(speaker(carajo).distancia))
-                                    speaker(carajo).amplitud *= speaker(carajo).mute
+                                    speaker(indice).amplitud = 10 ^ ((speaker(indice).max_spl + speaker(indice).gain + speaker(indice).reduccion_angulo + speaker(indice).reduccion_crossover + speaker(indice).gain_master) / 20 - Math.Log10(speaker(indice).distancia))
+                                    speaker(indice).amplitud *= speaker(indice).mute
                                 End If
                             End If
                         Next
-                        For carajo = 1 To numeromaximodesubbajos
-                            If subbajo(carajo).estado = True Then
-                                If subbajo(carajo).distancia = 0 Then
-                                    subbajo(carajo).amplitud = 100000 * subbajo(carajo).mute
+                        For indice = 1 To numeromaximodesubbajos
+                            If subbajo(indice).estado = True Then
+                                If subbajo(indice).distancia = 0 Then
+                                    subbajo(indice).amplitud = 100000 * subbajo(indice).mute
                                 Else
-                                    subbajo(carajo).amplitud = 10 ^ ((subbajo(carajo).max_spl + subbajo(carajo).gain + subbajo(carajo).reduccion_frecuencia + subbajo(carajo).reduccion_angulo + subbajo(carajo).reduccion_crossover + subbajo(carajo).gain_master) / 20 - Math.Log10(subbajo(carajo).distancia))
-                                    subbajo(carajo).amplitud *= subbajo(carajo).mute
+                                    subbajo(indice).amplitud = 10 ^ ((subbajo(indice).max_spl + subbajo(indice).gain + subbajo(indice).reduccion_frecuencia + subbajo(indice).reduccion_angulo + subbajo(indice).reduccion_crossover + subbajo(indice).gain_master) / 20 - Math.Log10(subbajo(indice).distancia))
+                                    subbajo(indice).amplitud *= subbajo(indice).mute
                                 End If
 
                             End If
                         Next
-                        For carajo = 1 To numeromaximodecajasconcert
-                            If concert(carajo).estado = True Then
-                                If concert(carajo).distancia = 0 Then
-                                    concert(carajo).amplitud = 100000 * concert(carajo).mute
+                        For indice = 1 To numeromaximodecajasconcert
+                            If concert(indice).estado = True Then
+                                If concert(indice).distancia = 0 Then
+                                    concert(indice).amplitud = 100000 * concert(indice).mute
                                 Else
-                                    concert(carajo).amplitud = 10 ^ ((concert(carajo).max_spl + concert(carajo).gain + concert(carajo).reduccion_angulo + concert(carajo).reduccion_crossover + concert(carajo).gain_master) / 20 - Math.Log10(concert(carajo).distancia))
-                                    concert(carajo).amplitud *= concert(carajo).mute
+                                    concert(indice).amplitud = 10 ^ ((concert(indice).max_spl + concert(indice).gain + concert(indice).reduccion_angulo + concert(indice).reduccion_crossover + concert(indice).gain_master) / 20 - Math.Log10(concert(indice).distancia))
+                                    concert(indice).amplitud *= concert(indice).mute
                                 End If
 
                             End If
                         Next
-                        For carajo = 1 To arrayelipsis.numeromaximodealtavoces
-                            If speaker(carajo).estado = True Then
+                        For indice = 1 To arrayelipsis.numeromaximodealtavoces
+                            If speaker(indice).estado = True Then
                                 ' Phase is the path length in wavelengths times 2π, with sound
                                 ' travelling at 340 m/s. Delays are in milliseconds and become
                                 ' metres through 340 * ms / 1000. Example: 1 m plus 1 ms at 1000
                                 ' Hz is 1.34 m / 0.34 m, about 3.94 cycles.
-                                speaker(carajo).angulodefase = (speaker(carajo).distancia + 340 * (speaker(carajo).delay + speaker(carajo).delay_master) / 1000) * 2 * Math.PI / (340 / frecuencia_ahora)
+                                speaker(indice).angulodefase = (speaker(indice).distancia + 340 * (speaker(indice).delay + speaker(indice).delay_master) / 1000) * 2 * Math.PI / (340 / frecuencia_ahora)
                                 ' Above 1000 Hz, and only when the flag is set on speaker(1)'s
                                 ' table, the phase is divided by f / 1000 (a quarter of its value
                                 ' at 4000 Hz). Polarity is added afterwards, so it is not scaled.
-                                If frecuencia_ahora > 1000 And speaker(1).reductor.correccion_guia_de_onda = True Then speaker(carajo).angulodefase /= (frecuencia_ahora / 1000)
-                                speaker(carajo).angulodefase += speaker(carajo).polaridad
+                                If frecuencia_ahora > 1000 And speaker(1).reductor.correccion_guia_de_onda = True Then speaker(indice).angulodefase /= (frecuencia_ahora / 1000)
+                                speaker(indice).angulodefase += speaker(indice).polaridad
                             End If
                         Next
-                        For carajo = 1 To numeromaximodesubbajos
-                            If subbajo(carajo).estado = True Then
-                                subbajo(carajo).angulodefase = subbajo(carajo).polaridad + (subbajo(carajo).distancia + 340 * (subbajo(carajo).delay + subbajo(carajo).delay_master) / 1000) * 2 * Math.PI / (340 / frecuencia_ahora)
+                        For indice = 1 To numeromaximodesubbajos
+                            If subbajo(indice).estado = True Then
+                                subbajo(indice).angulodefase = subbajo(indice).polaridad + (subbajo(indice).distancia + 340 * (subbajo(indice).delay + subbajo(indice).delay_master) / 1000) * 2 * Math.PI / (340 / frecuencia_ahora)
                             End If
                         Next
-                        For carajo = 1 To numeromaximodecajasconcert
-                            If concert(carajo).estado = True Then
-                                concert(carajo).angulodefase = concert(carajo).polaridad + (concert(carajo).distancia + 340 * (concert(carajo).delay + concert(carajo).delay_master) / 1000) * 2 * Math.PI / (340 / frecuencia_ahora)
+                        For indice = 1 To numeromaximodecajasconcert
+                            If concert(indice).estado = True Then
+                                concert(indice).angulodefase = concert(indice).polaridad + (concert(indice).distancia + 340 * (concert(indice).delay + concert(indice).delay_master) / 1000) * 2 * Math.PI / (340 / frecuencia_ahora)
                             End If
                         Next
                         ' Phasor sum: cosine parts go into xz and sine parts into yz(1), so the
                         ' magnitude taken below is the combined pressure including interference.
                         ' Both sums are zeroed after each sample, otherwise the next frequency
                         ' would inherit this one.
-                        For carajo = 1 To arrayelipsis.numeromaximodealtavoces
-                            If speaker(carajo).estado = True Then
-                                xz = xz + speaker(carajo).amplitud * Math.Cos(speaker(carajo).angulodefase)
+                        For indice = 1 To arrayelipsis.numeromaximodealtavoces
+                            If speaker(indice).estado = True Then
+                                xz = xz + speaker(indice).amplitud * Math.Cos(speaker(indice).angulodefase)
                             End If
                         Next
-                        For carajo = 1 To numeromaximodesubbajos
-                            If subbajo(carajo).estado = True Then
-                                xz += subbajo(carajo).amplitud * Math.Cos(subbajo(carajo).angulodefase)
+                        For indice = 1 To numeromaximodesubbajos
+                            If subbajo(indice).estado = True Then
+                                xz += subbajo(indice).amplitud * Math.Cos(subbajo(indice).angulodefase)
                             End If
                         Next
 
-                        For carajo = 1 To numeromaximodecajasconcert
-                            If concert(carajo).estado = True Then
-                                xz = xz + concert(carajo).amplitud * Math.Cos(concert(carajo).angulodefase)
+                        For indice = 1 To numeromaximodecajasconcert
+                            If concert(indice).estado = True Then
+                                xz = xz + concert(indice).amplitud * Math.Cos(concert(indice).angulodefase)
                             End If
                         Next
-                        For carajo = 1 To arrayelipsis.numeromaximodealtavoces
-                            If speaker(carajo).estado = True Then
-                                yz(1) = yz(1) + speaker(carajo).amplitud * Math.Sin(speaker(carajo).angulodefase)
+                        For indice = 1 To arrayelipsis.numeromaximodealtavoces
+                            If speaker(indice).estado = True Then
+                                yz(1) = yz(1) + speaker(indice).amplitud * Math.Sin(speaker(indice).angulodefase)
                             End If
                         Next
-                        For carajo = 1 To numeromaximodesubbajos
-                            If subbajo(carajo).estado = True Then
-                                yz(1) += subbajo(carajo).amplitud * Math.Sin(subbajo(carajo).angulodefase)
+                        For indice = 1 To numeromaximodesubbajos
+                            If subbajo(indice).estado = True Then
+                                yz(1) += subbajo(indice).amplitud * Math.Sin(subbajo(indice).angulodefase)
                             End If
                         Next
-                        For carajo = 1 To numeromaximodecajasconcert
-                            If concert(carajo).estado = True Then
-                                yz(1) = yz(1) + concert(carajo).amplitud * Math.Sin(concert(carajo).angulodefase)
+                        For indice = 1 To numeromaximodecajasconcert
+                            If concert(indice).estado = True Then
+                                yz(1) = yz(1) + concert(indice).amplitud * Math.Sin(concert(indice).angulodefase)
                             End If
                         Next
                         repartidor = Math.Sqrt(yz(1) ^ 2 + xz ^ 2)
