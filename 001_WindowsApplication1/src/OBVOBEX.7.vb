@@ -47,13 +47,13 @@ Partial Public Class obvobex
         ReDim reduccion_de_amplitud_total_altavoces(20)
         Dim y, x As Integer
         Dim contador, contadorbucle As Integer
-        Dim bandera As Boolean
+        Dim cerca_de_una_fuente As Boolean
         contador = 1
         contadorbucle = 1
 
         sumacos = 0
         sumasin = 0
-        bandera = False
+        cerca_de_una_fuente = False
         x = 0
         frecuencia = Val(cajafrecuencia.Text)
         ReDim reduccion_de_amplitud_microfonos(20)
@@ -432,7 +432,7 @@ Partial Public Class obvobex
                             speaker(contador).distancia = Math.Sqrt((speaker(contador).pr.x - solapa.x) ^ 2 + (speaker(contador).pr.y - solapa.y) ^ 2)
 
                             If speaker(contador).distancia < 0.5 Then
-                                bandera = True
+                                cerca_de_una_fuente = True
                             End If
                         End If
                     Next
@@ -441,7 +441,7 @@ Partial Public Class obvobex
                         If subbajo(contador).estado = True Then
                             subbajo(contador).distancia = Math.Sqrt((subbajo(contador).pr.x - solapa.x) ^ 2 + (subbajo(contador).pr.y - solapa.y) ^ 2)
                             If subbajo(contador).distancia < 0.5 Then
-                                bandera = True
+                                cerca_de_una_fuente = True
                             End If
                         End If
                     Next
@@ -451,7 +451,7 @@ Partial Public Class obvobex
                             concert(contador).distancia = Math.Sqrt((concert(contador).pr.x - solapa.x) ^ 2 + (concert(contador).pr.y - solapa.y) ^ 2)
 
                             If concert(contador).distancia < 0.5 Then
-                                bandera = True
+                                cerca_de_una_fuente = True
                             End If
                         End If
                     Next
@@ -603,7 +603,7 @@ Partial Public Class obvobex
                 anchobandamedia = anchobandavalor / (2 * anchobandaarray + 1)
                 anchobandavalor = 0
                 If colores_cambiados = False Then
-                    If bandera = True Then
+                    If cerca_de_una_fuente = True Then
                         pen2.Color = Color.Black
                     ElseIf anchobandamedia < 400 And anchobandamedia >= 0 Then
                         pen2.Color = colornps(anchobandamedia)
@@ -634,7 +634,7 @@ Partial Public Class obvobex
                 Next
                 sumasin = 0
                 sumacos = 0
-                bandera = False
+                cerca_de_una_fuente = False
             Next
         Next
         lienzo2.DrawImage(esquinadelholograma2, 0, 0)

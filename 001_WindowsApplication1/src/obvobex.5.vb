@@ -112,14 +112,14 @@ Partial Public Class obvobex
         Dim numerofrecuencia As Integer
         Dim suma_y As Double
         Dim suma_x As Double
-        Dim x_positivo As Boolean
+        Dim cerca_de_una_fuente As Boolean
 
         cuenta = 1
         conta = 1
 
         suma_x = 0
         suma_y = 0
-        x_positivo = False
+        cerca_de_una_fuente = False
 
         columna = 0
 
@@ -641,7 +641,7 @@ Partial Public Class obvobex
                         If speaker(cuenta).estado = True Then
 
                             speaker(cuenta).distancia = Math.Sqrt((speaker(cuenta).pr.x - punto1.x) ^ 2 + (speaker(cuenta).pr.y - punto1.y) ^ 2)
-                            If speaker(cuenta).distancia < 0.5 Then x_positivo = True
+                            If speaker(cuenta).distancia < 0.5 Then cerca_de_una_fuente = True
 
                         End If
 
@@ -654,7 +654,7 @@ Partial Public Class obvobex
                         If Me.subbajo(cuenta).estado = True Then
 
                             Me.subbajo(cuenta).distancia = Math.Sqrt((Me.subbajo(cuenta).pr.x - punto1.x) ^ 2 + (Me.subbajo(cuenta).pr.y - punto1.y) ^ 2)
-                            If Me.subbajo(cuenta).distancia < 0.5 Then x_positivo = True
+                            If Me.subbajo(cuenta).distancia < 0.5 Then cerca_de_una_fuente = True
 
                         End If
 
@@ -665,7 +665,7 @@ Partial Public Class obvobex
                         If concert(cuenta).estado = True Then
 
                             concert(cuenta).distancia = Math.Sqrt((concert(cuenta).pr.x - punto1.x) ^ 2 + (concert(cuenta).pr.y - punto1.y) ^ 2)
-                            If concert(cuenta).distancia < 0.5 Then x_positivo = True
+                            If concert(cuenta).distancia < 0.5 Then cerca_de_una_fuente = True
 
                         End If
 
@@ -874,7 +874,7 @@ Partial Public Class obvobex
                 If colores_cambiados = False Then
                     ' un poco de intercambio de colores:
 
-                    If x_positivo = True Then
+                    If cerca_de_una_fuente = True Then
                         pluma.Color = Color.Black
                     ElseIf ab < 475 And ab >= 0 Then
                         ' colornps must hold indices 0 to 474, which covers 47.4 dB above
@@ -912,7 +912,7 @@ Partial Public Class obvobex
 
                 suma_y = 0
                 suma_x = 0
-                x_positivo = False
+                cerca_de_una_fuente = False
 
             Next
 

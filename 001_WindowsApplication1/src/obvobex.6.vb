@@ -72,8 +72,8 @@ Partial Public Class obvobex
         Dim tempa, tempo As Double
         tempa = 0
         tempo = 0
-        Dim acabodecirenviada As Boolean
-        acabodecirenviada = False
+        Dim cerca_de_una_fuente As Boolean
+        cerca_de_una_fuente = False
 
         x = 0
 
@@ -458,7 +458,7 @@ Partial Public Class obvobex
                             speaker(z).distancia = Math.Sqrt((speaker(z).pr.x - punt.x) ^ 2 + (speaker(z).pr.y - punt.y) ^ 2)
 
                             If speaker(z).distancia < 0.5 Then
-                                acabodecirenviada = True
+                                cerca_de_una_fuente = True
                             End If
 
                         End If
@@ -468,7 +468,7 @@ Partial Public Class obvobex
                         If subbajo(z).estado = True Then
                             subbajo(z).distancia = Math.Sqrt((subbajo(z).imagen.ubicacion.X - punt.x) ^ 2 + (subbajo(z).imagen.ubicacion.Y - punt.y) ^ 2)
                             If subbajo(z).distancia < 0.5 Then
-                                acabodecirenviada = True
+                                cerca_de_una_fuente = True
                             End If
                         End If
                     Next
@@ -477,7 +477,7 @@ Partial Public Class obvobex
                         If concert(z).estado = True Then
                             concert(z).distancia = Math.Sqrt((concert(z).pr.x - punt.x) ^ 2 + (concert(z).pr.y - punt.y) ^ 2)
                             If concert(z).distancia < 0.5 Then
-                                acabodecirenviada = True
+                                cerca_de_una_fuente = True
                             End If
                         End If
                     Next
@@ -643,7 +643,7 @@ Partial Public Class obvobex
 
                 'establezco el color
                 If colores_cambiados = False Then
-                    If acabodecirenviada = True Then
+                    If cerca_de_una_fuente = True Then
                         dib.Color = Color.Black
                     ElseIf ddbb < 475 And ddbb >= 0 Then
                         dib.Color = colornps(ddbb)
@@ -686,7 +686,7 @@ Partial Public Class obvobex
                 tempa = 0
                 tempo = 0
 
-                acabodecirenviada = False
+                cerca_de_una_fuente = False
 
             Next x
         Next y

@@ -85,7 +85,7 @@ Partial Public Class obvobex
 		amplitudtotal = 0
 		Dim amplitudtotal2 As Double = 0
 		
-		Dim contador_temporal As Boolean = False
+		Dim cerca_de_una_fuente As Boolean = False
 		
 		angulohorizontal = 0
 		
@@ -419,7 +419,7 @@ Partial Public Class obvobex
 							' Points closer than 0.5 to any active source are flagged to be
 							' painted black.
 							If speaker(z).distancia < 0.5 Then
-								contador_temporal = True
+								cerca_de_una_fuente = True
 							End If
 							
 						End If
@@ -433,7 +433,7 @@ Partial Public Class obvobex
 							subbajo(z).distancia = Math.Sqrt(((subbajo(z).imagen.ubicacion.X - coordenada.x) ^ 2) + ((subbajo(z).imagen.ubicacion.Y - coordenada.y) ^ 2) + ((coordenada.z) ^ 2))
 							
 							If subbajo(z).distancia < 0.5 Then
-								contador_temporal = True
+								cerca_de_una_fuente = True
 							End If
 							
 						End If
@@ -706,7 +706,7 @@ Partial Public Class obvobex
 					
 					
 					
-					If contador_temporal = True Then
+					If cerca_de_una_fuente = True Then
 						
 						peine.Color = Color.Black
 						
@@ -755,7 +755,7 @@ Partial Public Class obvobex
 				
 				amplitudtotal = 0
 				amplitudtotal2 = 0
-				contador_temporal = False
+				cerca_de_una_fuente = False
 				
 			Next 
 			
