@@ -8,10 +8,10 @@ Partial Public Class obvobex
     ''' </summary>
     Private Sub generadorfantastico2()
         borrar_campo()
-        Dim solapa As New punto
+        Dim punto_del_mapa As New punto
         Dim reduccion_de_amplitud_inferior, reduccion_de_amplitud_superior, reduccion_de_amplitud_total As Double
         Dim reduccion_punto_inferior, reduccion_punto_superior, angulo_inferior, angulo_superior As Double
-        Dim reduccionlineal As Double, esquinadelholograma2 As Bitmap
+        Dim reduccionlineal As Double, imagen_mapa As Bitmap
         Dim lienzo2 As Graphics
         Dim pen2 As Pen
         Dim sumacos, reduccion_de_amplitud_total_altavoces(), sumasin, colores As Double
@@ -35,8 +35,8 @@ Partial Public Class obvobex
             anchobandaamplitud(indiceamplitud) = 1
         Next
         ' PictureBox1.Image must already hold a Bitmap. The map is drawn into that same image.
-        esquinadelholograma2 = PictureBox1.Image
-        lienzo2 = Graphics.FromImage(esquinadelholograma2)
+        imagen_mapa = PictureBox1.Image
+        lienzo2 = Graphics.FromImage(imagen_mapa)
 
         Dim col As Color = Color.White
         pen2 = New Pen(col, 1)
@@ -161,10 +161,10 @@ Partial Public Class obvobex
                     ' Pixel to plan coordinates at 10 pixels per unit at zoom 1. y is flipped
                     ' because screen rows grow downward. Example: x = 250, factorzoom 2,
                     ' xizquierdo 5 gives 25 / 2 + 5 = 17.5.
-                    solapa.x = (x / 10)
-                    solapa.y = ((PictureBox1.Height - y)) / 10
-                    solapa.x = (solapa.x / factorzoom) + xizquierdo
-                    solapa.y = (solapa.y / factorzoom) + yabajo
+                    punto_del_mapa.x = (x / 10)
+                    punto_del_mapa.y = ((PictureBox1.Height - y)) / 10
+                    punto_del_mapa.x = (punto_del_mapa.x / factorzoom) + xizquierdo
+                    punto_del_mapa.y = (punto_del_mapa.y / factorzoom) + yabajo
                     ' Standard third-octave bands from 20 Hz to 20 kHz. Outside that range nothing
                     ' here changes, and the previous bracket carries over.
                     If frecuencia >= 20 And frecuencia <= 25 Then
@@ -312,8 +312,8 @@ Partial Public Class obvobex
                     ' directivity at this frequency.
                     For contador = 1 To arrayelipsis.numeromaximodealtavoces
                         If speaker(contador).estado = True Then
-                            pr1_x = solapa.x - speaker(contador).pr.x
-                            pr1_y = solapa.y - speaker(contador).pr.y
+                            pr1_x = punto_del_mapa.x - speaker(contador).pr.x
+                            pr1_y = punto_del_mapa.y - speaker(contador).pr.y
 
                             ' Quadrant cases give the bearing in 0 to 2π, the same as Atan2
                             ' shifted to positive. A point on the source itself gets 0.
@@ -379,8 +379,8 @@ Partial Public Class obvobex
                     polvocomparar = frecuencia
                     For contador = 1 To numeromaximodecajasconcert
                         If concert(contador).estado = True Then
-                            pr1_x = solapa.x - concert(contador).pr.x
-                            pr1_y = solapa.y - concert(contador).pr.y
+                            pr1_x = punto_del_mapa.x - concert(contador).pr.x
+                            pr1_y = punto_del_mapa.y - concert(contador).pr.y
 
                             If pr1_x < 0 And pr1_y > 0 Then
                                 concert(contador).angulo = Math.PI - Math.Atan(Math.Abs(pr1_y / pr1_x))
@@ -429,7 +429,7 @@ Partial Public Class obvobex
                     For contador = 1 To arrayelipsis.numeromaximodealtavoces
                         If speaker(contador).estado = True Then
 
-                            speaker(contador).distancia = Math.Sqrt((speaker(contador).pr.x - solapa.x) ^ 2 + (speaker(contador).pr.y - solapa.y) ^ 2)
+                            speaker(contador).distancia = Math.Sqrt((speaker(contador).pr.x - punto_del_mapa.x) ^ 2 + (speaker(contador).pr.y - punto_del_mapa.y) ^ 2)
 
                             If speaker(contador).distancia < 0.5 Then
                                 cerca_de_una_fuente = True
@@ -439,7 +439,7 @@ Partial Public Class obvobex
 
                     For contador = 1 To numeromaximodesubbajos
                         If subbajo(contador).estado = True Then
-                            subbajo(contador).distancia = Math.Sqrt((subbajo(contador).pr.x - solapa.x) ^ 2 + (subbajo(contador).pr.y - solapa.y) ^ 2)
+                            subbajo(contador).distancia = Math.Sqrt((subbajo(contador).pr.x - punto_del_mapa.x) ^ 2 + (subbajo(contador).pr.y - punto_del_mapa.y) ^ 2)
                             If subbajo(contador).distancia < 0.5 Then
                                 cerca_de_una_fuente = True
                             End If
@@ -448,7 +448,7 @@ Partial Public Class obvobex
 
                     For contador = 1 To numeromaximodecajasconcert
                         If concert(contador).estado = True Then
-                            concert(contador).distancia = Math.Sqrt((concert(contador).pr.x - solapa.x) ^ 2 + (concert(contador).pr.y - solapa.y) ^ 2)
+                            concert(contador).distancia = Math.Sqrt((concert(contador).pr.x - punto_del_mapa.x) ^ 2 + (concert(contador).pr.y - punto_del_mapa.y) ^ 2)
 
                             If concert(contador).distancia < 0.5 Then
                                 cerca_de_una_fuente = True
@@ -637,8 +637,8 @@ Partial Public Class obvobex
                 cerca_de_una_fuente = False
             Next
         Next
-        lienzo2.DrawImage(esquinadelholograma2, 0, 0)
-        PictureBox1.Image = esquinadelholograma2
+        lienzo2.DrawImage(imagen_mapa, 0, 0)
+        PictureBox1.Image = imagen_mapa
         lienzo2.Dispose()
         pen2.Dispose()
         ' The grid is drawn after the map so its lines sit on top.

@@ -58,10 +58,10 @@ Partial Public Class obvobex
         Dim hz, hz1 As Integer
 
 
-        Dim nickimage As Bitmap
-        nickimage = PictureBox1.Image
+        Dim imagen_mapa As Bitmap
+        imagen_mapa = PictureBox1.Image
 
-        image = Graphics.FromImage(nickimage)
+        image = Graphics.FromImage(imagen_mapa)
         colorlapiz = Color.White
         dib = New Pen(colorlapiz, 1)
 
@@ -108,8 +108,8 @@ Partial Public Class obvobex
         hz = d
 
 
-        Dim cosa2, arraysitodasmispalabrafueranmentiras2(), espaciado As Single
-        ReDim arraysitodasmispalabrafueranmentiras2(24)
+        Dim suma_de_magnitudes, frecuencias_de_la_banda(), espaciado As Single
+        ReDim frecuencias_de_la_banda(24)
 
         ' This is 2^(1/12), the ratio of one semitone.
         espaciado = 1.0594631
@@ -117,64 +117,64 @@ Partial Public Class obvobex
         ' Odd indices step up and even indices step down, so indices 0 to 2 * espacio hold d and
         ' espacio semitones on each side. For d = 1000 and espacio = 2: 1000, 1059.5, 943.9,
         ' 1122.5, 890.9.
-        arraysitodasmispalabrafueranmentiras2(0) = d
-        arraysitodasmispalabrafueranmentiras2(1) = d * espaciado
-        arraysitodasmispalabrafueranmentiras2(2) = d / espaciado
-        arraysitodasmispalabrafueranmentiras2(3) = d * espaciado ^ 2
-        arraysitodasmispalabrafueranmentiras2(4) = d / espaciado ^ 2
-        arraysitodasmispalabrafueranmentiras2(5) = d * espaciado ^ 3
-        arraysitodasmispalabrafueranmentiras2(6) = d / espaciado ^ 3
-        arraysitodasmispalabrafueranmentiras2(7) = d * espaciado ^ 4
-        arraysitodasmispalabrafueranmentiras2(8) = d / espaciado ^ 4
-        arraysitodasmispalabrafueranmentiras2(9) = d * espaciado ^ 5
-        arraysitodasmispalabrafueranmentiras2(10) = d / espaciado ^ 5
-        arraysitodasmispalabrafueranmentiras2(11) = d * espaciado ^ 6
-        arraysitodasmispalabrafueranmentiras2(12) = d / espaciado ^ 6
-        arraysitodasmispalabrafueranmentiras2(13) = d * espaciado ^ 7
-        arraysitodasmispalabrafueranmentiras2(14) = d / espaciado ^ 7
-        arraysitodasmispalabrafueranmentiras2(15) = d * espaciado ^ 8
-        arraysitodasmispalabrafueranmentiras2(16) = d / espaciado ^ 8
-        arraysitodasmispalabrafueranmentiras2(17) = d * espaciado ^ 9
-        arraysitodasmispalabrafueranmentiras2(18) = d / espaciado ^ 9
-        arraysitodasmispalabrafueranmentiras2(19) = d * espaciado ^ 10
-        arraysitodasmispalabrafueranmentiras2(20) = d / espaciado ^ 10
-        arraysitodasmispalabrafueranmentiras2(21) = d * espaciado ^ 11
-        arraysitodasmispalabrafueranmentiras2(22) = d / espaciado ^ 11
-        arraysitodasmispalabrafueranmentiras2(23) = d * espaciado ^ 12
-        arraysitodasmispalabrafueranmentiras2(24) = d / espaciado ^ 12
+        frecuencias_de_la_banda(0) = d
+        frecuencias_de_la_banda(1) = d * espaciado
+        frecuencias_de_la_banda(2) = d / espaciado
+        frecuencias_de_la_banda(3) = d * espaciado ^ 2
+        frecuencias_de_la_banda(4) = d / espaciado ^ 2
+        frecuencias_de_la_banda(5) = d * espaciado ^ 3
+        frecuencias_de_la_banda(6) = d / espaciado ^ 3
+        frecuencias_de_la_banda(7) = d * espaciado ^ 4
+        frecuencias_de_la_banda(8) = d / espaciado ^ 4
+        frecuencias_de_la_banda(9) = d * espaciado ^ 5
+        frecuencias_de_la_banda(10) = d / espaciado ^ 5
+        frecuencias_de_la_banda(11) = d * espaciado ^ 6
+        frecuencias_de_la_banda(12) = d / espaciado ^ 6
+        frecuencias_de_la_banda(13) = d * espaciado ^ 7
+        frecuencias_de_la_banda(14) = d / espaciado ^ 7
+        frecuencias_de_la_banda(15) = d * espaciado ^ 8
+        frecuencias_de_la_banda(16) = d / espaciado ^ 8
+        frecuencias_de_la_banda(17) = d * espaciado ^ 9
+        frecuencias_de_la_banda(18) = d / espaciado ^ 9
+        frecuencias_de_la_banda(19) = d * espaciado ^ 10
+        frecuencias_de_la_banda(20) = d / espaciado ^ 10
+        frecuencias_de_la_banda(21) = d * espaciado ^ 11
+        frecuencias_de_la_banda(22) = d / espaciado ^ 11
+        frecuencias_de_la_banda(23) = d * espaciado ^ 12
+        frecuencias_de_la_banda(24) = d / espaciado ^ 12
 
         ' Only the exact text "10 oct." swaps in this fixed table. With espacio = 7 the loop reads
         ' indices 0 to 14 only.
         If anchobanda.Text = "10 oct." Then
-            arraysitodasmispalabrafueranmentiras2(0) = 40
-            arraysitodasmispalabrafueranmentiras2(1) = 80
-            arraysitodasmispalabrafueranmentiras2(2) = 100
-            arraysitodasmispalabrafueranmentiras2(3) = 125
-            arraysitodasmispalabrafueranmentiras2(4) = 160
-            arraysitodasmispalabrafueranmentiras2(5) = 200
-            arraysitodasmispalabrafueranmentiras2(6) = 250
-            arraysitodasmispalabrafueranmentiras2(7) = 315
-            arraysitodasmispalabrafueranmentiras2(8) = 400
-            arraysitodasmispalabrafueranmentiras2(9) = 630
-            arraysitodasmispalabrafueranmentiras2(10) = 800
-            arraysitodasmispalabrafueranmentiras2(11) = 5000
-            arraysitodasmispalabrafueranmentiras2(12) = 5000
-            arraysitodasmispalabrafueranmentiras2(13) = 80
-            arraysitodasmispalabrafueranmentiras2(14) = 100
-            arraysitodasmispalabrafueranmentiras2(15) = 2500
-            arraysitodasmispalabrafueranmentiras2(16) = 3150
-            arraysitodasmispalabrafueranmentiras2(17) = 4000
-            arraysitodasmispalabrafueranmentiras2(18) = 5000
-            arraysitodasmispalabrafueranmentiras2(19) = 5000
-            arraysitodasmispalabrafueranmentiras2(20) = 5000
-            arraysitodasmispalabrafueranmentiras2(21) = 6300
-            arraysitodasmispalabrafueranmentiras2(22) = 8000
-            arraysitodasmispalabrafueranmentiras2(23) = 10000
-            arraysitodasmispalabrafueranmentiras2(24) = 12500
+            frecuencias_de_la_banda(0) = 40
+            frecuencias_de_la_banda(1) = 80
+            frecuencias_de_la_banda(2) = 100
+            frecuencias_de_la_banda(3) = 125
+            frecuencias_de_la_banda(4) = 160
+            frecuencias_de_la_banda(5) = 200
+            frecuencias_de_la_banda(6) = 250
+            frecuencias_de_la_banda(7) = 315
+            frecuencias_de_la_banda(8) = 400
+            frecuencias_de_la_banda(9) = 630
+            frecuencias_de_la_banda(10) = 800
+            frecuencias_de_la_banda(11) = 5000
+            frecuencias_de_la_banda(12) = 5000
+            frecuencias_de_la_banda(13) = 80
+            frecuencias_de_la_banda(14) = 100
+            frecuencias_de_la_banda(15) = 2500
+            frecuencias_de_la_banda(16) = 3150
+            frecuencias_de_la_banda(17) = 4000
+            frecuencias_de_la_banda(18) = 5000
+            frecuencias_de_la_banda(19) = 5000
+            frecuencias_de_la_banda(20) = 5000
+            frecuencias_de_la_banda(21) = 6300
+            frecuencias_de_la_banda(22) = 8000
+            frecuencias_de_la_banda(23) = 10000
+            frecuencias_de_la_banda(24) = 12500
         End If
 
         ReDim vectorcolordb2(20)
-        cosa2 = 0
+        suma_de_magnitudes = 0
 
 
         ' vel must be at least 1. Each computed point stands for a vel by vel block.
@@ -184,7 +184,7 @@ Partial Public Class obvobex
 
                 For hz11 = 0 To espacio * 2
 
-                    d = arraysitodasmispalabrafueranmentiras2(hz11)
+                    d = frecuencias_de_la_banda(hz11)
 
                     ' This converts pixels to plan coordinates: 10 pixels per unit at zoom 1, with
                     ' y flipped because picture rows grow downward. The result is then divided by
@@ -626,20 +626,20 @@ Partial Public Class obvobex
                     ' With the chamber on, the subwoofers' images behind the enabled walls add in too.
                     If camara_de_reflexiones.estado = True Then suma_subs_reflejados(punt, d, tempa, tempo)
                     t = Sqrt(tempo ^ 2 + tempa ^ 2)
-                    cosa2 = cosa2 + t
-                    ' Resetting per frequency keeps each band sample a separate sum; cosa2
+                    suma_de_magnitudes = suma_de_magnitudes + t
+                    ' Resetting per frequency keeps each band sample a separate sum; suma_de_magnitudes
                     ' collects their magnitudes.
                     tempo = 0
                     tempa = 0
                 Next
                 ' This is the mean of linear magnitudes over the 2 * espacio + 1 samples, not a
                 ' mean of dB values.
-                cosa2 = cosa2 / (2 * espacio + 1)
+                suma_de_magnitudes = suma_de_magnitudes / (2 * espacio + 1)
                 ' This gives tenths of a dB above minimonps, used directly as a colour index. With
-                ' cosa2 = 1000 (60 dB) and minimonps = 40 it gives 200. cosa2 = 0 gives -Infinity,
+                ' suma_de_magnitudes = 1000 (60 dB) and minimonps = 40 it gives 200. suma_de_magnitudes = 0 gives -Infinity,
                 ' which is painted colornpscero.
-                ddbb = Math.Round(10 * ((20 * Math.Log10(cosa2)) - minimonps))
-                cosa2 = 0
+                ddbb = Math.Round(10 * ((20 * Math.Log10(suma_de_magnitudes)) - minimonps))
+                suma_de_magnitudes = 0
 
                 'establezco el color
                 If colores_cambiados = False Then
@@ -690,10 +690,10 @@ Partial Public Class obvobex
 
             Next x
         Next y
-        image.DrawImage(nickimage, 0, 0)
+        image.DrawImage(imagen_mapa, 0, 0)
         image.Dispose()
         dib.Dispose()
-        PictureBox1.Image = nickimage
+        PictureBox1.Image = imagen_mapa
 
         If grilladibujada = True Then
             dibujargrilla()
