@@ -141,7 +141,7 @@ Partial Public Class cajas_concert
         coordenaday(10) = cajay10
         ' Only active cabinets get their saved position and enabled coordinate boxes. Inactive
         ' ones keep the designer values and enabled state.
-        For contador = 1 To numeromaximodesubbajos
+        For contador = 1 To numeromaximodecajasconcert
             If obvobex.concert(contador).estado = True Then
                 ' NumericUpDown throws if Value is set outside Minimum to Maximum, so saved
                 ' positions must fall within the control ranges.
@@ -155,7 +155,7 @@ Partial Public Class cajas_concert
         Next contador
 
 
-        For contador = 1 To numeromaximodesubbajos
+        For contador = 1 To numeromaximodecajasconcert
             ' Each assignment here raises cambioderotacion. That handler does nothing only while
             ' the disable flag is still set.
             rotaciones(contador).Value = obvobex.concert(contador).rotacion
@@ -164,7 +164,7 @@ Partial Public Class cajas_concert
         Next contador
 
 
-        For contador = 1 To numeromaximodesubbajos
+        For contador = 1 To numeromaximodecajasconcert
             ' A stored mute of 0 selects the muteon graphic. Any other value keeps the default
             ' image.
             If obvobex.concert(contador).mute = 0 Then
@@ -216,7 +216,7 @@ Partial Public Class cajas_concert
             Exit Sub
         End If
         Dim contador As Integer
-        For contador = 1 To numeromaximodesubbajos
+        For contador = 1 To numeromaximodecajasconcert
 
             ' All rotations are stored before any cabinet is repositioned, because actualizarp
             ' reads the stored rotation.
@@ -224,7 +224,7 @@ Partial Public Class cajas_concert
         Next contador
 
         ' these place the speakers in the real world after moving, rotating, changing sets, etc.
-        For contador = 1 To numeromaximodesubbajos
+        For contador = 1 To numeromaximodecajasconcert
             obvobex.concert(contador).actualizarp()
 
         Next

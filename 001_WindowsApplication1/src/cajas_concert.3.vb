@@ -12,7 +12,7 @@ Partial Public Class cajas_concert
 		
 		Dim i As Integer
 		
-		For i = 1 To numeromaximodesubbajos
+		For i = 1 To numeromaximodecajasconcert
 			
 			If obvobex.concert(i).estado Then
 				coordenadax(i).Enabled = True
@@ -51,7 +51,7 @@ Partial Public Class cajas_concert
 		Dim cajita As System.Drawing.Font
 		Dim lapiz_concert As Pen
 		
-		For i = 1 To numeromaximodesubbajos
+		For i = 1 To numeromaximodecajasconcert
 			' obvobex.ordenada maps x and obvobex.absisa maps y into pixels. Rounding gives whole-pixel
 			' Point coordinates.
 			puntos_concert(i, 1).X = Math.Round(obvobex.ordenada(obvobex.concert(i).p1.x))
@@ -77,7 +77,7 @@ Partial Public Class cajas_concert
 		
 		lapiz_concert = New Pen(colors, 0)
 		
-		For i = 1 To numeromaximodesubbajos
+		For i = 1 To numeromaximodecajasconcert
 			If obvobex.concert(i).estado Then
 				cuadro.DrawLine(obvobex.lapiz_concert, puntos_concert(i, 1).X, puntos_concert(i, 1).Y, puntos_concert(i, 2).X, puntos_concert(i, 2).Y)
 				cuadro.DrawLine(obvobex.lapiz_concert, puntos_concert(i, 2).X, puntos_concert(i, 2).Y, puntos_concert(i, 3).X, puntos_concert(i, 3).Y)
@@ -122,7 +122,7 @@ Partial Public Class cajas_concert
 		
 		' Any one spin box change resyncs every box, not only the sender. The work is the same
 		' whichever box fired.
-		For i = 1 To numeromaximodesubbajos
+		For i = 1 To numeromaximodecajasconcert
 			If obvobex.concert(i).y <> coordenaday(i).Value Then
 				obvobex.concert(i).y = coordenaday(i).Value
 			End If
@@ -141,7 +141,7 @@ Partial Public Class cajas_concert
 			Exit Sub
 		End If
 
-		For i = 1 To numeromaximodesubbajos
+		For i = 1 To numeromaximodecajasconcert
 			If obvobex.concert(i).x <> coordenadax(i).Value Then
 				obvobex.concert(i).x = coordenadax(i).Value
 			End If
@@ -461,7 +461,7 @@ Partial Public Class cajas_concert
 	Sub apunta_a_obvobex()
 		Dim i As Integer
 		Dim ventana As Control = obvobex
-		For i = 1 To numeromaximodesubbajos
+		For i = 1 To numeromaximodecajasconcert
 			coordenadax(i) = ventana.Controls.Find("baflex" & i, True)(0)
 			coordenaday(i) = ventana.Controls.Find("bafley" & i, True)(0)
 			rotaciones(i) = ventana.Controls.Find("rotacion_bafle" & i, True)(0)

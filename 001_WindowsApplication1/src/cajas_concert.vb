@@ -85,7 +85,7 @@ Partial Public Class cajas_concert
     ''' This equals the upper bound of the arrays above. If it is raised without enlarging them, a
     ''' loop that runs up to this value throws IndexOutOfRangeException once it passes index 10.
     ''' </summary>
-    Public numeromaximodesubbajos As Integer = 10
+    Public numeromaximodecajasconcert As Integer = 10
 
     ''' <summary>
     ''' InitializeComponent must run before anything reads the control fields, because until then
