@@ -46,10 +46,8 @@ Partial Public Class cajas_concert
 		Dim puntos_concert(10, 6) As Point
 		Dim cuadro As Graphics
 		Dim bm As Bitmap
-		Dim colors As Color
 		Dim i As Integer
 		Dim cajita As System.Drawing.Font
-		Dim lapiz_concert As Pen
 		
 		For i = 1 To numeromaximodecajasconcert
 			' obvobex.ordenada maps x and obvobex.absisa maps y into pixels. Rounding gives whole-pixel
@@ -73,10 +71,6 @@ Partial Public Class cajas_concert
 		
 		cuadro = Graphics.FromImage(bm)
 		
-		colors = Color.White
-		
-		lapiz_concert = New Pen(colors, 0)
-		
 		For i = 1 To numeromaximodecajasconcert
 			If obvobex.concert(i).estado Then
 				cuadro.DrawLine(obvobex.lapiz_concert, puntos_concert(i, 1).X, puntos_concert(i, 1).Y, puntos_concert(i, 2).X, puntos_concert(i, 2).Y)
@@ -93,7 +87,7 @@ Partial Public Class cajas_concert
 		cajita = New System.Drawing.Font("arial", 5 * obvobex.factorzoom)
 		
 
-		For i = 1 To 10
+		For i = 1 To numeromaximodecajasconcert
 			If obvobex.concert(i).estado Then
 				' Each box number is placed at corner 1, shifted by lugarnumerox and lugarnumeroy
 				' scaled by the zoom.
@@ -103,7 +97,6 @@ Partial Public Class cajas_concert
 		
 		cuadro.DrawImage(bm, 0, 0)
 		cuadro.Dispose()
-		lapiz_concert.Dispose()
 		cajita.Dispose()
 		obvobex.PictureBox1.Image = bm
 		
