@@ -552,22 +552,13 @@ Partial Public Class obvobex
 
         rejilla_frecuencias.Image = mapa3
 
-        Dim Image1 As System.Drawing.Image = bodega.barrayrespaldo.Image
-
         Dim Image2 As System.Drawing.Image
         Dim mapa2 As Bitmap
-
-        Dim Image4 As System.Drawing.Image
-        Dim mapa4 As Bitmap
 
         Image2 = rejilla_frecuencias.Image
         mapa2 = CType(Image2, Bitmap)
 
-        Image4 = barray.Image
-        mapa4 = CType(Image4, Bitmap)
-
         Dim g As Graphics = Graphics.FromImage(mapa2)
-        Dim g2 As Graphics = Graphics.FromImage(mapa4)
 
         Dim mycolor0 As Color = Color.Black
 
@@ -597,7 +588,6 @@ Partial Public Class obvobex
 
         myfont.Dispose()
         mypen.Dispose()
-        g2.Dispose()
         g.Dispose()
 
     End Sub
