@@ -519,9 +519,11 @@ Partial Public Class obvobex
         ElseIf orden4.Checked = True Then
             pendientedefine = 4
         End If
-        ' Each filter order adds 6 dB per octave, so order 3 gives 18. This handler only stores
-        ' the slope; the band edges are recomputed when the filter type or cutoff changes.
+        ' Each filter order adds 6 dB per octave, so order 3 gives 18. The band edges spread
+        ' over the new slope, with the filter-type handler's formula.
         pendiente = (6 * pendientedefine)
+        fdecorterealsuperior = ((2 ^ (atenuacionpuntodecorte / pendiente)) * fdecorte)
+        fdecorterealinferior = fdecorte / ((2 ^ (atenuacionpuntodecorte / pendiente)))
         variacion_respuesta_frecuencia()
     End Sub
 

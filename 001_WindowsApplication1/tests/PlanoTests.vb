@@ -163,6 +163,10 @@ Public Class PlanoTests
         Dim respuesta = Ctl(f, "respfrecuencia")
         Raton(respuesta, "MouseMove", 100, 70)
         Assert.True(Val(Ctl(f, "npsfinmediato").Text) > 0)
+        ' A new filter order moves the band edges: at 6 dB per octave, Linkwitz's 6 dB puts the
+        ' subwoofers' edge one octave below the 110 Hz cut-off.
+        CType(Ctl(f, "orden1"), RadioButton).Checked = True
+        Assert.Equal(55.0, f.fdecorterealinferior, 3)
     End Sub
 
     <Fact>
