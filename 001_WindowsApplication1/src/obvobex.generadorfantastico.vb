@@ -143,9 +143,10 @@ Partial Public Class obvobex
         frecuencias_de_la_banda(23) = d * espaciado ^ 12
         frecuencias_de_la_banda(24) = d / espaciado ^ 12
 
-        ' Only the exact text "10 oct." swaps in this fixed table. With espacio = 7 the loop reads
-        ' indices 0 to 14 only.
+        ' Only the exact text "10 oct." swaps in this fixed table, one entry per band from 40 to
+        ' 12500 Hz, and espacio = 12 reads all 25 of them.
         If anchobanda.Text = "10 oct." Then
+            espacio = 12
             frecuencias_de_la_banda(0) = 40
             frecuencias_de_la_banda(1) = 80
             frecuencias_de_la_banda(2) = 100
@@ -157,16 +158,16 @@ Partial Public Class obvobex
             frecuencias_de_la_banda(8) = 400
             frecuencias_de_la_banda(9) = 630
             frecuencias_de_la_banda(10) = 800
-            frecuencias_de_la_banda(11) = 5000
-            frecuencias_de_la_banda(12) = 5000
-            frecuencias_de_la_banda(13) = 80
-            frecuencias_de_la_banda(14) = 100
+            frecuencias_de_la_banda(11) = 1000
+            frecuencias_de_la_banda(12) = 1250
+            frecuencias_de_la_banda(13) = 1600
+            frecuencias_de_la_banda(14) = 2000
             frecuencias_de_la_banda(15) = 2500
             frecuencias_de_la_banda(16) = 3150
             frecuencias_de_la_banda(17) = 4000
             frecuencias_de_la_banda(18) = 5000
-            frecuencias_de_la_banda(19) = 5000
-            frecuencias_de_la_banda(20) = 5000
+            frecuencias_de_la_banda(19) = 500
+            frecuencias_de_la_banda(20) = 63
             frecuencias_de_la_banda(21) = 6300
             frecuencias_de_la_banda(22) = 8000
             frecuencias_de_la_banda(23) = 10000

@@ -61,7 +61,8 @@ Partial Public Class obvobex
         ReDim distancia_linea(20)
         Dim anchobandaarray As Integer
         ' anchobandaarray is the number of semitones taken on each side of the centre. 1/3 octave
-        ' is 4 semitones, so it is ±2. Banda Ancha's 7 instead counts entries of the fixed list.
+        ' is 4 semitones, so it is ±2. Banda Ancha's 12 instead reads all 25 entries of the fixed
+        ' list.
         ' Any other text gives 0, which means the centre frequency only.
         If anchobanda.Text = "1/6 Octava" Then
             anchobandaarray = 1
@@ -74,7 +75,7 @@ Partial Public Class obvobex
         ElseIf anchobanda.Text = "2 Octavas" Then
             anchobandaarray = 12
         ElseIf anchobanda.Text = "Banda Ancha" Then
-            anchobandaarray = 7
+            anchobandaarray = 12
         Else
             anchobandaarray = 0
         End If
@@ -113,7 +114,7 @@ Partial Public Class obvobex
         frecuenciatemporal(23) = frecuencia * octava ^ 12
         frecuenciatemporal(24) = frecuencia / octava ^ 12
 
-        ' With anchobandaarray 7, only entries 0 to 14 of this list are read.
+        ' One entry per band from 40 to 12500 Hz; anchobandaarray 12 reads all 25.
         If anchobanda.Text = "Banda Ancha" Then
 
             frecuenciatemporal(0) = 40
@@ -127,16 +128,16 @@ Partial Public Class obvobex
             frecuenciatemporal(8) = 400
             frecuenciatemporal(9) = 630
             frecuenciatemporal(10) = 800
-            frecuenciatemporal(11) = 5000
-            frecuenciatemporal(12) = 5000
-            frecuenciatemporal(13) = 80
-            frecuenciatemporal(14) = 100
+            frecuenciatemporal(11) = 1000
+            frecuenciatemporal(12) = 1250
+            frecuenciatemporal(13) = 1600
+            frecuenciatemporal(14) = 2000
             frecuenciatemporal(15) = 2500
             frecuenciatemporal(16) = 3150
             frecuenciatemporal(17) = 4000
             frecuenciatemporal(18) = 5000
-            frecuenciatemporal(19) = 5000
-            frecuenciatemporal(20) = 5000
+            frecuenciatemporal(19) = 500
+            frecuenciatemporal(20) = 63
             frecuenciatemporal(21) = 6300
             frecuenciatemporal(22) = 8000
             frecuenciatemporal(23) = 10000

@@ -178,8 +178,8 @@ Partial Public Class obvobex
 		
 		
 		
-		' "Banda Ancha" uses this fixed list instead, and k = 12 reads all 25 entries. 5000
-		' appears five times and 80 and 100 twice each, so they weigh more in the average.
+		' "Banda Ancha" uses this fixed list instead, one entry per band from 40 to 12500 Hz, and
+		' k = 12 reads all 25 entries.
 		If anchobanda.Text = "Banda Ancha" Then
 			
 			frecuencias(0) = 40
@@ -193,18 +193,18 @@ Partial Public Class obvobex
 			frecuencias(8) = 400
 			frecuencias(9) = 630
 			frecuencias(10) = 800
-			frecuencias(11) = 5000
-			frecuencias(12) = 5000
+			frecuencias(11) = 1000
+			frecuencias(12) = 1250
 			
-			frecuencias(13) = 80
-			frecuencias(14) = 100
+			frecuencias(13) = 1600
+			frecuencias(14) = 2000
 			
 			frecuencias(15) = 2500
 			frecuencias(16) = 3150
 			frecuencias(17) = 4000
 			frecuencias(18) = 5000
-			frecuencias(19) = 5000
-			frecuencias(20) = 5000
+			frecuencias(19) = 500
+			frecuencias(20) = 63
 			
 			frecuencias(21) = 6300
 			frecuencias(22) = 8000

@@ -203,8 +203,9 @@ Partial Public Class obvobex
         anchob(24) = fre / semitono ^ 12
 
         ' Only the text "10 oct." replaces the table; "Banda Ancha" keeps the semitone spacing.
-        ' With anchod 7 only entries 0 to 14 are read.
+        ' The table holds one entry per band from 40 to 12500 Hz, and anchod 12 reads all 25.
         If anchobanda.Text = "10 oct." Then
+            anchod = 12
             anchob(0) = 40
             anchob(1) = 80
             anchob(2) = 100
@@ -216,16 +217,16 @@ Partial Public Class obvobex
             anchob(8) = 400
             anchob(9) = 630
             anchob(10) = 800
-            anchob(11) = 5000
-            anchob(12) = 5000
-            anchob(13) = 80
-            anchob(14) = 100
+            anchob(11) = 1000
+            anchob(12) = 1250
+            anchob(13) = 1600
+            anchob(14) = 2000
             anchob(15) = 2500
             anchob(16) = 3150
             anchob(17) = 4000
             anchob(18) = 5000
-            anchob(19) = 5000
-            anchob(20) = 5000
+            anchob(19) = 500
+            anchob(20) = 63
             anchob(21) = 6300
             anchob(22) = 8000
             anchob(23) = 10000

@@ -141,7 +141,28 @@ Public Class PlanoTests
         ' The legend strip: row 50 stands for maximonps, painted as the map paints that level.
         Dim leyenda As Bitmap = CType(Ctl(f, "colores"), PictureBox).Image
         Assert.NotEqual(leyenda.GetPixel(20, 60).ToArgb(), leyenda.GetPixel(20, 300).ToArgb())
+        ' "10 oct." paints the mean magnitude of the 25 bands from 40 to 12500 Hz, each band
+        ' as the map paints it alone.
+        Dim suma = 0.0
+        For Each banda In New Integer() {40, 63, 80, 100, 125, 160, 200, 250, 315, 400, 500, 630, 800, 1000, 1250, 1600, 2000, 2500, 3150, 4000, 5000, 6300, 8000, 10000, 12500}
+            CType(Ctl(f, "cajafrecuencia"), NumericUpDown).Value = banda
+            Clic(f, "botongenerar")
+            suma += Magnitud(f, CType(plano, PictureBox).Image)
+        Next
+        CType(Ctl(f, "anchobanda"), ComboBox).Text = "10 oct."
+        Clic(f, "botongenerar")
+        Assert.InRange(Magnitud(f, CType(plano, PictureBox).Image), suma / 25 * 0.9, suma / 25 * 1.1)
     End Sub
+
+    ' The magnitude that the map's colour at (190, 104) stands for: colornps(i) is i tenths of a
+    ' dB above minimonps. A colour below the scale counts as nothing.
+    Private Function Magnitud(ByVal f As obvobex, ByVal mapa As Bitmap) As Double
+        Dim colores As Color() = GetType(obvobex).GetField("colornps", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        For i = 0 To 475
+            If colores(i).ToArgb() = mapa.GetPixel(190, 104).ToArgb() Then Return 10 ^ (i / 200)
+        Next
+        Return 0
+    End Function
 
     <Fact>
     Public Sub Respuesta_de_frecuencia_en_el_microfono_y_niveles_al_pasar()
