@@ -519,12 +519,10 @@ Partial Public Class obvobex
         ElseIf orden4.Checked = True Then
             pendientedefine = 4
         End If
-        ' Each filter order adds 6 dB per octave, so order 3 gives 18. The band edges spread
-        ' over the new slope, with the filter-type handler's formula.
+        ' Each filter order adds 6 dB per octave, so order 3 gives 18. The filter-type handler
+        ' then spreads the band edges over the new slope and redraws the response.
         pendiente = (6 * pendientedefine)
-        fdecorterealsuperior = ((2 ^ (atenuacionpuntodecorte / pendiente)) * fdecorte)
-        fdecorterealinferior = fdecorte / ((2 ^ (atenuacionpuntodecorte / pendiente)))
-        variacion_respuesta_frecuencia()
+        cambiodefiltro_crossover(Nothing, Nothing)
     End Sub
 
     Private Sub cambiodefrecuenciadecorte_crossover(ByVal sender As Object, ByVal e As System.EventArgs) Handles frecorte.ValueChanged
